@@ -1,0 +1,125 @@
+Imports System.Threading
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region " STOP RANK CHECKING "
+
+    Private Sub btnstYM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnstYM.Click
+        Dim RESYM As New MsgBoxResult
+        RESYM = MsgBox("Do you want to Close SEO Scores?", MsgBoxStyle.YesNo, "SEO Scores")
+        If RESYM = vbNo Then
+
+        ElseIf RESYM = vbYes Then
+            ' ymthread must already be set by a started run, because a Nothing thread throws here.
+            If ymthread.ThreadState <> System.Threading.ThreadState.Aborted Then
+                ymthread.Abort()
+            End If
+
+            GroupBox11.Visible = False
+            Me.Location = New Point(400, 190)
+            Me.Size = New Size(224, 445)
+            Panel2.Visible = True
+            Me.ControlBox = True
+
+            AddProfileButton.Enabled = True
+            btneditpro.Enabled = True
+            ButtonViewProject.Enabled = True
+            btnckrank.Enabled = True
+            HelpButton.Enabled = True
+            btnexit.Enabled = True
+        End If
+
+    End Sub
+
+
+    Private Sub btnst1YM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnst1YM.Click
+        Dim RESYM As New MsgBoxResult
+        RESYM = MsgBox("Do you want to Stop SEO Scores & wants to Generate Report?", MsgBoxStyle.YesNo, "SEO Scores")
+        If RESYM = vbNo Then
+
+        ElseIf RESYM = vbYes Then
+            ' The thread is aborted before exporting, so the report only covers the rows added so
+            ' far.
+            If ymthread.ThreadState <> System.Threading.ThreadState.Aborted Then
+                ymthread.Abort()
+            End If
+            ' This passes the index of the last row, which is -1 when no row was added.
+            HTMLEXPORTYM(lblym.Text.Trim, ListView7.Items.Count - 1)
+            HTMLEXPORT_ExternalYM(lblym.Text.Trim, ListView7.Items.Count - 1)
+            System.Diagnostics.Process.Start(REPPATH & "\Ranking Report")
+
+            GroupBox11.Visible = False
+            Me.Location = New Point(400, 190)
+            Me.Size = New Size(224, 445)
+            Panel2.Visible = True
+            Me.ControlBox = True
+
+            AddProfileButton.Enabled = True
+            btneditpro.Enabled = True
+            ButtonViewProject.Enabled = True
+            btnckrank.Enabled = True
+            HelpButton.Enabled = True
+            btnexit.Enabled = True
+        End If
+
+    End Sub
+
+#End Region
+
+
+    Private Sub GETYAHOOMSN(ByVal MYURL As String)
+        Dim I As Integer
+        Dim X1, X2 As Integer
+        lblkeyYM.Text = YahooKeywords.Count.ToString
+        ListView7.View = View.Details
+        ' The columns are cleared first so a repeated run does not append a second set of columns.
+        ListView7.Columns.Clear()
+        ListView7.Activation = System.Windows.Forms.ItemActivation.TwoClick
+        ListView7.Columns.Add("Keywords", 302, HorizontalAlignment.Center)
+        ListView7.Columns.Add("YAHOO", 188, HorizontalAlignment.Center)
+        ListView7.Columns.Add("MSN", 167, HorizontalAlignment.Center)
+        Dim CY As New RankingLib.YahooRanker
+        Dim CG As New RankingLib.GoogleRankChecker
+        Dim CM As New RankingLib.MsnRanker
+
+        ' An empty keyword list adds no rows and sends no queries.
+        For I = 0 To YahooKeywords.Count - 1
+
+            CY.CALL_YAHOO(YahooKeywords(I), MYURL)
+            RunCounter = RunCounter + 1
+
+            ' RunCounter is a field, so the count carries over between runs, and only Yahoo
+            ' queries add to it. After every sixth query the thread sleeps 5 × 60 × 1 s = 300 s,
+            ' then resets the count.
+            If RunCounter >= 6 Then
+                RunCounter = 0
+                For X1 = 1 To 5
+
+                    For X2 = 1 To 60
+                        System.Threading.Thread.Sleep(1000)
+                    Next X2
+                Next X1
+            End If
+            CM.CALL_MSN(YahooKeywords(I), MYURL)
+            Dim lvi As New ListViewItem(Convert.ToString(YahooKeywords(I)))
+            ' The row reads YAHOORANK(I) and MSNRANK(I), so both must hold at least I + 1 entries
+            ' by this point.
+            Dim lvi1 As New ListViewItem.ListViewSubItem(lvi, YAHOORANK(I))
+            Dim lvi2 As New ListViewItem.ListViewSubItem(lvi, MSNRANK(I))
+            lvi.SubItems.Add(lvi1)
+            lvi.SubItems.Add(lvi2)
+            ListView7.Items.Add(lvi)
+            ' YahooUrls, MSNKEY and MURL are also indexed by I, so they need an entry for every
+            ' keyword.
+            INSERT_TO_YAHOO(YAHOORANK(I), YahooKeywords(I), YahooUrls(I))
+            INSERT_TO_MSN(MSNRANK(I), MSNKEY(I), MURL(I))
+            lblrankYM.Text = (I + 1).ToString
+
+
+        Next I
+
+    End Sub
+
+
+End Class

@@ -1,0 +1,11 @@
+Imports System.Web
+Imports System.IO.TextWriter
+Imports MySql.Data.MySqlClient
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+
+End Class

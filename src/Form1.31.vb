@@ -1,0 +1,152 @@
+Imports NewRankingSoftware.RankingLib
+Imports System.Threading
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region "ONLY FOR YAHOO"
+    ''' <summary>
+    ''' Clears results from any earlier run and starts the ranking loop off the UI thread.
+    ''' </summary>
+    Private Sub LOAD_YyRANKFOUND()
+        YPAGE.Clear()
+        YahooUrls.Clear()
+        YAHOORANK.Clear()
+        YahooDifferences.Clear()
+        SearchEngineLabel.Text = "Selected Search Engine:  " & SearchEngines
+        MessageLabel.Text = ""
+        ListView9.Items.Clear()
+        Label73.Visible = True
+        Label73.Text = "Searching the Results......"
+
+        Yythread = New System.Threading.Thread(AddressOf YyCCLICK)
+        Yythread.Priority = ThreadPriority.Highest
+        ' As a background thread it does not keep the process alive once the foreground threads
+        ' end.
+        Yythread.IsBackground = True
+        Yythread.Start()
+    End Sub
+    ''' <summary>
+    ''' Checks one project address at a time and writes both HTML reports for each before moving to
+    ''' the next.
+    ''' </summary>
+    Private Sub YyCCLICK()
+        _startTime = Now.ToShortTimeString
+        For m As Integer = 0 To TURL.Count - 1
+            ListView9.Items.Clear()
+            ' The lists are cleared for each address so their indices line up with that address's
+            ' keywords from 0.
+            YahooUrls.Clear()
+            YPAGE.Clear()
+            YAHOORANK.Clear()
+            YahooDifferences.Clear()
+            If PAGESEL = "AUTO" Then
+                ADDARRAYLIST1(TURL(m))
+            Else
+                ADDARRAYLIST(TURL(m))
+            End If
+            CurrentUrlLabel3.Text = TURL(m).ToString
+            lblrankY.Text = "0"
+            lblkeyY.Text = YahooKeywords.Count
+            GETYAHOORANK(TURL(m))
+            ' The second argument is the last keyword index, so 10 keywords pass 9.
+            HTMLEXPORTYAHOO(TURL(m), YahooKeywords.Count - 1)
+            HTMLEXPORT_ExternalYAHOO(TURL(m), YahooKeywords.Count - 1)
+
+        Next
+        Label73.Text = "Finished"
+        CloseButton.Text = "Exit"
+        FirstYearButton.Visible = False
+
+        Process.Start(REPPATH & "\" & "Ranking Report")
+        Yythread.Abort()
+    End Sub
+
+    ''' <summary>
+    ''' Adds one list row and one stored record per keyword, in keyword order.
+    ''' </summary>
+    Private Sub GETYAHOORANK(ByVal MYURL As String)
+        lblkeyY.Text = YahooKeywords.Count.ToString
+        ListView9.View = View.Details
+        ListView9.Columns.Clear()
+        ListView9.Activation = ItemActivation.TwoClick
+        ListView9.Columns.Add("Keywords", 343, HorizontalAlignment.Center)
+        ListView9.Columns.Add("YAHOO", 219, HorizontalAlignment.Center)
+        Dim c1 As New YahooRanker
+        Dim c2 As New GoogleRankChecker
+        Dim c3 As New MsnRanker
+
+        For i As Integer = 0 To YahooKeywords.Count - 1
+            c1.CALL_YAHOO(YahooKeywords(i), MYURL)
+            RunCounter = RunCounter + 1
+            ' After every sixth query the run pauses 5 × 60 one-second sleeps, 300 seconds in all.
+            ' RunCounter is a form field, so the count carries across project addresses.
+            If RunCounter >= 6 Then
+                RunCounter = 0
+                For k1 As Integer = 1 To 5
+                    For k2 As Integer = 1 To 60
+                        System.Threading.Thread.Sleep(1000)
+                    Next
+                Next
+            End If
+            Dim lvi As ListViewItem
+            lvi = New ListViewItem(System.Convert.ToString(YahooKeywords(i)))
+            Dim lvis5 As New ListViewItem.ListViewSubItem(lvi, YAHOORANK(i))
+            lvi.SubItems.Add(lvis5)
+            ListView9.Items.Add(lvi)
+            INSERT_TO_YAHOO(YAHOORANK(i), YahooKeywords(i), YahooUrls(i))
+            lblrankY.Text = (i + 1).ToString
+
+        Next
+    End Sub
+
+    Private Sub btnstY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+        Dim msg As MsgBoxResult
+        msg = MsgBox("Do you want to Close SEO Scores?", MsgBoxStyle.YesNo, "SEO Scores")
+        If msg = MsgBoxResult.No Then
+            Return
+        ElseIf msg = MsgBoxResult.Yes Then
+            If Yythread.ThreadState <> System.Threading.ThreadState.Aborted Then Yythread.Abort()
+            GroupBox11.Visible = False
+            Me.Location = New Point(400, 190)
+            Me.Size = New Size(224, 445)
+            Panel2.Visible = True
+            Me.ControlBox = True
+            AddProfileButton.Enabled = True
+            btneditpro.Enabled = True
+            ButtonViewProject.Enabled = True
+            btnckrank.Enabled = True
+            HelpButton.Enabled = True
+            btnexit.Enabled = True
+        End If
+    End Sub
+
+    Private Sub btnst1Y_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstYearButton.Click
+        Dim msg As MsgBoxResult
+        msg = MsgBox("Do you want to Stop SEO Scores & wants to Generate Report?", MsgBoxStyle.YesNo, "SEO Scores")
+        If msg = MsgBoxResult.No Then
+            Return
+        ElseIf msg = MsgBoxResult.Yes Then
+            If Yythread.ThreadState <> System.Threading.ThreadState.Aborted Then Yythread.Abort()
+
+
+            ' The stopped report covers only keywords already listed. With 4 rows shown, the last
+            ' index passed is 3.
+            HTMLEXPORTYAHOO(CurrentUrlLabel3.Text.Trim, ListView9.Items.Count - 1)
+            HTMLEXPORT_ExternalYAHOO(CurrentUrlLabel3.Text.Trim, ListView9.Items.Count - 1)
+            Process.Start(REPPATH & "\" & "Ranking Report")
+            GroupBox11.Visible = False
+            Me.Location = New Point(400, 190)
+            Me.Size = New Size(224, 445)
+            Panel2.Visible = True
+            Me.ControlBox = True
+            AddProfileButton.Enabled = True
+            btneditpro.Enabled = True
+            ButtonViewProject.Enabled = True
+            btnckrank.Enabled = True
+            HelpButton.Enabled = True
+            btnexit.Enabled = True
+        End If
+    End Sub
+#End Region
+End Class
