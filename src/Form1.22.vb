@@ -121,7 +121,7 @@ Partial Public Class Form1
         REPMODE = "Detailed"
     End Sub
 
-    Private Sub btnst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnst.Click
+    Private Sub btnst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleActionButton.Click
         Dim msg As Microsoft.VisualBasic.MsgBoxResult
         msg = MsgBox("Do you want to Close " & "SEO Scores?", MsgBoxStyle.YesNo, "SEO Scores")
         If msg = MsgBoxResult.No Then
@@ -148,7 +148,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnst1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnst1.Click
+    Private Sub btnst1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleMsnStopAlt.Click
         Dim msg As Microsoft.VisualBasic.MsgBoxResult
         msg = MsgBox("Do you want to Stop SEO Scores & wants to Generate Report?", MsgBoxStyle.YesNo, "SEO Scores")
         If msg = MsgBoxResult.No Then
@@ -181,7 +181,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub btnstp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnstp.Click
+    Private Sub btnstp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllEnginesActionButton.Click
 
         Dim msg As Microsoft.VisualBasic.MsgBoxResult
         msg = MsgBox("Do you want to Close " & "SEO Scores?", MsgBoxStyle.YesNo, "SEO Scores")
@@ -207,7 +207,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub btnstp1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnstp1.Click
+    Private Sub btnstp1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllEnginesSecondaryButton.Click
         Dim msg As Microsoft.VisualBasic.MsgBoxResult
         msg = MsgBox("Do you want to Stop SEO Scores and wants to Generate Report?", MsgBoxStyle.YesNo, "SEO Scores")
         If msg = MsgBoxResult.No Then
@@ -251,7 +251,7 @@ Partial Public Class Form1
 
 
     End Sub
-    Private Sub btnbrowseok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbrowseok.Click
+    Private Sub btnbrowseok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseOkButton.Click
         BROWSEEXCEL()
     End Sub
 
@@ -577,7 +577,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnstGY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnstGY.Click
+    Private Sub btnstGY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleYahooActionButton.Click
         Dim msg As Microsoft.VisualBasic.MsgBoxResult
         msg = MsgBox("Do you want to Close " & "SEO Scores?", MsgBoxStyle.YesNo, "SEO Scores")
         If msg = MsgBoxResult.No Then
@@ -604,7 +604,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnst1GY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnst1GY.Click
+    Private Sub btnst1GY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleYahooSecondaryButton.Click
         Dim msg As Microsoft.VisualBasic.MsgBoxResult
         msg = MsgBox("Do you want to Stop SEO Scores & wants to Generate Report?", MsgBoxStyle.YesNo, "SEO Scores")
         If msg = MsgBoxResult.No Then

@@ -5,7 +5,7 @@ Partial Public Class Form1
 
 #Region " STOP RANK CHECKING "
 
-    Private Sub btnstYM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnstYM.Click
+    Private Sub btnstYM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YahooMsnActionButton.Click
         Dim RESYM As New MsgBoxResult
         RESYM = MsgBox("Do you want to Close SEO Scores?", MsgBoxStyle.YesNo, "SEO Scores")
         If RESYM = vbNo Then
@@ -33,7 +33,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub btnst1YM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnst1YM.Click
+    Private Sub btnst1YM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YahooMsnSecondaryButton.Click
         Dim RESYM As New MsgBoxResult
         RESYM = MsgBox("Do you want to Stop SEO Scores & wants to Generate Report?", MsgBoxStyle.YesNo, "SEO Scores")
         If RESYM = vbNo Then

@@ -497,16 +497,4 @@ Partial Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' Escapes text for HTML content and double-quoted attributes. "&amp;" goes first so the
-    ''' entities added after it are not escaped again: "&lt;a&amp;b&gt;" becomes
-    ''' "&amp;lt;a&amp;amp;b&amp;gt;". Nothing becomes an empty string, and single quotes are left
-    ''' as they are.
-    ''' </summary>
-    Private Function HtmlText(ByVal value As String) As String
-        If value Is Nothing Then
-            Return ""
-        End If
-        Return value.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;").Replace("""", "&quot;")
-    End Function
 End Class

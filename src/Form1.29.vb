@@ -55,6 +55,7 @@ Partial Public Class Form1
         Dim filename As String
 
         Dim fontTag As String = "<font size=""2""face=""Verdana, Arial, Helvetica, sans-serif"">"
+        Dim gkey As String
         Dim idx As Integer
 
         ' The report is written to a fixed scratch file and moved into place only after it is
@@ -163,7 +164,6 @@ Partial Public Class Form1
 
             write3.WriteLine("<th align=left width=120>" & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & "<span style='color:White'>" & "Pos.</th>")
             write3.WriteLine("<th align=left width=120>" & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & "<span style='color:White'>" & "Page</th></tr>")
-            Dim gkey As String
             Dim gcell As String
             For idx = 0 To count
 

@@ -314,13 +314,4 @@ Partial Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' This escapes text for HTML cell content. Nothing gives "". "&amp;" is replaced first, so the
-    ''' entities added for the other characters are not escaped again: "a&lt;b" gives "a&amp;lt;b",
-    ''' not "a&amp;amp;lt;b".
-    ''' </summary>
-    Private Function HtmlText(ByVal value As String) As String
-        If value Is Nothing Then Return ""
-        Return value.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;").Replace("""", "&quot;").Replace("'", "&#39;")
-    End Function
 End Class

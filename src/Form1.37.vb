@@ -68,7 +68,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
-        Dim LicenseForm As New License
+        Dim LicenseForm As New FormLicence
         LicenseForm.ShowDialog()
     End Sub
 
