@@ -431,4 +431,16 @@ Partial Public Class Form1
     Dim Yythread As System.Threading.Thread
     Dim Mmthread As System.Threading.Thread
     Dim iconstring As String
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+        Conn = New OleDb.OleDbConnection
+        cmd = New OleDb.OleDbCommand
+        _yahooCommand = New OleDb.OleDbCommand
+        _dataAdapter = New OleDb.OleDbDataAdapter
+        _dataSet = New DataSet
+        viewds = New DataSet
+        con = New OleDb.OleDbConnection
+    End Sub
 End Class

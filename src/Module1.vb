@@ -40,6 +40,7 @@ Public Module Module1
             regkey.SetValue("FirstDate", Now.ToShortDateString)
             regkey.SetValue("NewTime", "0")
             regkey.SetValue("Version", "1.1")
+            regkey.Close()
         End If
         Application.Run(New FormLicence)
     End Sub
