@@ -1,0 +1,10 @@
+#!/usr/bin/env bash
+# Builds the program and its stand-ins, starts the stand-ins and then the program under Xvfb.
+set -eu
+cd "$(dirname "$0")"
+dotnet build src/NewRankingSoftware.vbproj -nologo -v q
+dotnet build stubs/SearchEngine/SearchEngine.vbproj -nologo -v q
+. stubs/standins.sh
+cd src/bin/Debug/net48
+mkdir -p c:
+exec mono NewRankingSoftware.exe

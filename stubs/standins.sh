@@ -1,0 +1,15 @@
+# Sourced by start.sh and test.sh: starts the stand-ins in stubs/ that are not running yet and
+# sets the environment the program runs in. Expects the stand-ins to be built.
+STUBS="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)"
+export PATH="$STUBS:$PATH" MONO_IOMAP=all
+if [ -z "${DISPLAY:-}" ]; then
+    export DISPLAY=:99
+    pgrep -f "Xvfb :99" >/dev/null || { Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 & sleep 1; }
+fi
+# Google, Yahoo and MSN: the search stand-in, reached through http_proxy.
+SEARCH_PORT=${SEARCH_PORT:-8123}
+export SEARCH_PAGES="${SEARCH_PAGES:-$STUBS/SearchEngine/pages.txt}"
+export http_proxy="http://127.0.0.1:$SEARCH_PORT"
+pgrep -f "SearchEngine.exe $SEARCH_PORT" >/dev/null || {
+    mono "$STUBS/SearchEngine/bin/Debug/net48/SearchEngine.exe" "$SEARCH_PORT" "$SEARCH_PAGES" >/tmp/searchengine.log 2>&1 &
+    sleep 1; }
