@@ -17,10 +17,10 @@ Public Class about
         On Error Resume Next
         LinkLabel1.LinkVisited = True
 
-        System.Diagnostics.Process.Start("mailto:info@bluestonesoftware.example")
+        ShellOpen("mailto:info@bluestonesoftware.example")
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        System.Diagnostics.Process.Start("http://www.bluestonesoftware.example")
+        ShellOpen("http://www.bluestonesoftware.example")
     End Sub
 End Class

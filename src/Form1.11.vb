@@ -221,7 +221,7 @@ Partial Public Class Form1
 
 #Region "Help Starts"
     Private Sub btnhelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButton.Click
-        System.Diagnostics.Process.Start(DBPATH + "\prac.chm")
+        ShellOpen(DBPATH + "\prac.chm")
     End Sub
 #End Region
 

@@ -339,7 +339,7 @@ Partial Public Class Form1
         YahooMsnActionButton.Text = "Exit"
         YahooMsnSecondaryButton.Visible = False
         ' Runs after the loop, so the folder opens once per run rather than once per URL.
-        System.Diagnostics.Process.Start(REPPATH & "\Ranking Report")
+        ShellOpen(REPPATH & "\Ranking Report")
         ymthread.Abort()
     End Sub
     ''' <summary>
@@ -378,7 +378,7 @@ Partial Public Class Form1
         Label24.Text = "Finished"
         GoogleActionButton.Text = "Exit"
         GoogleMsnStopAlt.Visible = False
-        System.Diagnostics.Process.Start(REPPATH & "\Ranking Report")
+        ShellOpen(REPPATH & "\Ranking Report")
         gthread.Abort()
 
 
@@ -417,7 +417,7 @@ Partial Public Class Form1
         Label50.Text = "Finished"
         GoogleYahooActionButton.Text = "Exit"
         GoogleYahooSecondaryButton.Visible = False
-        System.Diagnostics.Process.Start(REPPATH & "\Ranking Report")
+        ShellOpen(REPPATH & "\Ranking Report")
         gythread.Abort()
 
     End Sub
@@ -461,7 +461,7 @@ Partial Public Class Form1
         Label34.Text = "Finished"
         AllEnginesActionButton.Text = "Exit"
         AllEnginesSecondaryButton.Visible = False
-        System.Diagnostics.Process.Start(REPPATH & "\Ranking Report")
+        ShellOpen(REPPATH & "\Ranking Report")
         ythread.Abort()
 
 

@@ -47,7 +47,7 @@ Partial Public Class Form1
             ' This passes the index of the last row, which is -1 when no row was added.
             HTMLEXPORTYM(lblym.Text.Trim, ListView7.Items.Count - 1)
             HTMLEXPORT_ExternalYM(lblym.Text.Trim, ListView7.Items.Count - 1)
-            System.Diagnostics.Process.Start(REPPATH & "\Ranking Report")
+            ShellOpen(REPPATH & "\Ranking Report")
 
             GroupBox11.Visible = False
             Me.Location = New Point(400, 190)

@@ -52,7 +52,7 @@ Partial Public Class Form1
         Label65.Text = "Finished"
         GoogleOnlyActionButton.Text = "Exit"
         GoogleOnlySecondaryButton.Visible = False
-        Process.Start(REPPATH & "\Ranking Report")
+        ShellOpen(REPPATH & "\Ranking Report")
         Ggthread.Abort()
     End Sub
 #End Region
@@ -125,7 +125,7 @@ Partial Public Class Form1
             ' processed.
             HTMLEXPORTGOOGLE(CurrentUrlLabel.Text.Trim, ListView8.Items.Count - 1)
             HTMLEXPORT_ExternalGOOGLE(CurrentUrlLabel.Text.Trim, ListView8.Items.Count - 1)
-            Process.Start(REPPATH & "\Ranking Report")
+            ShellOpen(REPPATH & "\Ranking Report")
             GroupBox11.Visible = False
             Me.Location = New System.Drawing.Point(400, 190)
             Me.Size = New System.Drawing.Size(224, 445)

@@ -58,7 +58,7 @@ Partial Public Class Form1
         CloseButton.Text = "Exit"
         FirstYearButton.Visible = False
 
-        Process.Start(REPPATH & "\" & "Ranking Report")
+        ShellOpen(REPPATH & "\" & "Ranking Report")
         Yythread.Abort()
     End Sub
 
@@ -134,7 +134,7 @@ Partial Public Class Form1
             ' index passed is 3.
             HTMLEXPORTYAHOO(CurrentUrlLabel3.Text.Trim, ListView9.Items.Count - 1)
             HTMLEXPORT_ExternalYAHOO(CurrentUrlLabel3.Text.Trim, ListView9.Items.Count - 1)
-            Process.Start(REPPATH & "\" & "Ranking Report")
+            ShellOpen(REPPATH & "\" & "Ranking Report")
             GroupBox11.Visible = False
             Me.Location = New Point(400, 190)
             Me.Size = New Size(224, 445)

@@ -59,7 +59,7 @@ Partial Public Class Form1
         Label81.Text = "Finished"
         MonthButton.Text = "Exit"
         FirstMonthButton.Visible = False
-        Process.Start(REPPATH & "\Ranking Report")
+        ShellOpen(REPPATH & "\Ranking Report")
         Mmthread.Abort()
     End Sub
 
@@ -137,7 +137,7 @@ Partial Public Class Form1
             ' reachable here.
             HTMLEXPORTMSN(CurrentUrlLabel2.Text.Trim, ListView10.Items.Count - 1)
             HTMLEXPORT_ExternalMSN(CurrentUrlLabel2.Text.Trim, ListView10.Items.Count - 1)
-            Process.Start(REPPATH & "\Ranking Report")
+            ShellOpen(REPPATH & "\Ranking Report")
             GroupBox11.Visible = False
 
             Me.Location = New Point(400, 190)

@@ -36,7 +36,7 @@ Partial Public Class Form1
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
         ' The help file must sit in the DBPATH folder; Windows opens it with whatever viewer is
         ' registered for .chm.
-        System.Diagnostics.Process.Start(DBPATH + "\prac.chm")
+        ShellOpen(DBPATH + "\prac.chm")
 
     End Sub
 
@@ -46,15 +46,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
-        System.Diagnostics.Process.Start("http://www.rankingtool.example/buy-now.htm")
+        ShellOpen("http://www.rankingtool.example/buy-now.htm")
     End Sub
 
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
-        System.Diagnostics.Process.Start("http://www.rankingtool.example")
+        ShellOpen("http://www.rankingtool.example")
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        System.Diagnostics.Process.Start("http://www.rankingtool.example/support.htm")
+        ShellOpen("http://www.rankingtool.example/support.htm")
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
@@ -74,7 +74,7 @@ Partial Public Class Form1
 
     Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
         ' This opens the same support page as MenuItem10.
-        System.Diagnostics.Process.Start("http://www.rankingtool.example/support.htm")
+        ShellOpen("http://www.rankingtool.example/support.htm")
     End Sub
 
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
@@ -84,7 +84,7 @@ Partial Public Class Form1
         Dim j As String
         cmd.Dispose()
         Try
-            conn.ConnectionString = "server= 203.0.113.10;UId=<db-user>;Password=<db-password>;Database=<db-name>"
+            conn.ConnectionString = System.Configuration.ConfigurationManager.AppSettings("UpdateServer")
             conn.Open()
 
         Catch ex As Exception
@@ -109,7 +109,7 @@ Partial Public Class Form1
         If i <> j Then
             Select Case MessageBox.Show("Yes New Version Available Do you want to Download it?", "Seo Scores V 1.1", MessageBoxButtons.YesNo)
                 Case Windows.Forms.DialogResult.Yes
-                    System.Diagnostics.Process.Start("http://www.rankingtool.example/download/")
+                    ShellOpen("http://www.rankingtool.example/download/")
                 Case Windows.Forms.DialogResult.No
                     Exit Sub
 

@@ -165,6 +165,6 @@ Public Class FormLicence
 
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        System.Diagnostics.Process.Start("http://www.vendor.example/buy-now.htm")
+        ShellOpen("http://www.vendor.example/buy-now.htm")
     End Sub
 End Class

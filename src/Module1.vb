@@ -33,6 +33,14 @@ Public Module Module1
     Public REGTIME As String
     Public NEW_TIME As Integer
 
+    ''' <summary>
+    ''' Hands a URL, file or folder to the desktop's opener (xdg-open), as the Windows shell does.
+    ''' Mono's own shell execute finds xdg-open but never runs it: Process.Start(target) throws.
+    ''' </summary>
+    Public Sub ShellOpen(ByVal target As String)
+        Process.Start(New ProcessStartInfo("xdg-open", """" & target & """") With {.UseShellExecute = False})
+    End Sub
+
     Public Sub Main()
         ' On the first start the trial's key is made as the installer would; an existing one stays.
         If Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\RenvaTro") Is Nothing Then

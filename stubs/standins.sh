@@ -13,3 +13,10 @@ export http_proxy="http://127.0.0.1:$SEARCH_PORT"
 pgrep -f "SearchEngine.exe $SEARCH_PORT" >/dev/null || {
     mono "$STUBS/SearchEngine/bin/Debug/net48/SearchEngine.exe" "$SEARCH_PORT" "$SEARCH_PAGES" >/tmp/searchengine.log 2>&1 &
     sleep 1; }
+# The vendor's update server: Debian's mariadb-server with the database of stubs/updateserver.sql.
+pgrep -x mariadbd >/dev/null || service mariadb start >/dev/null
+mysql < "$STUBS/updateserver.sql"
+# The mail server: Python's smtpd DebuggingServer on 127.0.0.1:25, printing each mail to the log.
+pgrep -f "smtpd -n -c DebuggingServer" >/dev/null || {
+    python3 -u -m smtpd -n -c DebuggingServer 127.0.0.1:25 >>/tmp/smtpd.log 2>&1 &
+    sleep 1; }

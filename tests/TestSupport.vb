@@ -20,6 +20,34 @@ Public Module TestSupport
         Return Now.AddDays(-days).ToShortDateString
     End Function
 
+    ''' <summary>
+    ''' A new temp folder holding a fresh copy of Ranking.mdb and the images, made the program's
+    ''' DBPATH (where Form1 opens the database), with the trial started today. Returns the folder.
+    ''' </summary>
+    Public Function NewDatabaseFolder() As String
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "ranking-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        For Each name As String In {"Ranking.mdb", "check.jpg", "one.jpg", "add.jpg", "minus.jpg", "plus.jpg", "cross.jpg"}
+            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), IO.Path.Combine(folder, name))
+        Next
+        NewRankingSoftware.Module1.DBPATH = folder
+        SetTrial(DaysAgo(0), "0")
+        Return folder
+    End Function
+
+    ''' <summary>
+    ''' The main window as Continue Evaluation opens it, on NewDatabaseFolder (returned in folder),
+    ''' shown so that Form1_Load has opened the database. Dispose it when done: Close on the main
+    ''' menu asks "Do you want to close SEO Scores?" and a Yes ends the whole process.
+    ''' </summary>
+    Public Function OpenMainWindow(Optional ByRef folder As String = Nothing) As NewRankingSoftware.Form1
+        folder = NewDatabaseFolder()
+        Dim f As New NewRankingSoftware.Form1
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
     ''' <summary>Calls a form's event handler by name, as a click on its control would.</summary>
     Public Sub Handle(ByVal target As Object, ByVal handler As String)
         Dim m As MethodInfo = target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
