@@ -376,7 +376,7 @@ Partial Public Class Form1
         viewds.Reset()
         Dim i As Integer
         Dim strurl As String
-        strurl = ListView1.FocusedItem.ToString
+        strurl = ListView1.FocusedItem.Text
         strurl = strurl.Replace("ListViewItem: {", "")
         strurl = Trim(strurl.Replace("}", ""))
         cmd.Dispose()

@@ -93,14 +93,13 @@ Partial Public Class Form1
                 If ss <> "" Then insert_values(u, ss)
             Next
         ElseIf rdlbreak.Checked = True Then
-            ' ControlChars.NewLine is a two-character string. Passed where a Char separator is
-            ' expected, only its first character, the carriage return, is used. Every piece after
-            ' the first therefore starts with a line feed.
-            arr = st.Split(ControlChars.NewLine)
+            ' Split on the line feed, which ends a line both in CR LF text and in Mono's text boxes
+            ' (LF alone). With CR LF, every piece but the last ends with a carriage return.
+            arr = st.Split(ControlChars.Lf)
             For i = 0 To arr.Length - 1
                 Dim keyword As String = arr(i)
-                ' This trim removes that leading line feed as well as spaces. Without it, keywords
-                ' would be stored with a control character in front.
+                ' This trim removes that carriage return as well as spaces. Without it, keywords
+                ' would be stored with a control character at the end.
                 keyword = keyword.Trim
                 If keyword <> "" Then insert_values(u, keyword)
             Next

@@ -73,7 +73,7 @@ Partial Public Class Form1
             ListView5.Items.Add(itm)
 
 
-            INSERT_TO_GOOGLE(GOOGLERANK.Item(i), GOOGLEKEY.Item(i), GURL.Item(i))
+            INSERT_TO_GOOGLE(GOOGLERANK.Item(i), GOOGLEKEY.Item(i), MYURL)
             INSERT_TO_YAHOO(YAHOORANK.Item(i), YahooKeywords.Item(i), YahooUrls.Item(i))
             INSERT_TO_MSN(MSNRANK.Item(i), MSNKEY.Item(i), MURL.Item(i))
 

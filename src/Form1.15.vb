@@ -725,7 +725,7 @@ Partial Public Class Form1
         If File.Exists(Txt45Path) Then
             File.Delete(Txt45Path)
         End If
-        File.Move("c:\p45rac.txt", Txt45Path)
+        File.Copy("c:\p45rac.txt", Txt45Path, True)
     End Sub
 
 End Class

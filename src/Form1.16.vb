@@ -609,7 +609,7 @@ Partial Public Class Form1
             File.Delete(cfilewriter)
         End If
 
-        File.Move("c:\p45rac.txt", cfilewriter)
+        File.Copy("c:\p45rac.txt", cfilewriter, True)
 
     End Sub
 End Class

@@ -21,7 +21,7 @@ Partial Public Class Form1
 
         Dim msn As New RankingLib.MsnRanker
 
-        ' Index i of GOOGLERANK, MSNRANK, GURL, MURL and MSNKEY is read right after the two calls,
+        ' Index i of GOOGLERANK, MSNRANK, MURL and MSNKEY is read right after the two calls,
         ' so each of those lists must hold an entry at i by then.
         For i As Integer = 0 To GOOGLEKEY.Count - 1
             g.CALL_GOOGLE(GOOGLEKEY.Item(i), MYURL)
@@ -38,7 +38,7 @@ Partial Public Class Form1
 
             ListView4.Items.Add(MITEM)
 
-            INSERT_TO_GOOGLE(GOOGLERANK.Item(i), GOOGLEKEY.Item(i), GURL.Item(i))
+            INSERT_TO_GOOGLE(GOOGLERANK.Item(i), GOOGLEKEY.Item(i), MYURL)
             INSERT_TO_MSN(MSNRANK.Item(i), MSNKEY.Item(i), MURL.Item(i))
 
             ' Progress is 1-based, so it reaches the total shown in lblkey on the last keyword.
@@ -64,7 +64,7 @@ Partial Public Class Form1
 
         Dim msn As New RankingLib.MsnRanker
 
-        ' Index i of GOOGLERANK, YAHOORANK, GURL, YahooKeywords and YahooUrls is read after the
+        ' Index i of GOOGLERANK, YAHOORANK, YahooKeywords and YahooUrls is read after the
         ' calls, so each of those lists must hold an entry at i by then.
         For i As Integer = 0 To GOOGLEKEY.Count - 1
             g.CALL_GOOGLE(GOOGLEKEY.Item(i), MYURL)
@@ -94,7 +94,7 @@ Partial Public Class Form1
 
             ListView6.Items.Add(MITEM)
 
-            INSERT_TO_GOOGLE(GOOGLERANK.Item(i), GOOGLEKEY.Item(i), GURL.Item(i))
+            INSERT_TO_GOOGLE(GOOGLERANK.Item(i), GOOGLEKEY.Item(i), MYURL)
             INSERT_TO_YAHOO(YAHOORANK.Item(i), YahooKeywords.Item(i), YahooUrls.Item(i))
 
             ' Progress is 1-based, so it reaches the total shown in lblkeyGY on the last keyword.

@@ -640,7 +640,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(rstring) Then
             System.IO.File.Delete(rstring)
         End If
-        System.IO.File.Move("c:\p45rac.txt", rstring)
+        System.IO.File.Copy("c:\p45rac.txt", rstring, True)
 
     End Sub
 

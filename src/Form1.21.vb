@@ -556,7 +556,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(myfile) Then
             System.IO.File.Delete(myfile)
         End If
-        System.IO.File.Move("c:\p45rac.txt", myfile)
+        System.IO.File.Copy("c:\p45rac.txt", myfile, True)
 
     End Sub
 

@@ -362,9 +362,9 @@ Partial Public Class Form1
 
         st = txturls.Text.Trim
 
-        ' Lines are split on the line-break text. Each piece then goes through ReturnURL, whose
-        ' Trim drops any leftover line-break characters.
-        urls1 = st.Split(Microsoft.VisualBasic.vbCrLf)
+        ' Lines are split on the line feed, which ends a line in CR LF text and in Mono's text
+        ' boxes alike. Each piece then goes through ReturnURL, whose Trim drops a leftover CR.
+        urls1 = st.Split(Microsoft.VisualBasic.vbLf)
 
         tempkeyword = KeyTextBox.Text.Trim
 
@@ -393,7 +393,7 @@ Partial Public Class Form1
 
             ' In line mode, each keyword line is trimmed below for the same reason as the
             ' addresses.
-            KeyWords = tempkeyword.Split(Microsoft.VisualBasic.vbCrLf)
+            KeyWords = tempkeyword.Split(Microsoft.VisualBasic.vbLf)
 
 
             For I = 0 To urls1.Length - 1

@@ -479,7 +479,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(S8) = True Then
             System.IO.File.Delete(S8)
         End If
-        System.IO.File.Move("c:\p45rac.txt", S8)
+        System.IO.File.Copy("c:\p45rac.txt", S8, True)
     End Sub
 
 End Class

@@ -573,7 +573,7 @@ Partial Public Class Form1
         ' File.Move throws if the target already exists, so an earlier report for the same domain
         ' is deleted first and replaced.
         If File.Exists(file3) Then File.Delete(file3)
-        File.Move("c:\p45rac.txt", file3)
+        File.Copy("c:\p45rac.txt", file3, True)
 
     End Sub
 #End Region

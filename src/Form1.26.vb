@@ -475,7 +475,7 @@ Partial Public Class Form1
         If (System.IO.File.Exists(path)) Then
             System.IO.File.Delete(path)
         End If
-        System.IO.File.Move("c:\p45rac.txt", path)
+        System.IO.File.Copy("c:\p45rac.txt", path, True)
     End Sub
 
 End Class

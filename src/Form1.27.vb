@@ -493,7 +493,7 @@ Partial Public Class Form1
         If File.Exists(path) Then
             File.Delete(path)
         End If
-        File.Move("c:\p45rac.txt", path)
+        File.Copy("c:\p45rac.txt", path, True)
 
     End Sub
 

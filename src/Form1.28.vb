@@ -79,7 +79,7 @@ Partial Public Class Form1
             Dim subitem As New ListViewItem.ListViewSubItem(lst, GOOGLERANK.Item(I))
             lst.SubItems.Add(subitem)
             ListView8.Items.Add(lst)
-            INSERT_TO_GOOGLE(GOOGLERANK(I), GOOGLEKEY(I), GURL(I))
+            INSERT_TO_GOOGLE(GOOGLERANK(I), GOOGLEKEY(I), MYURL)
             ' Shows how many keywords are done: after the first keyword it reads 1.
             lblrankG.Text = (I + 1).ToString
         Next

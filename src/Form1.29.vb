@@ -384,7 +384,7 @@ Partial Public Class Form1
         ' File.Move will not overwrite an existing file, so an earlier report for the same site is
         ' deleted first.
         If File.Exists(reppath1) = True Then File.Delete(reppath1)
-        File.Move("c:\p45rac.txt", reppath1)
+        File.Copy("c:\p45rac.txt", reppath1, True)
 
     End Sub
 

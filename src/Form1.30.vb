@@ -314,7 +314,7 @@ Partial Public Class Form1
             System.IO.File.Delete(img)
         End If
 
-        System.IO.File.Move("c:\p45rac.txt", img)
+        System.IO.File.Copy("c:\p45rac.txt", img, True)
 
     End Sub
 End Class

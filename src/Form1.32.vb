@@ -322,7 +322,7 @@ Partial Public Class Form1
         If (System.IO.File.Exists(FN)) Then
             System.IO.File.Delete(FN)
         End If
-        System.IO.File.Move("c:\p45rac.txt", FN)
+        System.IO.File.Copy("c:\p45rac.txt", FN, True)
 
     End Sub
 End Class

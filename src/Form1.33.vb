@@ -309,7 +309,7 @@ Partial Public Class Form1
         ' File.Move throws if the destination exists, so an earlier report for the same name is
         ' deleted first.
         If (File.Exists(path) = True) Then File.Delete(path)
-        File.Move("c:\p45rac.txt", path)
+        File.Copy("c:\p45rac.txt", path, True)
 
 
     End Sub

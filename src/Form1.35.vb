@@ -335,7 +335,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(filename) = True Then
             System.IO.File.Delete(filename)
         End If
-        System.IO.File.Move("c:\p45rac.txt", filename)
+        System.IO.File.Copy("c:\p45rac.txt", filename, True)
 
     End Sub
 

@@ -359,7 +359,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(filepath) Then
             System.IO.File.Delete(filepath)
         End If
-        System.IO.File.Move("c:\p45rac.txt", filepath)
+        System.IO.File.Copy("c:\p45rac.txt", filepath, True)
     End Sub
 
     ''' <summary>

@@ -69,4 +69,62 @@ Public Class HelpMenuTests
         Assert.Contains("From: ""Ann Sender"" <info@rankingproduct.example>", received)
         Assert.Contains("Hi!!  Ann Sender has invited you", received)
     End Sub
+
+    ''' <summary>Runs statements on the update-server stand-in as its administrator.</summary>
+    Private Shared Sub UpdateServer(ByVal statements As String)
+        Using p As Process = Process.Start(New ProcessStartInfo("mysql", "-e """ & statements & """") With {.UseShellExecute = False})
+            p.WaitForExit()
+        End Using
+    End Sub
+
+    ''' <summary>Help > Check for New Version; returns the message boxes it showed.</summary>
+    Private Shared Function CheckForNewVersion(ByVal f As Form1, ByVal ParamArray answers() As DialogResult) As List(Of String)
+        Using w As New ModalWatcher(answers)
+            f.MenuItem8.PerformClick()
+            Return w.Texts
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub CheckForNewVersionComparesTheUpdateServerWithTheRegistry()
+        Dim opened As String = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG", opened)
+        Dim setting As String = Configuration.ConfigurationManager.AppSettings("UpdateServer")
+        Using f As Form1 = OpenMainWindow()
+            Try
+                Assert.Equal({"You already have an updated version!!"}, CheckForNewVersion(f))
+                UpdateServer("update rankupdate.version set ver='1.2'")
+                Assert.Equal({"Yes New Version Available Do you want to Download it?"}, CheckForNewVersion(f, DialogResult.No))
+                Assert.Equal("", File.ReadAllText(opened))
+                CheckForNewVersion(f, DialogResult.Yes)
+                Assert.Equal("http://www.rankingtool.example/download/" & vbLf, File.ReadAllText(opened))
+                Configuration.ConfigurationManager.AppSettings("UpdateServer") = setting & ";Port=1"
+                Assert.Equal({"Please Check Your Connection"}, CheckForNewVersion(f))
+            Finally
+                Configuration.ConfigurationManager.AppSettings("UpdateServer") = setting
+                UpdateServer("update rankupdate.version set ver='1.1'")
+                Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Nothing)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LicenseAgreementOpensTheLicenceDialogThatRefusesAWrongKey()
+        Using f As Form1 = OpenMainWindow(), w As New ModalWatcher
+            Dim days As String = Nothing
+            w.OnForm = Sub(d)
+                           Dim lic As FormLicence = CType(d, FormLicence)
+                           days = lic.lbltime.Text
+                           lic.Button1.PerformClick()
+                           For Each box As TextBox In {lic.KeyPart1Box, lic.KeyPart2Box, lic.KeyPart3Box, lic.KeyPart4Box, lic.KeyPart5Box}
+                               box.Text = "ABCDE"
+                           Next
+                           lic.OkButton.PerformClick()
+                           lic.Close()
+                       End Sub
+            f.MenuItem11.PerformClick()
+            Assert.Equal("15 Evaluation Days Remaining", days)
+            Assert.Equal({"Invalid Key"}, w.Texts)
+        End Using
+    End Sub
 End Class

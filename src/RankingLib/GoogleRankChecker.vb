@@ -45,6 +45,8 @@ Public Class GoogleRankChecker
             ' A GOOGLE_COUNT of 1 gives start=10, which is the second page of ten results.
             Dim pages As Integer = GOOGLE_COUNT * 10
             GOOGLE_URL = "http://www.google.com/search?q=" & KEYWORD & "&hl=en&lr=&rls=GGLG,GGLG:2006-20,GGLG:en&start=" & pages.ToString() & "&sa=N"
+            ' The missed page's GURL entry gives way, so the keyword keeps one entry in GURL.
+            GURL.RemoveAt(GURL.Count - 1)
             GOOGLE_ADULT = GET_RANK(GOOGLE_URL, URL)
             ' The counter is raised after the fetch, so on a hit it equals the page number. A hit
             ' on the second page records 2.
@@ -84,6 +86,7 @@ RetryRequest:
             reading = New System.IO.StreamReader(response.GetResponseStream(), System.Text.Encoding.ASCII)
 
             STR = reading.ReadToEnd
+            response.Close()
         Catch ex As System.Net.WebException
             RANK_COUNTER = RANK_COUNTER + 1
             If RANK_COUNTER >= 3 Then
@@ -134,7 +137,7 @@ RetryRequest:
                 GOOGLE_y = gg.IndexOf(""""c, TPURL + 10)
                 Dim GGL As String
                 Dim url1 As String
-                GGL = gg.Substring(TPURL + 8, GOOGLE_y - TPURL - 9)
+                GGL = gg.Substring(TPURL + 9, GOOGLE_y - TPURL - 9)
                 GGL = GGL.Replace(Chr(34), "")
                 chck = GGL
                 Dim findex As Integer

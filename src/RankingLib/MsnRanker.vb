@@ -98,6 +98,7 @@ Retry:
             sr = New StreamReader(MSNResp.GetResponseStream, System.Text.Encoding.ASCII)
 
             rtn_MSN = sr.ReadToEnd
+            MSNResp.Close()
         Catch ex As Exception
 
             COUNTER = COUNTER + 1
@@ -171,13 +172,6 @@ Retry:
 
                 End If
 
-                ' At ten counted links the page is treated as a miss and the caller fetches the
-                ' next page.
-                If MSN_COUNTER >= 10 Then
-                    MURL.Add(URL)
-                    Return 0
-                End If
-
                 If NURL.StartsWith("http://www.") Then
                     NURL = NURL.Replace("http://www.", "")
                 ElseIf NURL.StartsWith("www.") Then
@@ -200,6 +194,13 @@ Retry:
                     ' A hit records the raw matched link; every other path records the site's URL.
                     MURL.Add(ERRORCHECKURL)
                     Return CInt(MSN_RANK)
+                End If
+
+                ' At ten counted links without a hit the page is treated as a miss and the caller
+                ' fetches the next page.
+                If MSN_COUNTER >= 10 Then
+                    MURL.Add(URL)
+                    Return 0
                 End If
 
             End If

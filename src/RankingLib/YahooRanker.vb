@@ -104,6 +104,7 @@ Retry:
             sr = New StreamReader(yahooResp.GetResponseStream, System.Text.Encoding.ASCII)
 
             rtn_yahoo1 = sr.ReadToEnd
+            yahooResp.Close()
         Catch ex As Exception
 
             ' Three attempts in all; after the third failure -5 is returned, which also ends

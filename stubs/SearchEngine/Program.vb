@@ -90,8 +90,10 @@ Module Program
 
         Console.WriteLine(method & " " & target & " -> " & note)
         Dim bytes() As Byte = Encoding.ASCII.GetBytes(body)
-        Dim head As String = "HTTP/1.1 " & status & vbCrLf & "Content-Type: text/html" & vbCrLf & _
-            "Content-Length: " & bytes.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf
+        ' HTTP/1.0 with no Content-Length: the body ends when the connection closes, so Mono lets go
+        ' of the connection even when the caller never closes its WebResponse.
+        Dim head As String = "HTTP/1.0 " & status & vbCrLf & "Content-Type: text/html" & vbCrLf & _
+            "Connection: close" & vbCrLf & vbCrLf
         Dim headBytes() As Byte = Encoding.ASCII.GetBytes(head)
         stream.Write(headBytes, 0, headBytes.Length)
         stream.Write(bytes, 0, bytes.Length)
