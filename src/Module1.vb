@@ -34,11 +34,11 @@ Public Module Module1
     Public NEW_TIME As Integer
 
     ''' <summary>
-    ''' Hands a URL, file or folder to the desktop's opener (xdg-open), as the Windows shell does.
+    ''' Hands a URL, file or folder (its backslashes made slashes) to the desktop's opener, xdg-open.
     ''' Mono's own shell execute finds xdg-open but never runs it: Process.Start(target) throws.
     ''' </summary>
     Public Sub ShellOpen(ByVal target As String)
-        Process.Start(New ProcessStartInfo("xdg-open", """" & target & """") With {.UseShellExecute = False})
+        Process.Start(New ProcessStartInfo("xdg-open", """" & target.Replace("\", "/") & """") With {.UseShellExecute = False})
     End Sub
 
     Public Sub Main()

@@ -70,11 +70,37 @@ Public Class HelpMenuTests
         Assert.Contains("Hi!!  Ann Sender has invited you", received)
     End Sub
 
+    <Fact>
+    Public Sub TellAFriendWithTheMailServerDownSaysNotSentAndGivesTheButtonsBack()
+        Dim server As String = Configuration.ConfigurationManager.AppSettings("MailServer")
+        Setting("MailServer", "127.0.0.2")
+        Try
+            Using mail As Email = Shown(), w As New ModalWatcher
+                Submit(mail, w, "Ann", "ann@sender.com", "Pal", "pal@friends.com")
+                Assert.Equal({"Please Check the connection", "Message Not Sent"}, w.Texts)
+                Assert.Empty(w.Forms)
+                Assert.True(mail.Button5.Enabled AndAlso mail.Button1.Enabled)
+            End Using
+        Finally
+            Setting("MailServer", server)
+        End Try
+    End Sub
+
     ''' <summary>Runs statements on the update-server stand-in as its administrator.</summary>
     Private Shared Sub UpdateServer(ByVal statements As String)
         Using p As Process = Process.Start(New ProcessStartInfo("mysql", "-e """ & statements & """") With {.UseShellExecute = False})
             p.WaitForExit()
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Changes a setting as ConfigurationManager has read it from the test host's config. Mono keeps
+    ''' the read configuration in its config system (RefreshSection does not read the file again).
+    ''' </summary>
+    Private Shared Sub Setting(ByVal name As String, ByVal value As String)
+        Dim configSystem As Object = GetType(Configuration.ConfigurationManager).GetField("configSystem", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Dim read As Configuration.Configuration = CType(configSystem.GetType().GetField("cfg", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(configSystem), Configuration.Configuration)
+        read.AppSettings.Settings(name).Value = value
     End Sub
 
     ''' <summary>Help > Check for New Version; returns the message boxes it showed.</summary>
@@ -89,21 +115,27 @@ Public Class HelpMenuTests
     Public Sub CheckForNewVersionComparesTheUpdateServerWithTheRegistry()
         Dim opened As String = Path.GetTempFileName()
         Environment.SetEnvironmentVariable("XDG_OPEN_LOG", opened)
-        Dim setting As String = Configuration.ConfigurationManager.AppSettings("UpdateServer")
+        Dim server As String = Configuration.ConfigurationManager.AppSettings("UpdateServer")
         Using f As Form1 = OpenMainWindow()
             Try
+                UpdateServer("update rankupdate.version set ver='1.1'")
                 Assert.Equal({"You already have an updated version!!"}, CheckForNewVersion(f))
                 UpdateServer("update rankupdate.version set ver='1.2'")
                 Assert.Equal({"Yes New Version Available Do you want to Download it?"}, CheckForNewVersion(f, DialogResult.No))
                 Assert.Equal("", File.ReadAllText(opened))
                 CheckForNewVersion(f, DialogResult.Yes)
+                Dim until As Date = Now.AddSeconds(5)
+                Do While New FileInfo(opened).Length = 0 AndAlso Now < until
+                    Threading.Thread.Sleep(50)
+                Loop
                 Assert.Equal("http://www.rankingtool.example/download/" & vbLf, File.ReadAllText(opened))
-                Configuration.ConfigurationManager.AppSettings("UpdateServer") = setting & ";Port=1"
+                Setting("UpdateServer", server & ";Port=1")
                 Assert.Equal({"Please Check Your Connection"}, CheckForNewVersion(f))
             Finally
-                Configuration.ConfigurationManager.AppSettings("UpdateServer") = setting
+                Setting("UpdateServer", server)
                 UpdateServer("update rankupdate.version set ver='1.1'")
                 Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Nothing)
+                File.Delete(opened)
             End Try
         End Using
     End Sub
@@ -112,16 +144,18 @@ Public Class HelpMenuTests
     Public Sub LicenseAgreementOpensTheLicenceDialogThatRefusesAWrongKey()
         Using f As Form1 = OpenMainWindow(), w As New ModalWatcher
             Dim days As String = Nothing
-            w.OnForm = Sub(d)
-                           Dim lic As FormLicence = CType(d, FormLicence)
-                           days = lic.lbltime.Text
-                           lic.Button1.PerformClick()
-                           For Each box As TextBox In {lic.KeyPart1Box, lic.KeyPart2Box, lic.KeyPart3Box, lic.KeyPart4Box, lic.KeyPart5Box}
-                               box.Text = "ABCDE"
-                           Next
-                           lic.OkButton.PerformClick()
-                           lic.Close()
-                       End Sub
+            ' The dialog is worked after the watcher's tick, so that the watcher answers its message box.
+            w.OnForm = Sub(d) d.BeginInvoke(New MethodInvoker(
+                Sub()
+                    Dim lic As FormLicence = CType(d, FormLicence)
+                    days = lic.lbltime.Text
+                    lic.Button1.PerformClick()
+                    For Each box As TextBox In {lic.KeyPart1Box, lic.KeyPart2Box, lic.KeyPart3Box, lic.KeyPart4Box, lic.KeyPart5Box}
+                        box.Text = "ABCDE"
+                    Next
+                    lic.OkButton.PerformClick()
+                    lic.Close()
+                End Sub))
             f.MenuItem11.PerformClick()
             Assert.Equal("15 Evaluation Days Remaining", days)
             Assert.Equal({"Invalid Key"}, w.Texts)
