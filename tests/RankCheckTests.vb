@@ -25,6 +25,8 @@ Public Class RankCheckTests
     Public Sub Dispose() Implements IDisposable.Dispose
         IO.File.WriteAllText(pagesFile, saved)
         Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Nothing)
+        IO.Directory.Delete(report, True)
+        IO.File.Delete(opened)
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy(Environment.GetEnvironmentVariable("http_proxy"))
     End Sub
 
@@ -142,7 +144,7 @@ Public Class RankCheckTests
                 Assert.Contains(ranks, ReportText(kind, "mysite." & ext))
             Next
             Until(Function() IO.File.Exists(opened) AndAlso IO.File.ReadAllText(opened).EndsWith(vbLf))
-            Assert.Equal(report & "\Ranking Report", IO.File.ReadAllText(opened).Trim)
+            Assert.Equal(report & "/Ranking Report", IO.File.ReadAllText(opened).Trim.Replace("//", "/"))
             Assert.Equal("Exit", Panel(f, engines).Item3.Text)
         End Using
     End Sub
@@ -213,7 +215,7 @@ Public Class RankCheckTests
                 Assert.EndsWith("Brief Ranking Report Keyword GOOGLE MSN alpha 3 3 Clear Keywords1End KStartalphaKEND GRankStart3GRankEnd MRankStart3MRankEnd --> Searched for 100 Pages ", ReportText(kind, "mysite.htm"))
             Next
             Until(Function() IO.File.Exists(opened) AndAlso IO.File.ReadAllText(opened).EndsWith(vbLf))
-            Assert.Equal(report & "\Ranking Report", IO.File.ReadAllText(opened).Trim)
+            Assert.Equal(report & "/Ranking Report", IO.File.ReadAllText(opened).Trim.Replace("//", "/"))
         End Using
         hole.Stop()
     End Sub
