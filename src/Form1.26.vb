@@ -57,7 +57,7 @@ Partial Public Class Form1
         sw.WriteLine("<center><img src=" & """" & logopath & """" & "></img></center>")
         sw.WriteLine("<html>")
         sw.WriteLine("<title>")
-        sw.WriteLine("Report for " & HtmlEncode(myurl))
+        sw.WriteLine("Report for " & System.Net.WebUtility.HtmlEncode(myurl))
         sw.WriteLine("</title>")
         Dim WP As String, i As Integer
         ' The trial wording is written when Trial_Bool is False.
@@ -114,7 +114,7 @@ Partial Public Class Form1
             End If
         Next
         sw.WriteLine("<tr>")
-        sw.WriteLine("<td align=left width=350>" & fntstr & "<span style='color:Black'><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & HtmlEncode(myurl.ToString) & "</font></th></span>")
+        sw.WriteLine("<td align=left width=350>" & fntstr & "<span style='color:Black'><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & System.Net.WebUtility.HtmlEncode(myurl.ToString) & "</font></th></span>")
         sw.WriteLine("<td align=left width=120>" & fntstr & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & "<span style='color:Black'>" & count1.ToString & " </font></th></span>")
         sw.WriteLine("<td align=left width=120>" & fntstr & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & "<span style='color:Black'>" & count2.ToString & " </font></th></span>")
         sw.WriteLine("<td align=left width=120>" & fntstr & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & "<span style='color:Black'>" & count3.ToString & " </font></th></tr></span>")
@@ -158,8 +158,8 @@ Partial Public Class Form1
             For i = 0 To count
                 ' URLs and keywords are HTML-encoded before they go into cells. Rank and page
                 ' values are written as they are.
-                sw.WriteLine("<tr>" & "<td width=350 align=left>" & fntcell & fntstr & HtmlEncode(YahooUrls(i)) & "</td>")
-                sw.WriteLine("<td width=120 align=left>" & fntcell & fntstr & HtmlEncode(YahooKeywords(i)) & "</td>")
+                sw.WriteLine("<tr>" & "<td width=350 align=left>" & fntcell & fntstr & System.Net.WebUtility.HtmlEncode(YahooUrls(i)) & "</td>")
+                sw.WriteLine("<td width=120 align=left>" & fntcell & fntstr & System.Net.WebUtility.HtmlEncode(YahooKeywords(i)) & "</td>")
                 ' The difference value picks the marker shown after the rank. "FIRST" shows no
                 ' marker, "NEW" shows add.jpg and "OMIT" shows cross.jpg. A positive number shows
                 ' plus.jpg and a negative one shows minus.jpg, each followed by the absolute
@@ -238,8 +238,8 @@ Partial Public Class Form1
             For i = 0 To count
                 ' The MSN table reads its own URL, keyword, rank, difference and page arrays,
                 ' which are indexed by the same i as the Yahoo arrays.
-                sw.WriteLine("<tr>" & "<td width=350 align=left>" & fntcell & HtmlEncode(MURL(i)) & "</td>")
-                sw.WriteLine("<td width=120 align=left>" & fntcell & HtmlEncode(MSNKEY(i)) & "</td>")
+                sw.WriteLine("<tr>" & "<td width=350 align=left>" & fntcell & System.Net.WebUtility.HtmlEncode(MURL(i)) & "</td>")
+                sw.WriteLine("<td width=120 align=left>" & fntcell & System.Net.WebUtility.HtmlEncode(MSNKEY(i)) & "</td>")
 
                 Select Case MSNDIFF(i)
                     Case "FIRST"
@@ -307,7 +307,7 @@ Partial Public Class Form1
         ' Each brief row holds the keyword, the Yahoo cell and the MSN cell. The keyword is taken
         ' from the Yahoo list, so both engines' arrays must hold the same keyword at each index.
         For i = 0 To count
-            sw.WriteLine("<tr>" & "<td width=350 align=left>" & fntcell & HtmlEncode(YahooKeywords(i)) & "</td>")
+            sw.WriteLine("<tr>" & "<td width=350 align=left>" & fntcell & System.Net.WebUtility.HtmlEncode(YahooKeywords(i)) & "</td>")
             ' Keywords and ranks are joined with "#" in loop order, so the three lists line up
             ' entry by entry. With three keywords the result is "k1#k2#k3", and the trailing "#"
             ' is trimmed after the loop. A keyword that itself contains "#" cannot be told apart

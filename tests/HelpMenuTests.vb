@@ -72,18 +72,31 @@ Public Class HelpMenuTests
 
     <Fact>
     Public Sub TellAFriendWithTheMailServerDownSaysNotSentAndGivesTheButtonsBack()
-        Dim server As String = Configuration.ConfigurationManager.AppSettings("MailServer")
-        Setting("MailServer", "127.0.0.2")
+        WithoutServer("pkill -f 'smtpd -n -c DebuggingServer'",
+            Sub()
+                Using mail As Email = Shown(), w As New ModalWatcher
+                    Submit(mail, w, "Ann", "ann@sender.com", "Pal", "pal@friends.com")
+                    Assert.Equal({"Please Check the connection", "Message Not Sent"}, w.Texts)
+                    Assert.Empty(w.Forms)
+                    Assert.True(mail.Button5.Enabled AndAlso mail.Button1.Enabled)
+                End Using
+            End Sub)
+    End Sub
+
+    ''' <summary>Stops a stand-in server for the time of a check, then starts it again with stubs/standins.sh.</summary>
+    Private Shared Sub WithoutServer(ByVal stopCommand As String, ByVal check As Action)
+        Bash(stopCommand)
         Try
-            Using mail As Email = Shown(), w As New ModalWatcher
-                Submit(mail, w, "Ann", "ann@sender.com", "Pal", "pal@friends.com")
-                Assert.Equal({"Please Check the connection", "Message Not Sent"}, w.Texts)
-                Assert.Empty(w.Forms)
-                Assert.True(mail.Button5.Enabled AndAlso mail.Button1.Enabled)
-            End Using
+            check()
         Finally
-            Setting("MailServer", server)
+            Bash(". " & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/standins.sh"))
         End Try
+    End Sub
+
+    Private Shared Sub Bash(ByVal command As String)
+        Using p As Process = Process.Start(New ProcessStartInfo("bash", "-c """ & command & """") With {.UseShellExecute = False})
+            p.WaitForExit()
+        End Using
     End Sub
 
     ''' <summary>Runs statements on the update-server stand-in as its administrator.</summary>
@@ -91,16 +104,6 @@ Public Class HelpMenuTests
         Using p As Process = Process.Start(New ProcessStartInfo("mysql", "-e """ & statements & """") With {.UseShellExecute = False})
             p.WaitForExit()
         End Using
-    End Sub
-
-    ''' <summary>
-    ''' Changes a setting as ConfigurationManager has read it from the test host's config. Mono keeps
-    ''' the read configuration in its config system (RefreshSection does not read the file again).
-    ''' </summary>
-    Private Shared Sub Setting(ByVal name As String, ByVal value As String)
-        Dim configSystem As Object = GetType(Configuration.ConfigurationManager).GetField("configSystem", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-        Dim read As Configuration.Configuration = CType(configSystem.GetType().GetField("cfg", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(configSystem), Configuration.Configuration)
-        read.AppSettings.Settings(name).Value = value
     End Sub
 
     ''' <summary>Help > Check for New Version; returns the message boxes it showed.</summary>
@@ -115,7 +118,6 @@ Public Class HelpMenuTests
     Public Sub CheckForNewVersionComparesTheUpdateServerWithTheRegistry()
         Dim opened As String = Path.GetTempFileName()
         Environment.SetEnvironmentVariable("XDG_OPEN_LOG", opened)
-        Dim server As String = Configuration.ConfigurationManager.AppSettings("UpdateServer")
         Using f As Form1 = OpenMainWindow()
             Try
                 UpdateServer("update rankupdate.version set ver='1.1'")
@@ -129,10 +131,8 @@ Public Class HelpMenuTests
                     Threading.Thread.Sleep(50)
                 Loop
                 Assert.Equal("http://www.rankingtool.example/download/" & vbLf, File.ReadAllText(opened))
-                Setting("UpdateServer", server & ";Port=1")
-                Assert.Equal({"Please Check Your Connection"}, CheckForNewVersion(f))
+                WithoutServer("service mariadb stop", Sub() Assert.Equal({"Please Check Your Connection"}, CheckForNewVersion(f)))
             Finally
-                Setting("UpdateServer", server)
                 UpdateServer("update rankupdate.version set ver='1.1'")
                 Environment.SetEnvironmentVariable("XDG_OPEN_LOG", Nothing)
                 File.Delete(opened)

@@ -147,6 +147,8 @@ Public Class RankCheckTests
             Assert.Equal(report & "/Ranking Report", IO.File.ReadAllText(opened).Trim.Replace("//", "/"))
             Assert.Equal("Exit", Panel(f, engines).Item3.Text)
         End Using
+        ' The run leaves the settings readable (System.Web's HtmlEncode swapped Mono's configuration).
+        Assert.NotNull(Configuration.ConfigurationManager.AppSettings("MailServer"))
     End Sub
 
     <Fact>
