@@ -426,7 +426,6 @@ Partial Public Class Form1
         '
         'Form1
         '
-        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.FromArgb(CType(197, Byte), CType(204, Byte), CType(204, Byte))
         Me.ClientSize = New System.Drawing.Size(814, 639)
         Me.Controls.Add(Me.Panel7)

@@ -359,7 +359,6 @@ Partial Class FormLicence
         'FormLicence
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(526, 252)
         Me.ControlBox = False
         Me.Controls.Add(Me.Button6)
         Me.Controls.Add(Me.Button5)
@@ -377,6 +376,7 @@ Partial Class FormLicence
         Me.Name = "FormLicence"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "SEO Scores by Prisalix Technology"
+        Me.ClientSize = New System.Drawing.Size(526, 252)
         Me.pnllicense.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
