@@ -4,7 +4,8 @@ STUBS="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)"
 export PATH="$STUBS:$PATH" MONO_IOMAP=all
 if [ -z "${DISPLAY:-}" ]; then
     export DISPLAY=:99
-    pgrep -f "Xvfb :99" >/dev/null || { Xvfb :99 -screen 0 1280x1024x24 -noreset >/dev/null 2>&1 & sleep 1; }
+    pgrep -f "Xvfb :99" >/dev/null || { Xvfb :99 -screen 0 1280x1024x24 -noreset >/dev/null 2>&1 & }
+    for i in $(seq 50); do xdotool getdisplaygeometry >/dev/null 2>&1 && break; sleep 0.2; done
 fi
 # Google, Yahoo and MSN: the search stand-in, reached through http_proxy.
 SEARCH_PORT=${SEARCH_PORT:-8123}
