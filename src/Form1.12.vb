@@ -153,7 +153,6 @@ Partial Public Class Form1
     ''' keywords in one entry are added once.
     ''' </summary>
     Private Sub insert_values(ByVal url As String, ByVal keyword As String)
-        keyword = RemoveQuote(keyword)
         Dim i As Integer
         cmd.Dispose()
         cmd.Connection = Conn
@@ -436,15 +435,16 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Moves the selected keywords across. SelectedItems shrinks with each removal, so item 0 is
-    ''' always the next one to move.
+    ''' Moves the selected keywords across. The selection is copied first, so the keywords selected
+    ''' at the click move whether or not the list box's selection follows each removal.
     ''' </summary>
     Private Sub btnkey_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnkey.Click, PictureBox2.Click
         Dim m As Integer = ListBox4.SelectedItems.Count
+        Dim sel As New ArrayList(ListBox4.SelectedItems)
         Dim i As Integer
         For i = 0 To m - 1
-            ListBox5.Items.Add(ListBox4.SelectedItems(0))
-            ListBox4.Items.Remove(ListBox4.SelectedItems(0))
+            ListBox5.Items.Add(sel(i))
+            ListBox4.Items.Remove(sel(i))
         Next
 
     End Sub
@@ -455,10 +455,11 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnkeydel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnkeydel.Click, PictureBox4.Click
         Dim m As Integer = ListBox5.SelectedItems.Count
+        Dim sel As New ArrayList(ListBox5.SelectedItems)
         Dim i As Integer
         For i = 0 To m - 1
-            ListBox4.Items.Add(ListBox5.SelectedItems(0))
-            ListBox5.Items.Remove(ListBox5.SelectedItems(0))
+            ListBox4.Items.Add(sel(i))
+            ListBox5.Items.Remove(sel(i))
         Next
 
     End Sub

@@ -305,7 +305,7 @@ Partial Public Class Form1
         Dim ua, a As Integer
         a = TURL.Count - 1
         For ua = 0 To a
-            ListView7.Items.Clear()
+            Me.Invoke(New MethodInvoker(Sub() ListView7.Items.Clear()))
             ' Cleared per URL so one URL's ranks and differences never show up in the next URL's
             ' reports.
             YahooUrls.Clear()
@@ -339,7 +339,7 @@ Partial Public Class Form1
         YahooMsnActionButton.Text = "Exit"
         YahooMsnSecondaryButton.Visible = False
         ' Runs after the loop, so the folder opens once per run rather than once per URL.
-        ShellOpen(REPPATH & "\Ranking Report")
+        ShellOpen(REPPATH & "\RANKING REPORT")
         ymthread.Abort()
     End Sub
     ''' <summary>
@@ -352,7 +352,7 @@ Partial Public Class Form1
         a = TURL.Count - 1
         For ua = 0 To a
 
-            ListView4.Items.Clear()
+            Me.Invoke(New MethodInvoker(Sub() ListView4.Items.Clear()))
             MURL.Clear()
             GURL.Clear()
             MPAGE.Clear()
@@ -378,7 +378,7 @@ Partial Public Class Form1
         Label24.Text = "Finished"
         GoogleActionButton.Text = "Exit"
         GoogleMsnStopAlt.Visible = False
-        ShellOpen(REPPATH & "\Ranking Report")
+        ShellOpen(REPPATH & "\RANKING REPORT")
         gthread.Abort()
 
 
@@ -392,7 +392,7 @@ Partial Public Class Form1
         Dim ua, a As Integer
         a = TURL.Count - 1
         For ua = 0 To a
-            ListView6.Items.Clear()
+            Me.Invoke(New MethodInvoker(Sub() ListView6.Items.Clear()))
             YahooUrls.Clear()
             GURL.Clear()
             YPAGE.Clear()
@@ -417,7 +417,7 @@ Partial Public Class Form1
         Label50.Text = "Finished"
         GoogleYahooActionButton.Text = "Exit"
         GoogleYahooSecondaryButton.Visible = False
-        ShellOpen(REPPATH & "\Ranking Report")
+        ShellOpen(REPPATH & "\RANKING REPORT")
         gythread.Abort()
 
     End Sub
@@ -430,7 +430,7 @@ Partial Public Class Form1
         Dim ua, a As Integer
         a = TURL.Count - 1
         For ua = 0 To a
-            ListView5.Items.Clear()
+            Me.Invoke(New MethodInvoker(Sub() ListView5.Items.Clear()))
             MPAGE.Clear()
             GPAGE.Clear()
             YPAGE.Clear()
@@ -461,7 +461,7 @@ Partial Public Class Form1
         Label34.Text = "Finished"
         AllEnginesActionButton.Text = "Exit"
         AllEnginesSecondaryButton.Visible = False
-        ShellOpen(REPPATH & "\Ranking Report")
+        ShellOpen(REPPATH & "\RANKING REPORT")
         ythread.Abort()
 
 

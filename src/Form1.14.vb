@@ -3,16 +3,16 @@ Partial Public Class Form1
 
     Private Sub GETYGOOGLE(ByVal MYURL As String)
         lblkey1.Text = GOOGLEKEY.Count.ToString
-        ListView5.Columns.Clear()
-        ListView5.View = View.Details
-        ListView5.Activation = ItemActivation.TwoClick
-        ListView5.Columns.Add("Keywords", CInt(300) + 26, HorizontalAlignment.Center)
-        ListView5.Columns.Add("GOOGLE", 110, HorizontalAlignment.Center)
+        Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Clear()))
+        Me.Invoke(New MethodInvoker(Sub() ListView5.View = View.Details))
+        Me.Invoke(New MethodInvoker(Sub() ListView5.Activation = ItemActivation.TwoClick))
+        Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Add("Keywords", CInt(300) + 26, HorizontalAlignment.Center)))
+        Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Add("GOOGLE", 110, HorizontalAlignment.Center)))
 
 
 
-        ListView5.Columns.Add("YAHOO", 110, HorizontalAlignment.Center)
-        ListView5.Columns.Add("MSN", 111, HorizontalAlignment.Center)
+        Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Add("YAHOO", 110, HorizontalAlignment.Center)))
+        Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Add("MSN", 111, HorizontalAlignment.Center)))
 
         Dim NR As New RankingLib.YahooRanker
         Dim GR As New RankingLib.GoogleRankChecker
@@ -70,12 +70,12 @@ Partial Public Class Form1
 
 
             itm.SubItems.Add(subitm2)
-            ListView5.Items.Add(itm)
+            Me.Invoke(New MethodInvoker(Sub() ListView5.Items.Add(itm)))
 
 
             INSERT_TO_GOOGLE(GOOGLERANK.Item(i), GOOGLEKEY.Item(i), MYURL)
             INSERT_TO_YAHOO(YAHOORANK.Item(i), YahooKeywords.Item(i), YahooUrls.Item(i))
-            INSERT_TO_MSN(MSNRANK.Item(i), MSNKEY.Item(i), MURL.Item(i))
+            INSERT_TO_MSN(MSNRANK.Item(i), MSNKEY.Item(i), MYURL)
 
 
             ' Shows how many keywords are done, counted from 1.

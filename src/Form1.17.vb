@@ -7,12 +7,12 @@ Partial Public Class Form1
     Private Sub GETGOOGLE(ByVal MYURL As String)
         lblkey.Text = GOOGLEKEY.Count.ToString
 
-        ListView4.View = View.Details
-        ListView4.Columns.Clear()
-        ListView4.Activation = ItemActivation.OneClick
-        ListView4.Columns.Add("Keywords", 302, HorizontalAlignment.Center)
-        ListView4.Columns.Add("GOOGLE", 188, HorizontalAlignment.Center)
-        ListView4.Columns.Add("MSN", 167, HorizontalAlignment.Center)
+        Me.Invoke(New MethodInvoker(Sub() ListView4.View = View.Details))
+        Me.Invoke(New MethodInvoker(Sub() ListView4.Columns.Clear()))
+        Me.Invoke(New MethodInvoker(Sub() ListView4.Activation = ItemActivation.OneClick))
+        Me.Invoke(New MethodInvoker(Sub() ListView4.Columns.Add("Keywords", 302, HorizontalAlignment.Center)))
+        Me.Invoke(New MethodInvoker(Sub() ListView4.Columns.Add("GOOGLE", 188, HorizontalAlignment.Center)))
+        Me.Invoke(New MethodInvoker(Sub() ListView4.Columns.Add("MSN", 167, HorizontalAlignment.Center)))
 
         Dim W As New RankingLib.YahooRanker
         Dim g As New RankingLib.GoogleRankChecker
@@ -21,7 +21,7 @@ Partial Public Class Form1
 
         Dim msn As New RankingLib.MsnRanker
 
-        ' Index i of GOOGLERANK, MSNRANK, MURL and MSNKEY is read right after the two calls,
+        ' Index i of GOOGLERANK, MSNRANK and MSNKEY is read right after the two calls,
         ' so each of those lists must hold an entry at i by then.
         For i As Integer = 0 To GOOGLEKEY.Count - 1
             g.CALL_GOOGLE(GOOGLEKEY.Item(i), MYURL)
@@ -36,10 +36,10 @@ Partial Public Class Form1
             MITEM.SubItems.Add(COL2)
             MITEM.SubItems.Add(COL3)
 
-            ListView4.Items.Add(MITEM)
+            Me.Invoke(New MethodInvoker(Sub() ListView4.Items.Add(MITEM)))
 
             INSERT_TO_GOOGLE(GOOGLERANK.Item(i), GOOGLEKEY.Item(i), MYURL)
-            INSERT_TO_MSN(MSNRANK.Item(i), MSNKEY.Item(i), MURL.Item(i))
+            INSERT_TO_MSN(MSNRANK.Item(i), MSNKEY.Item(i), MYURL)
 
             ' Progress is 1-based, so it reaches the total shown in lblkey on the last keyword.
             lblrank.Text = (i + 1).ToString
@@ -50,12 +50,12 @@ Partial Public Class Form1
     Private Sub FetchGoogleYahooRanks(ByVal MYURL As String)
         lblkeyGY.Text = GOOGLEKEY.Count.ToString
 
-        ListView6.View = View.Details
-        ListView6.Columns.Clear()
-        ListView6.Activation = ItemActivation.OneClick
-        ListView6.Columns.Add("Keywords", 302, HorizontalAlignment.Center)
-        ListView6.Columns.Add("GOOGLE", 188, HorizontalAlignment.Center)
-        ListView6.Columns.Add("YAHOO", 167, HorizontalAlignment.Center)
+        Me.Invoke(New MethodInvoker(Sub() ListView6.View = View.Details))
+        Me.Invoke(New MethodInvoker(Sub() ListView6.Columns.Clear()))
+        Me.Invoke(New MethodInvoker(Sub() ListView6.Activation = ItemActivation.OneClick))
+        Me.Invoke(New MethodInvoker(Sub() ListView6.Columns.Add("Keywords", 302, HorizontalAlignment.Center)))
+        Me.Invoke(New MethodInvoker(Sub() ListView6.Columns.Add("GOOGLE", 188, HorizontalAlignment.Center)))
+        Me.Invoke(New MethodInvoker(Sub() ListView6.Columns.Add("YAHOO", 167, HorizontalAlignment.Center)))
 
         Dim W As New RankingLib.YahooRanker
         Dim g As New RankingLib.GoogleRankChecker
@@ -92,7 +92,7 @@ Partial Public Class Form1
             MITEM.SubItems.Add(COL2)
             MITEM.SubItems.Add(COL3)
 
-            ListView6.Items.Add(MITEM)
+            Me.Invoke(New MethodInvoker(Sub() ListView6.Items.Add(MITEM)))
 
             INSERT_TO_GOOGLE(GOOGLERANK.Item(i), GOOGLEKEY.Item(i), MYURL)
             INSERT_TO_YAHOO(YAHOORANK.Item(i), YahooKeywords.Item(i), YahooUrls.Item(i))

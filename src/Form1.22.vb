@@ -165,7 +165,7 @@ Partial Public Class Form1
             HTMLEXPORT_External(txturl.Text.Trim, ListView4.Items.Count - 1)
 
             ' The report folder is opened after both exports have written into it.
-            ShellOpen(REPPATH & "\Ranking Report")
+            ShellOpen(REPPATH & "\RANKING REPORT")
             GroupBox11.Visible = False
             Me.Location = New System.Drawing.Point(400, 190)
             Me.Size = New System.Drawing.Size(224, 445)
@@ -221,7 +221,7 @@ Partial Public Class Form1
             HTMLEXPORT1(Label33.Text.Trim, ListView5.Items.Count - 1)
             HTMLEXPORT1_External(Label33.Text.Trim, ListView5.Items.Count - 1)
 
-            ShellOpen(REPPATH & "\Ranking Report")
+            ShellOpen(REPPATH & "\RANKING REPORT")
             GroupBox11.Visible = False
             Me.Location = New System.Drawing.Point(400, 190)
             Me.Size = New System.Drawing.Size(224, 445)
@@ -619,7 +619,7 @@ Partial Public Class Form1
             HTMLEXPORTGY(GoogleYahooUrlLabel.Text.Trim, ListView6.Items.Count - 1)
             HTMLEXPORT_ExternalGY(GoogleYahooUrlLabel.Text.Trim, ListView6.Items.Count - 1)
 
-            ShellOpen(REPPATH & "\Ranking Report")
+            ShellOpen(REPPATH & "\RANKING REPORT")
             GroupBox11.Visible = False
             Me.Location = New System.Drawing.Point(400, 190)
             Me.Size = New System.Drawing.Size(224, 445)

@@ -435,7 +435,7 @@ Partial Public Class Form1
             GOOGLECOMMENT = GOOGLECOMMENT.Remove(GOOGLECOMMENT.Length - 1, 1)
         End If
         If YAHOOCOMMENT.EndsWith("#") Then
-            MSNCOMMENT = YAHOOCOMMENT.Remove(YAHOOCOMMENT.Length - 1, 1)
+            YAHOOCOMMENT = YAHOOCOMMENT.Remove(YAHOOCOMMENT.Length - 1, 1)
         End If
         ' This trims the trailing '#' so the keyword list has exactly one entry per keyword.
         If KEYCOMMENT.EndsWith("#") Then

@@ -529,7 +529,7 @@ Partial Public Class Form1
         End If
 
         If YAHOOCOMMENT.EndsWith("#") Then
-            MSNCOMMENT = YAHOOCOMMENT.Remove(YAHOOCOMMENT.Length - 1, 1)
+            YAHOOCOMMENT = YAHOOCOMMENT.Remove(YAHOOCOMMENT.Length - 1, 1)
         End If
 
 

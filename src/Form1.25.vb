@@ -47,7 +47,7 @@ Partial Public Class Form1
             ' This passes the index of the last row, which is -1 when no row was added.
             HTMLEXPORTYM(lblym.Text.Trim, ListView7.Items.Count - 1)
             HTMLEXPORT_ExternalYM(lblym.Text.Trim, ListView7.Items.Count - 1)
-            ShellOpen(REPPATH & "\Ranking Report")
+            ShellOpen(REPPATH & "\RANKING REPORT")
 
             GroupBox11.Visible = False
             Me.Location = New Point(400, 190)
@@ -72,13 +72,13 @@ Partial Public Class Form1
         Dim I As Integer
         Dim X1, X2 As Integer
         lblkeyYM.Text = YahooKeywords.Count.ToString
-        ListView7.View = View.Details
+        Me.Invoke(New MethodInvoker(Sub() ListView7.View = View.Details))
         ' The columns are cleared first so a repeated run does not append a second set of columns.
-        ListView7.Columns.Clear()
-        ListView7.Activation = System.Windows.Forms.ItemActivation.TwoClick
-        ListView7.Columns.Add("Keywords", 302, HorizontalAlignment.Center)
-        ListView7.Columns.Add("YAHOO", 188, HorizontalAlignment.Center)
-        ListView7.Columns.Add("MSN", 167, HorizontalAlignment.Center)
+        Me.Invoke(New MethodInvoker(Sub() ListView7.Columns.Clear()))
+        Me.Invoke(New MethodInvoker(Sub() ListView7.Activation = System.Windows.Forms.ItemActivation.TwoClick))
+        Me.Invoke(New MethodInvoker(Sub() ListView7.Columns.Add("Keywords", 302, HorizontalAlignment.Center)))
+        Me.Invoke(New MethodInvoker(Sub() ListView7.Columns.Add("YAHOO", 188, HorizontalAlignment.Center)))
+        Me.Invoke(New MethodInvoker(Sub() ListView7.Columns.Add("MSN", 167, HorizontalAlignment.Center)))
         Dim CY As New RankingLib.YahooRanker
         Dim CG As New RankingLib.GoogleRankChecker
         Dim CM As New RankingLib.MsnRanker
@@ -109,11 +109,11 @@ Partial Public Class Form1
             Dim lvi2 As New ListViewItem.ListViewSubItem(lvi, MSNRANK(I))
             lvi.SubItems.Add(lvi1)
             lvi.SubItems.Add(lvi2)
-            ListView7.Items.Add(lvi)
-            ' YahooUrls, MSNKEY and MURL are also indexed by I, so they need an entry for every
+            Me.Invoke(New MethodInvoker(Sub() ListView7.Items.Add(lvi)))
+            ' YahooUrls and MSNKEY are also indexed by I, so they need an entry for every
             ' keyword.
             INSERT_TO_YAHOO(YAHOORANK(I), YahooKeywords(I), YahooUrls(I))
-            INSERT_TO_MSN(MSNRANK(I), MSNKEY(I), MURL(I))
+            INSERT_TO_MSN(MSNRANK(I), MSNKEY(I), MYURL)
             lblrankYM.Text = (I + 1).ToString
 
 

@@ -32,7 +32,7 @@ Partial Public Class Form1
         Dim I As Integer
         _startTime = Microsoft.VisualBasic.DateAndTime.Now.ToShortTimeString()
         For I = 0 To TURL.Count - 1
-            ListView8.Items.Clear()
+            Me.Invoke(New MethodInvoker(Sub() ListView8.Items.Clear()))
             GPAGE.Clear()
             GURL.Clear()
             GOOGLERANK.Clear()
@@ -52,20 +52,20 @@ Partial Public Class Form1
         Label65.Text = "Finished"
         GoogleOnlyActionButton.Text = "Exit"
         GoogleOnlySecondaryButton.Visible = False
-        ShellOpen(REPPATH & "\Ranking Report")
+        ShellOpen(REPPATH & "\RANKING REPORT")
         Ggthread.Abort()
     End Sub
 #End Region
 #Region " GET GOOGLE RANK "
     Private Sub GETGOOGLERANK(ByVal MYURL As String)
         lblkeyG.Text = GOOGLEKEY.Count.ToString
-        ListView8.View = View.Details
+        Me.Invoke(New MethodInvoker(Sub() ListView8.View = View.Details))
         ' Columns are cleared first because this runs once per site, and re-adding them would
         ' otherwise stack duplicate columns.
-        ListView8.Columns.Clear()
-        ListView8.Activation = ItemActivation.TwoClick
-        ListView8.Columns.Add("Keywords", 343, HorizontalAlignment.Center)
-        ListView8.Columns.Add("GOOGLE", 219, HorizontalAlignment.Center)
+        Me.Invoke(New MethodInvoker(Sub() ListView8.Columns.Clear()))
+        Me.Invoke(New MethodInvoker(Sub() ListView8.Activation = ItemActivation.TwoClick))
+        Me.Invoke(New MethodInvoker(Sub() ListView8.Columns.Add("Keywords", 343, HorizontalAlignment.Center)))
+        Me.Invoke(New MethodInvoker(Sub() ListView8.Columns.Add("GOOGLE", 219, HorizontalAlignment.Center)))
 
         Dim OBJ As New YahooRanker
         Dim Gclass As New GoogleRankChecker
@@ -78,7 +78,7 @@ Partial Public Class Form1
             Dim lst As New ListViewItem(Convert.ToString(GOOGLEKEY.Item(I)))
             Dim subitem As New ListViewItem.ListViewSubItem(lst, GOOGLERANK.Item(I))
             lst.SubItems.Add(subitem)
-            ListView8.Items.Add(lst)
+            Me.Invoke(New MethodInvoker(Sub() ListView8.Items.Add(lst)))
             INSERT_TO_GOOGLE(GOOGLERANK(I), GOOGLEKEY(I), MYURL)
             ' Shows how many keywords are done: after the first keyword it reads 1.
             lblrankG.Text = (I + 1).ToString
@@ -125,7 +125,7 @@ Partial Public Class Form1
             ' processed.
             HTMLEXPORTGOOGLE(CurrentUrlLabel.Text.Trim, ListView8.Items.Count - 1)
             HTMLEXPORT_ExternalGOOGLE(CurrentUrlLabel.Text.Trim, ListView8.Items.Count - 1)
-            ShellOpen(REPPATH & "\Ranking Report")
+            ShellOpen(REPPATH & "\RANKING REPORT")
             GroupBox11.Visible = False
             Me.Location = New System.Drawing.Point(400, 190)
             Me.Size = New System.Drawing.Size(224, 445)

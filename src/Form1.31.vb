@@ -33,7 +33,7 @@ Partial Public Class Form1
     Private Sub YyCCLICK()
         _startTime = Now.ToShortTimeString
         For m As Integer = 0 To TURL.Count - 1
-            ListView9.Items.Clear()
+            Me.Invoke(New MethodInvoker(Sub() ListView9.Items.Clear()))
             ' The lists are cleared for each address so their indices line up with that address's
             ' keywords from 0.
             YahooUrls.Clear()
@@ -58,7 +58,7 @@ Partial Public Class Form1
         CloseButton.Text = "Exit"
         FirstYearButton.Visible = False
 
-        ShellOpen(REPPATH & "\" & "Ranking Report")
+        ShellOpen(REPPATH & "\" & "RANKING REPORT")
         Yythread.Abort()
     End Sub
 
@@ -67,11 +67,11 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub GETYAHOORANK(ByVal MYURL As String)
         lblkeyY.Text = YahooKeywords.Count.ToString
-        ListView9.View = View.Details
-        ListView9.Columns.Clear()
-        ListView9.Activation = ItemActivation.TwoClick
-        ListView9.Columns.Add("Keywords", 343, HorizontalAlignment.Center)
-        ListView9.Columns.Add("YAHOO", 219, HorizontalAlignment.Center)
+        Me.Invoke(New MethodInvoker(Sub() ListView9.View = View.Details))
+        Me.Invoke(New MethodInvoker(Sub() ListView9.Columns.Clear()))
+        Me.Invoke(New MethodInvoker(Sub() ListView9.Activation = ItemActivation.TwoClick))
+        Me.Invoke(New MethodInvoker(Sub() ListView9.Columns.Add("Keywords", 343, HorizontalAlignment.Center)))
+        Me.Invoke(New MethodInvoker(Sub() ListView9.Columns.Add("YAHOO", 219, HorizontalAlignment.Center)))
         Dim c1 As New YahooRanker
         Dim c2 As New GoogleRankChecker
         Dim c3 As New MsnRanker
@@ -93,7 +93,7 @@ Partial Public Class Form1
             lvi = New ListViewItem(System.Convert.ToString(YahooKeywords(i)))
             Dim lvis5 As New ListViewItem.ListViewSubItem(lvi, YAHOORANK(i))
             lvi.SubItems.Add(lvis5)
-            ListView9.Items.Add(lvi)
+            Me.Invoke(New MethodInvoker(Sub() ListView9.Items.Add(lvi)))
             INSERT_TO_YAHOO(YAHOORANK(i), YahooKeywords(i), YahooUrls(i))
             lblrankY.Text = (i + 1).ToString
 
@@ -134,7 +134,7 @@ Partial Public Class Form1
             ' index passed is 3.
             HTMLEXPORTYAHOO(CurrentUrlLabel3.Text.Trim, ListView9.Items.Count - 1)
             HTMLEXPORT_ExternalYAHOO(CurrentUrlLabel3.Text.Trim, ListView9.Items.Count - 1)
-            ShellOpen(REPPATH & "\" & "Ranking Report")
+            ShellOpen(REPPATH & "\" & "RANKING REPORT")
             GroupBox11.Visible = False
             Me.Location = New Point(400, 190)
             Me.Size = New Size(224, 445)

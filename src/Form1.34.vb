@@ -36,7 +36,7 @@ Partial Public Class Form1
         Dim i As Integer = 0
         ' Each URL starts from empty lists, so keyword indexes restart at 0 for every site.
         For i = 0 To TURL.Count - 1
-            ListView10.Items.Clear()
+            Me.Invoke(New MethodInvoker(Sub() ListView10.Items.Clear()))
             MURL.Clear()
             MPAGE.Clear()
             MSNRANK.Clear()
@@ -59,33 +59,33 @@ Partial Public Class Form1
         Label81.Text = "Finished"
         MonthButton.Text = "Exit"
         FirstMonthButton.Visible = False
-        ShellOpen(REPPATH & "\Ranking Report")
+        ShellOpen(REPPATH & "\RANKING REPORT")
         Mmthread.Abort()
     End Sub
 
     Private Sub GETMSNRANK(ByVal MYURL As String)
         lblkeyM.Text = MSNKEY.Count.ToString
-        ListView10.View = View.Details
+        Me.Invoke(New MethodInvoker(Sub() ListView10.View = View.Details))
         ' Columns are cleared first, so running once per URL does not add the two columns again.
-        ListView10.Columns.Clear()
-        ListView10.Activation = ItemActivation.TwoClick
-        ListView10.Columns.Add("Keywords", 343, HorizontalAlignment.Center)
-        ListView10.Columns.Add("MSN", 219, HorizontalAlignment.Center)
+        Me.Invoke(New MethodInvoker(Sub() ListView10.Columns.Clear()))
+        Me.Invoke(New MethodInvoker(Sub() ListView10.Activation = ItemActivation.TwoClick))
+        Me.Invoke(New MethodInvoker(Sub() ListView10.Columns.Add("Keywords", 343, HorizontalAlignment.Center)))
+        Me.Invoke(New MethodInvoker(Sub() ListView10.Columns.Add("MSN", 219, HorizontalAlignment.Center)))
         Dim twl As New RankingLib.MsnRanker
         Dim I2 As Integer = 0
 
         For I2 = 0 To MSNKEY.Count - 1
             twl.CALL_MSN(MSNKEY.Item(I2), MYURL)
             Dim lvi As New ListViewItem(Convert.ToString(MSNKEY.Item(I2)))
-            ' The row reads MSNRANK and MURL at index I2, so both lists must gain exactly one
+            ' The row reads MSNRANK and the report MURL at index I2, so both lists must gain exactly one
             ' entry per keyword, in keyword order.
             Dim lvisb As New ListViewItem.ListViewSubItem(lvi, MSNRANK.Item(I2))
 
             lvi.SubItems.Add(lvisb)
-            ListView10.Items.Add(lvi)
+            Me.Invoke(New MethodInvoker(Sub() ListView10.Items.Add(lvi)))
             ' Each result is stored as soon as it is ranked, so a stopped run keeps the earlier
             ' keywords.
-            INSERT_TO_MSN(MSNRANK.Item(I2), MSNKEY.Item(I2), MURL.Item(I2))
+            INSERT_TO_MSN(MSNRANK.Item(I2), MSNKEY.Item(I2), MYURL)
             ' Shows completed keywords, counting from 1: after the first keyword it reads 1.
             lblrankM.Text = (I2 + 1).ToString
         Next
@@ -137,7 +137,7 @@ Partial Public Class Form1
             ' reachable here.
             HTMLEXPORTMSN(CurrentUrlLabel2.Text.Trim, ListView10.Items.Count - 1)
             HTMLEXPORT_ExternalMSN(CurrentUrlLabel2.Text.Trim, ListView10.Items.Count - 1)
-            ShellOpen(REPPATH & "\Ranking Report")
+            ShellOpen(REPPATH & "\RANKING REPORT")
             GroupBox11.Visible = False
 
             Me.Location = New Point(400, 190)

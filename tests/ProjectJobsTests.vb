@@ -76,7 +76,9 @@ Public Class ProjectJobsTests
             AddProject(f, "HTTP://WWW.Second.org", "a, b,,c ,", comma:=True)
             f.listBox1.SelectedItem = "http://www.second.org"
             Assert.Equal({"a", "b", "c"}, Items(f.listBox2))
-            AddProject(f, "www.third.net", "x")
+            AddProject(f, "www.third.net", "men's shoes")
+            f.listBox1.SelectedItem = "http://www.third.net"
+            Assert.Equal({"men's shoes"}, Items(f.listBox2))
             Assert.Equal({"http://www.example.com", "http://www.second.org", "http://www.third.net"}, Items(f.listBox1))
             Assert.Empty(w.Texts)
         End Using

@@ -63,6 +63,15 @@ Public Class RankCheckTests
         Return f
     End Function
 
+    ''' <summary>The URLs that a rank table's rows are stored under, in the fresh database.</summary>
+    Private Function Stored(ByVal table As String) As String()
+        Dim d As New DataSet
+        Dim c As New OleDb.OleDbConnection With {.ConnectionString = "Provider=Microsoft.Jet.OleDB.4.0; Data Source=" & folder & "\Ranking.mdb"}
+        Dim a As New OleDb.OleDbDataAdapter With {.SelectCommand = New OleDb.OleDbCommand With {.Connection = c, .CommandText = "select distinct Url from " & table}}
+        a.Fill(d)
+        Return d.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray
+    End Function
+
     ''' <summary>Clicks a Browse button; the folder dialog opens on the folder and is answered OK.</summary>
     Private Shared Sub Browse(ByVal f As Form1, ByVal button As Button, ByVal path As String)
         f.FolderBrowserDialog1.SelectedPath = path
@@ -144,7 +153,7 @@ Public Class RankCheckTests
                 Assert.Contains(ranks, ReportText(kind, "mysite." & ext))
             Next
             Until(Function() IO.File.Exists(opened) AndAlso IO.File.ReadAllText(opened).EndsWith(vbLf))
-            Assert.Equal(report & "/Ranking Report", IO.File.ReadAllText(opened).Trim.Replace("//", "/"))
+            Assert.Equal(report & "/RANKING REPORT", IO.File.ReadAllText(opened).Trim.Replace("//", "/"))
             Assert.Equal("Exit", Panel(f, engines).Item3.Text)
         End Using
         ' The run leaves the settings readable (System.Web's HtmlEncode swapped Mono's configuration).
@@ -169,6 +178,8 @@ Public Class RankCheckTests
         Next
         ' One found link or the site per keyword, whatever the pages searched.
         Assert.Equal({Site & "/beta.html", Site}, GURL.Cast(Of String))
+        ' MSN cuts the found link at its host.
+        Assert.Equal({Site, Site}, MURL.Cast(Of String))
     End Sub
 
     <Fact>
@@ -182,11 +193,14 @@ Public Class RankCheckTests
         Assert.Equal({"NC", "NC", "NC"}, {GOOGLERANK(0), YAHOORANK(0), MSNRANK(0)})
     End Sub
 
-    ''' <summary>A second run after the pages changed: down, up, NEW, OMIT and FIRST in both reports.</summary>
+    ''' <summary>
+    ''' A second run after the pages changed: down, up, NEW, OMIT and FIRST in both reports, for a
+    ''' project stored with a trailing "/", whose rows stay under its URL.
+    ''' </summary>
     <Fact>
     Public Sub ASecondRunReportsEachRankChange()
         Pages("alpha=3", "beta=12", "gamma=0", "delta=4", "omega=2")
-        Using f As Form1 = Open(Site & "=alpha,beta,gamma,delta,omega"), w As New ModalWatcher
+        Using f As Form1 = Open(Site & "/=alpha,beta,gamma,delta,omega"), w As New ModalWatcher
             Check(f, "GYM", 2)
             f.AllEnginesActionButton.PerformClick()
             Assert.True(f.Panel2.Visible)
@@ -197,6 +211,9 @@ Public Class RankCheckTests
                             "gamma 7 ( add ) 7 ( add ) 7 ( add ) delta - ( cross ) - ( cross ) - ( cross ) omega 2 2 2 Clear", ReportText("Internal", "mysite.htm"))
             ' The external report shows a rise and a new rank, not a fall or an omission.
             Assert.Contains("alpha 5 5 5 beta 2 ( plus 10) 2 ( plus 10) 2 ( plus 10) gamma 7 ( add ) 7 ( add ) 7 ( add ) delta - - - omega 2 2 2 Clear", ReportText("External", "mysite.htm"))
+            For Each table As String In {"Google", "Yahoo", "MSN"}
+                Assert.Equal({Site & "/"}, Stored(table))
+            Next
         End Using
     End Sub
 
@@ -217,7 +234,7 @@ Public Class RankCheckTests
                 Assert.EndsWith("Brief Ranking Report Keyword GOOGLE MSN alpha 3 3 Clear Keywords1End KStartalphaKEND GRankStart3GRankEnd MRankStart3MRankEnd --> Searched for 100 Pages ", ReportText(kind, "mysite.htm"))
             Next
             Until(Function() IO.File.Exists(opened) AndAlso IO.File.ReadAllText(opened).EndsWith(vbLf))
-            Assert.Equal(report & "/Ranking Report", IO.File.ReadAllText(opened).Trim.Replace("//", "/"))
+            Assert.Equal(report & "/RANKING REPORT", IO.File.ReadAllText(opened).Trim.Replace("//", "/"))
         End Using
         hole.Stop()
     End Sub
@@ -233,15 +250,37 @@ Public Class RankCheckTests
             f.ListView3.Items(0).Selected = True
             f.ListView3.Items(1).Selected = True
             f.btnokauto.PerformClick()
+            f.RadioButton8.Checked = True
             f.Button7.PerformClick()
             Assert.Equal("Please Specify the Report Path:", f.ErrorProvider1.GetError(f.TextBox5))
             Assert.False(f.GroupBox11.Visible)
             Browse(f, f.Button10, report)
             f.Button7.PerformClick()
             Until(Function() f.Label24.Text = "Finished")
-            Assert.Contains("alpha 3 3 beta 12 12 Clear", ReportText("Internal", "mysite.htm"))
-            Assert.Contains("alpha 6 6 beta 5 5 gamma 5 5 Clear", ReportText("External", "other5.htm"))
-            Assert.False(IO.File.Exists(IO.Path.Combine(report, "RANKING REPORT", "Internal", "unpicked.htm")))
+            Assert.Contains("alpha 3 3 beta 12 12 Clear", ReportText("Internal", "mysite.doc"))
+            Assert.Contains("alpha 6 6 beta 5 5 gamma 5 5 Clear", ReportText("External", "other5.doc"))
+            Assert.Equal({"mysite.doc", "other5.doc"}, IO.Directory.GetFiles(IO.Path.Combine(report, "RANKING REPORT", "Internal")).Select(Function(p) IO.Path.GetFileName(p)).OrderBy(Function(n) n))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheKeywordsSelectedAtTheClickMoveEachWay()
+        Using f As Form1 = Open(Site & "=red boots,yellow socks,green hats,blue caps")
+            f.btnckrank.PerformClick()
+            Dim pick = Sub(list As ListBox, names() As String)
+                           For Each n As String In names
+                               list.SetSelected(list.Items.IndexOf(n), True)
+                           Next
+                       End Sub
+            Dim sorted = Function(list As ListBox) list.Items.Cast(Of Object).Select(Function(x) x.ToString).OrderBy(Function(x) x).ToArray
+            pick(f.ListBox4, {"red boots", "green hats", "blue caps"})
+            f.btnkey.PerformClick()
+            Assert.Equal({"blue caps", "green hats", "red boots"}, sorted(f.ListBox5))
+            Assert.Equal({"yellow socks"}, sorted(f.ListBox4))
+            f.ListBox5.ClearSelected()
+            pick(f.ListBox5, {"red boots", "blue caps"})
+            f.btnkeydel.PerformClick()
+            Assert.Equal({"green hats"}, sorted(f.ListBox5))
         End Using
     End Sub
 

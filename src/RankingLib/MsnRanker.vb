@@ -60,6 +60,8 @@ Public Class MsnRanker
             Dim MSN_CALCULATION As Integer = (MSN_COUNT * 10) + 1
 
             MSN_URL = "http://search.msn.com/results.aspx?q=" & KEYWORD & "&first=" & MSN_CALCULATION.ToString & "&FORM=PERE"
+            ' The missed page's MURL entry gives way, so the keyword keeps one entry in MURL.
+            MURL.RemoveAt(MURL.Count - 1)
             rtn_variable = GET_RANK(MSN_URL, URL)
             ' Incremented after the fetch, so a hit at first=11 records page 2 in MPAGE.
             MSN_COUNT = MSN_COUNT + 1

@@ -158,6 +158,8 @@ Module Program
         If engine = "msn" Then sb.Append("<h2>Results</h2>" & vbCrLf)
         For i As Integer = offset To Math.Min(offset + 10, results.Count) - 1
             Dim link As String = results(i)(0)
+            ' A home page's link ends in "/", as the engines print it.
+            If link.IndexOf("/"c, link.IndexOf("//") + 2) = -1 Then link = link & "/"
             Dim title As String = Html(results(i)(1))
             Dim text As String = Html(results(i)(2))
             If engine = "yahoo" Then
