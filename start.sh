@@ -6,5 +6,4 @@ dotnet build src/NewRankingSoftware.vbproj -nologo -v q
 dotnet build stubs/SearchEngine/SearchEngine.vbproj -nologo -v q
 . stubs/standins.sh
 cd src/bin/Debug/net48
-mkdir -p c:
 exec mono NewRankingSoftware.exe

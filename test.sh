@@ -7,5 +7,4 @@ dotnet build stubs/SearchEngine/SearchEngine.vbproj -nologo -v q
 . stubs/standins.sh
 RUNNER="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 cd tests/bin/Debug/net48
-mkdir -p c:
 mono "$RUNNER" Tests.dll -parallel none "$@"

@@ -50,7 +50,7 @@ Partial Public Class Form1
         Dim fstyle As String = "<font size=" + """2""" + "face=" + """Verdana, Arial, Helvetica, sans-serif""" + ">"
 
         'String representing a temporary file for storing html contents and comment.
-        Dim TextFile45 As New FileStream("c:\p45rac.txt", FileMode.Create)
+        Dim TextFile45 As New FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
         Dim objStream2 As New StreamWriter(TextFile45)
 
 
@@ -707,9 +707,9 @@ Partial Public Class Form1
         TextFile45.Close()
 
         ' Temporary file moved to the report folder.
-        src = myurl.Replace("http://www.", "")
+        src = New Uri(myurl).Host.Replace("www.", "")
         i = src.IndexOf(".")
-        src = src.Substring(0, i)
+        If i > 0 Then src = src.Substring(0, i)
 
         ' The trailing backslash was removed near the top, so a separator is added back before the
         ' subfolder names are appended. REPPATH is not a local, so this change outlives the call,
@@ -725,7 +725,7 @@ Partial Public Class Form1
         If File.Exists(Txt45Path) Then
             File.Delete(Txt45Path)
         End If
-        File.Copy("c:\p45rac.txt", Txt45Path, True)
+        File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), Txt45Path, True)
     End Sub
 
 End Class

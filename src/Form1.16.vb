@@ -52,10 +52,10 @@ Partial Public Class Form1
         Dim logopath As String
         Dim fontfamily As String = "<font size=""2""face=""Verdana, Arial, Helvetica, sans-serif"">"
         Dim writer1 As FileStream
-        ' Every run writes to this same fixed file at the root of C:, and FileMode.Create
+        ' Every run writes to this same fixed file in the temp folder, and FileMode.Create
         ' truncates whatever is left there. The finished file is moved to its final name at the
         ' end of the method.
-        writer1 = New FileStream("c:\p45rac.txt", FileMode.Create)
+        writer1 = New FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
         Dim streamw1 As StreamWriter
         streamw1 = New StreamWriter(writer1)
         logopath = LogoPathBox.Text.Trim
@@ -286,7 +286,7 @@ Partial Public Class Form1
                             Dim ynrank1, ynrank2 As String
                             diff1 = "(<img src=" & """" & imagepath & "\\plus.jpg" & """" & ">" & Math.Abs(Val(YahooDifferences(I))).ToString & ")"
                             If Val(YAHOORANK(I) >= 1) And Val(YAHOORANK(I) <= 10) Then
-                                ynrank1 = "<td width=100 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue>" & YAHOORANK(I) & "</b></font> " & diff1 & "</td>"
+                                ynrank1 = "<td width=100 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & YAHOORANK(I) & "</b></font> " & diff1 & "</td>"
                                 streamw1.Write(ynrank1)
                             Else
                                 ynrank2 = "<td width=100 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & YAHOORANK(I) & " " & diff1 & "</font></td>"
@@ -592,10 +592,10 @@ Partial Public Class Form1
         ' cannot be moved.
         streamw1.Close()
         writer1.Close()
-        cfilename = myurl.Replace("http://www.", "")
+        cfilename = New Uri(myurl).Host.Replace("www.", "")
         Dim uloc As Integer
         uloc = cfilename.IndexOf(".")
-        cfilename = cfilename.Substring(0, uloc)
+        If uloc > 0 Then cfilename = cfilename.Substring(0, uloc)
         ' EndsWith("/") = 0 is true when the path does not end in "/". A separator is appended
         ' only when the path ends in neither "/" nor "\".
         If REPPATH.EndsWith("/") = 0 And REPPATH.EndsWith("\") = False Then
@@ -609,7 +609,7 @@ Partial Public Class Form1
             File.Delete(cfilewriter)
         End If
 
-        File.Copy("c:\p45rac.txt", cfilewriter, True)
+        File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), cfilewriter, True)
 
     End Sub
 End Class

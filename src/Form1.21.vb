@@ -80,7 +80,7 @@ Partial Public Class Form1
         sresult = "<font size=""2""" & "face=""Verdana, Arial, Helvetica, sans-serif"">"
         ' Everything is written to this fixed path first and moved into place at the end. Two
         ' reports generated at the same time would share this file.
-        fstream1 = New FileStream("c:\p45rac.txt", FileMode.Create)
+        fstream1 = New FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
         sw = New StreamWriter(fstream1)
 
         ext1 = LogoPathBox.Text.Trim
@@ -539,13 +539,13 @@ Partial Public Class Form1
 
 
         Dim ext4 As String
-        ext4 = myurl.Replace("http://www.", "")
+        ext4 = New Uri(myurl).Host.Replace("www.", "")
         ext4 = ext4.Replace("http://", "")
         Dim x As Integer
 
         x = ext4.IndexOf(".")
 
-        ext4 = ext4.Substring(0, x)
+        If x > 0 Then ext4 = ext4.Substring(0, x)
 
         ' REPPATH is a shared field, so this change persists after the method returns.
         If (Not REPPATH.EndsWith("/")) And (Not REPPATH.EndsWith("\")) Then REPPATH = REPPATH & "\"
@@ -556,7 +556,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(myfile) Then
             System.IO.File.Delete(myfile)
         End If
-        System.IO.File.Copy("c:\p45rac.txt", myfile, True)
+        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), myfile, True)
 
     End Sub
 

@@ -54,9 +54,9 @@ Partial Public Class Form1
         P0 = "Images"
         FrontFont = "<font size=""2""face=""Verdana, Arial, Helvetica, sans-serif"">"
 
-        ' The whole report is built in a fixed scratch file at the root of C:, so the user needs
-        ' write access there. FileMode.Create empties any earlier copy of that file.
-        fs = New System.IO.FileStream("c:\p45rac.txt", System.IO.FileMode.Create)
+        ' The whole report is built in a fixed scratch file in the user's temp folder.
+        ' FileMode.Create empties any earlier copy of that file.
+        fs = New System.IO.FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), System.IO.FileMode.Create)
         Dim S1 As New System.IO.StreamWriter(fs)
         logo = LogoPathBox.Text.Trim
         S1.WriteLine("<center><img src=""" & logo & """" & "></img></center>")
@@ -464,9 +464,9 @@ Partial Public Class Form1
         Dim s As String
 
         Dim chind As Integer
-        s = myurl.Replace("http://www.", "")
+        s = New Uri(myurl).Host.Replace("www.", "")
         chind = s.IndexOf(".")
-        s = s.Substring(0, chind)
+        If chind > 0 Then s = s.Substring(0, chind)
         Dim S8 As String
         ' The final path is joined with no separator of its own, so REPPATH has to end in one
         ' here.
@@ -479,7 +479,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(S8) = True Then
             System.IO.File.Delete(S8)
         End If
-        System.IO.File.Copy("c:\p45rac.txt", S8, True)
+        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), S8, True)
     End Sub
 
 End Class

@@ -41,7 +41,7 @@ Partial Public Class Form1
         ' FileMode.Create empties any earlier copy of this temporary file. Because the path is
         ' fixed, only one report can be built at a time, or two runs would write into the same
         ' file.
-        outFile = New System.IO.FileStream("c:\p45rac.txt", System.IO.FileMode.Create)
+        outFile = New System.IO.FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), System.IO.FileMode.Create)
         Dim writer As New System.IO.StreamWriter(outFile)
         Dim extension As String
         Dim m As Integer
@@ -561,9 +561,9 @@ Partial Public Class Form1
         outFile.Close()
         Dim file3 As String
         Dim domain As String
-        domain = myurl.Replace("http://www.", "")
+        domain = New Uri(myurl).Host.Replace("www.", "")
         i = domain.IndexOf(".")
-        domain = domain.Substring(0, i)
+        If i > 0 Then domain = domain.Substring(0, i)
         ' REPPATH lost its trailing backslash earlier in this method, so it is added back here.
         ' This shared field therefore ends with "\" after every call.
         If Not REPPATH.EndsWith("/") And Not REPPATH.EndsWith("\") Then
@@ -573,7 +573,7 @@ Partial Public Class Form1
         ' File.Move throws if the target already exists, so an earlier report for the same domain
         ' is deleted first and replaced.
         If File.Exists(file3) Then File.Delete(file3)
-        File.Copy("c:\p45rac.txt", file3, True)
+        File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), file3, True)
 
     End Sub
 #End Region

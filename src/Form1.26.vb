@@ -44,7 +44,7 @@ Partial Public Class Form1
         Dim FS As FileStream
         ' The report is built in a fixed temporary file and only moved to its final name once it
         ' is complete. FileMode.Create truncates whatever an earlier run left there.
-        FS = New FileStream("c:\p45rac.txt", FileMode.Create)
+        FS = New FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
         Dim sw As New StreamWriter(FS)
         Dim logopath As String
         Dim fntstr As String
@@ -459,10 +459,10 @@ Partial Public Class Form1
         sw.Close()
         FS.Close()
         Dim fname As String
-        fname = myurl.Replace("http://www.", "")
+        fname = New Uri(myurl).Host.Replace("www.", "")
         Dim ii As Integer
         ii = fname.IndexOf(".")
-        fname = fname.Substring(0, ii)
+        If ii > 0 Then fname = fname.Substring(0, ii)
         ' REPPATH may have lost its trailing backslash above, so one is added back here; the
         ' folder name that follows is appended straight on.
         If Not REPPATH.EndsWith("/") And Not REPPATH.EndsWith("\") Then
@@ -475,7 +475,7 @@ Partial Public Class Form1
         If (System.IO.File.Exists(path)) Then
             System.IO.File.Delete(path)
         End If
-        System.IO.File.Copy("c:\p45rac.txt", path, True)
+        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), path, True)
     End Sub
 
 End Class

@@ -60,7 +60,7 @@ Partial Public Class Form1
         ' The report is built in this fixed temporary file and moved into place at the end.
         ' FileMode.Create truncates anything left there. If an exception stops the method before
         ' the move, the file stays at this path.
-        fs = New FileStream("c:\p45rac.txt", FileMode.Create)
+        fs = New FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
         Objwrite = New StreamWriter(fs)
         logostr = LogoPathBox.Text.Trim
 
@@ -477,10 +477,10 @@ Partial Public Class Form1
         fs.Close()
         '===========================================================creating file phase2=================================================
         Dim reportName As String
-        reportName = myurl.Replace("http://www.", "")
+        reportName = New Uri(myurl).Host.Replace("www.", "")
         Dim inde As Integer
         inde = reportName.IndexOf(".")
-        reportName = reportName.Substring(0, inde)
+        If inde > 0 Then reportName = reportName.Substring(0, inde)
 
         ' Ensures a separator before "RANKING REPORT". After the trim above, REPPATH arrives here
         ' without a trailing backslash.
@@ -493,7 +493,7 @@ Partial Public Class Form1
         If File.Exists(path) Then
             File.Delete(path)
         End If
-        File.Copy("c:\p45rac.txt", path, True)
+        File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), path, True)
 
     End Sub
 

@@ -60,7 +60,7 @@ Partial Public Class Form1
 
         ' The report is written to a fixed scratch file and moved into place only after it is
         ' complete. FileMode.Create empties any file left there by an earlier run.
-        Dim file3 As New filestream("c:\p45rac.txt", IO.FileMode.Create)
+        Dim file3 As New filestream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), IO.FileMode.Create)
         Dim write3 As New IO.StreamWriter(file3)
 
         Logofilename = LogoPathBox.Text.Trim()
@@ -372,9 +372,9 @@ Partial Public Class Form1
         write3.Close()
         file3.Close()
 
-        filename = myurl.Replace("http://www.", "")
+        filename = New Uri(myurl).Host.Replace("www.", "")
         i = filename.IndexOf(".")
-        filename = filename.Substring(0, i)
+        If i > 0 Then filename = filename.Substring(0, i)
 
         ' This restores the separator removed near the top, so "RANKING REPORT" is appended as a
         ' subfolder rather than glued onto the last folder name.
@@ -384,7 +384,7 @@ Partial Public Class Form1
         ' File.Move will not overwrite an existing file, so an earlier report for the same site is
         ' deleted first.
         If File.Exists(reppath1) = True Then File.Delete(reppath1)
-        File.Copy("c:\p45rac.txt", reppath1, True)
+        File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), reppath1, True)
 
     End Sub
 

@@ -46,7 +46,7 @@ Partial Public Class Form1
         Dim header As String = ("<font size=" + """" + "2" + """" + "face=" + """" + "Verdana, Arial, Helvetica, sans-serif" + """" + ">")
         ' The report is written to a fixed scratch file first and only moved to its final name
         ' after both writers are closed.
-        Dim FS As New System.IO.FileStream("c:\p45rac.txt", FileMode.Create)
+        Dim FS As New System.IO.FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
         Dim SW As New System.IO.StreamWriter(FS)
         Dim i As Integer
         logoimage = LogoPathBox.Text.Trim
@@ -296,10 +296,10 @@ Partial Public Class Form1
         ' closed before the move or the file would still be held open.
         SW.Close()
         FS.Close()
-        Dim key2 As String = myurl.Replace("http://www.", "")
+        Dim key2 As String = New Uri(myurl).Host.Replace("www.", "")
         Dim dotpos As Integer
         dotpos = key2.IndexOf(".")
-        key2 = key2.Substring(0, dotpos)
+        If dotpos > 0 Then key2 = key2.Substring(0, dotpos)
 
         ' This makes sure exactly one separator comes before "RANKING REPORT". For example,
         ' "D:\Reports" becomes "D:\Reports\RANKING REPORT\External\example.htm".
@@ -314,7 +314,7 @@ Partial Public Class Form1
             System.IO.File.Delete(img)
         End If
 
-        System.IO.File.Copy("c:\p45rac.txt", img, True)
+        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), img, True)
 
     End Sub
 End Class

@@ -50,7 +50,7 @@ Partial Public Class Form1
         Dim myFile As FileStream
         ' The report is built in a fixed scratch file and only moved into place once it is
         ' complete. Two runs at the same time would share this file.
-        myFile = New FileStream("c:\p45rac.txt", FileMode.Create)
+        myFile = New FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
         Dim BanWrt As New System.IO.StreamWriter(myFile)
         Dim UseLogo, Key1 As String
         Dim J As Integer
@@ -307,9 +307,9 @@ Partial Public Class Form1
         BanWrt.Close()
         myFile.Close()
         Dim FC As String
-        FC = myurl.Replace("http://www.", "")
+        FC = New Uri(myurl).Host.Replace("www.", "")
         J = FC.IndexOf(".")
-        FC = FC.Substring(0, J)
+        If J > 0 Then FC = FC.Substring(0, J)
         ' REPPATH was stripped of its trailing backslash above, and it needs one again before
         ' "RANKING REPORT" is appended. After this call the shared REPPATH is left ending in a
         ' separator.
@@ -322,7 +322,7 @@ Partial Public Class Form1
         If (System.IO.File.Exists(FN)) Then
             System.IO.File.Delete(FN)
         End If
-        System.IO.File.Copy("c:\p45rac.txt", FN, True)
+        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FN, True)
 
     End Sub
 End Class

@@ -43,7 +43,7 @@ Partial Public Class Form1
         Dim fs9 As System.IO.FileStream
         Dim logo As String
         ' FileMode.Create overwrites any earlier scratch file at this fixed path.
-        fs9 = New System.IO.FileStream("c:\p45rac.txt", System.IO.FileMode.Create)
+        fs9 = New System.IO.FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), System.IO.FileMode.Create)
         Dim dtr9 As System.IO.StreamWriter
         dtr9 = New System.IO.StreamWriter(fs9)
         logo = LogoPathBox.Text.Trim
@@ -298,10 +298,10 @@ Partial Public Class Form1
         ' moved.
         dtr9.Close()
         fs9.Close()
-        final = myurl.Replace("http://www.", "")
+        final = New Uri(myurl).Host.Replace("www.", "")
         Dim i As Integer
         i = final.IndexOf(".")
-        final = final.Substring(0, i)
+        If i > 0 Then final = final.Substring(0, i)
         ' This puts back the separator removed from REPPATH earlier, so the path concatenation
         ' below forms a valid path.
         If (Not REPPATH.EndsWith("/")) And (Not REPPATH.EndsWith("\")) Then REPPATH = REPPATH & "\"
@@ -309,7 +309,7 @@ Partial Public Class Form1
         ' File.Move throws if the destination exists, so an earlier report for the same name is
         ' deleted first.
         If (File.Exists(path) = True) Then File.Delete(path)
-        File.Copy("c:\p45rac.txt", path, True)
+        File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), path, True)
 
 
     End Sub

@@ -55,7 +55,7 @@ Partial Public Class Form1
 
         ' The report is built in a fixed scratch file and moved into place at the end, so the
         ' target file is only replaced once the whole report has been written.
-        Dim fs As New IO.FileStream("c:\p45rac.txt", IO.FileMode.Create)
+        Dim fs As New IO.FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), IO.FileMode.Create)
         Dim sw As New IO.StreamWriter(fs)
 
 
@@ -345,9 +345,9 @@ Partial Public Class Form1
         ' before the scratch file can be moved.
         sw.Close()
         fs.Close()
-        file = myurl.Replace("http://www.", "")
+        file = New Uri(myurl).Host.Replace("www.", "")
         dotpos = file.IndexOf(".")
-        file = file.Substring(0, dotpos)
+        If dotpos > 0 Then file = file.Substring(0, dotpos)
 
         If Not REPPATH.EndsWith("/") And Not REPPATH.EndsWith("\") Then
             REPPATH = REPPATH & "\"
@@ -359,7 +359,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(filepath) Then
             System.IO.File.Delete(filepath)
         End If
-        System.IO.File.Copy("c:\p45rac.txt", filepath, True)
+        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), filepath, True)
     End Sub
 
     ''' <summary>

@@ -160,6 +160,23 @@ Public Class RankCheckTests
         Assert.NotNull(Configuration.ConfigurationManager.AppSettings("MailServer"))
     End Sub
 
+    ''' <summary>A site stored without "www." or without a dot: both reports named after its host.</summary>
+    <Fact>
+    Public Sub EachEngineSelectionNamesTheReportsAfterTheHost()
+        For Each url As String In {"http://mysite.com", "http://mysite"}
+            For Each engines As String In {"G", "Y", "M", "GY", "GM", "YM", "GYM"}
+                Using f As Form1 = Open(url & "=alpha")
+                    Check(f, engines, 1, f.RadioButton1)
+                End Using
+                For Each kind As String In {"Internal", "External"}
+                    Dim name As String = IO.Path.Combine(report, "RANKING REPORT", kind, "mysite.htm")
+                    Assert.True(IO.File.Exists(name), url & " " & engines & " " & kind)
+                    IO.File.Delete(name)
+                Next
+            Next
+        Next
+    End Sub
+
     <Fact>
     Public Sub RankAndPageComeFromLaterPagesAndDashPastThePagesSearched()
         For Each l As ArrayList In {GOOGLERANK, GPAGE, GURL, YAHOORANK, YPAGE, YahooUrls, MSNRANK, MPAGE, MURL}
