@@ -323,11 +323,11 @@ Partial Public Class Form1
             Else
                 ADDARRAYLIST(TURL(ua))
             End If
-            lblym.Text = TURL(ua).ToString
-            lblrankYM.Text = "0"
+            Me.Invoke(New MethodInvoker(Sub() lblym.Text = TURL(ua).ToString))
+            Me.Invoke(New MethodInvoker(Sub() lblrankYM.Text = "0"))
             ' This pair of engines sizes its labels and exports by YahooKeywords. The other
             ' workers use GOOGLEKEY.
-            lblkeyYM.Text = YahooKeywords.Count
+            Me.Invoke(New MethodInvoker(Sub() lblkeyYM.Text = YahooKeywords.Count))
             GETYAHOOMSN(TURL(ua))
             ' The exports take the last keyword index, not the count: 25 keywords pass 24, and an
             ' empty list passes -1.
@@ -335,9 +335,9 @@ Partial Public Class Form1
             HTMLEXPORT_ExternalYM(TURL(ua), YahooKeywords.Count - 1)
 
         Next
-        Label57.Text = "Finished"
-        YahooMsnActionButton.Text = "Exit"
-        YahooMsnSecondaryButton.Visible = False
+        Me.Invoke(New MethodInvoker(Sub() Label57.Text = "Finished"))
+        Me.Invoke(New MethodInvoker(Sub() YahooMsnActionButton.Text = "Exit"))
+        Me.Invoke(New MethodInvoker(Sub() YahooMsnSecondaryButton.Visible = False))
         ' Runs after the loop, so the folder opens once per run rather than once per URL.
         ShellOpen(REPPATH & "\RANKING REPORT")
         ymthread.Abort()
@@ -366,18 +366,18 @@ Partial Public Class Form1
             Else
                 ADDARRAYLIST(TURL(ua))
             End If
-            txturl.Text = TURL(ua).ToString
-            lblrank.Text = "0"
-            lblkey.Text = GOOGLEKEY.Count
+            Me.Invoke(New MethodInvoker(Sub() txturl.Text = TURL(ua).ToString))
+            Me.Invoke(New MethodInvoker(Sub() lblrank.Text = "0"))
+            Me.Invoke(New MethodInvoker(Sub() lblkey.Text = GOOGLEKEY.Count))
             GETGOOGLE(TURL(ua))
             ' Last keyword index: a count of 10 passes 9.
             HTMLEXPORT(TURL(ua), GOOGLEKEY.Count - 1)
             HTMLEXPORT_External(TURL(ua), GOOGLEKEY.Count - 1)
         Next
 
-        Label24.Text = "Finished"
-        GoogleActionButton.Text = "Exit"
-        GoogleMsnStopAlt.Visible = False
+        Me.Invoke(New MethodInvoker(Sub() Label24.Text = "Finished"))
+        Me.Invoke(New MethodInvoker(Sub() GoogleActionButton.Text = "Exit"))
+        Me.Invoke(New MethodInvoker(Sub() GoogleMsnStopAlt.Visible = False))
         ShellOpen(REPPATH & "\RANKING REPORT")
         gthread.Abort()
 
@@ -406,17 +406,17 @@ Partial Public Class Form1
             Else
                 ADDARRAYLIST(TURL(ua))
             End If
-            GoogleYahooUrlLabel.Text = TURL(ua).ToString
-            lblrankGY.Text = "0"
-            lblkeyGY.Text = GOOGLEKEY.Count
+            Me.Invoke(New MethodInvoker(Sub() GoogleYahooUrlLabel.Text = TURL(ua).ToString))
+            Me.Invoke(New MethodInvoker(Sub() lblrankGY.Text = "0"))
+            Me.Invoke(New MethodInvoker(Sub() lblkeyGY.Text = GOOGLEKEY.Count))
             FetchGoogleYahooRanks(TURL(ua))
             HTMLEXPORTGY(TURL(ua), GOOGLEKEY.Count - 1)
             HTMLEXPORT_ExternalGY(TURL(ua), GOOGLEKEY.Count - 1)
         Next
 
-        Label50.Text = "Finished"
-        GoogleYahooActionButton.Text = "Exit"
-        GoogleYahooSecondaryButton.Visible = False
+        Me.Invoke(New MethodInvoker(Sub() Label50.Text = "Finished"))
+        Me.Invoke(New MethodInvoker(Sub() GoogleYahooActionButton.Text = "Exit"))
+        Me.Invoke(New MethodInvoker(Sub() GoogleYahooSecondaryButton.Visible = False))
         ShellOpen(REPPATH & "\RANKING REPORT")
         gythread.Abort()
 
@@ -448,9 +448,9 @@ Partial Public Class Form1
             Else
                 ADDARRAYLIST(TURL(ua))
             End If
-            Label33.Text = TURL(ua).ToString
-            lblyrank.Text = "0"
-            lblkey1.Text = GOOGLEKEY.Count
+            Me.Invoke(New MethodInvoker(Sub() Label33.Text = TURL(ua).ToString))
+            Me.Invoke(New MethodInvoker(Sub() lblyrank.Text = "0"))
+            Me.Invoke(New MethodInvoker(Sub() lblkey1.Text = GOOGLEKEY.Count))
             GETYGOOGLE(TURL(ua))
             ' Uses the HTMLEXPORT1 pair, which takes the same last-index argument as the other
             ' exports.
@@ -458,9 +458,9 @@ Partial Public Class Form1
             HTMLEXPORT1_External(TURL(ua), GOOGLEKEY.Count - 1)
         Next
 
-        Label34.Text = "Finished"
-        AllEnginesActionButton.Text = "Exit"
-        AllEnginesSecondaryButton.Visible = False
+        Me.Invoke(New MethodInvoker(Sub() Label34.Text = "Finished"))
+        Me.Invoke(New MethodInvoker(Sub() AllEnginesActionButton.Text = "Exit"))
+        Me.Invoke(New MethodInvoker(Sub() AllEnginesSecondaryButton.Visible = False))
         ShellOpen(REPPATH & "\RANKING REPORT")
         ythread.Abort()
 

@@ -2,7 +2,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub GETYGOOGLE(ByVal MYURL As String)
-        lblkey1.Text = GOOGLEKEY.Count.ToString
+        Me.Invoke(New MethodInvoker(Sub() lblkey1.Text = GOOGLEKEY.Count.ToString))
         Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Clear()))
         Me.Invoke(New MethodInvoker(Sub() ListView5.View = View.Details))
         Me.Invoke(New MethodInvoker(Sub() ListView5.Activation = ItemActivation.TwoClick))
@@ -79,7 +79,7 @@ Partial Public Class Form1
 
 
             ' Shows how many keywords are done, counted from 1.
-            lblyrank.Text = (i + 1).ToString
+            Me.Invoke(New MethodInvoker(Sub() lblyrank.Text = (i + 1).ToString))
         Next
 
     End Sub

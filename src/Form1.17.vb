@@ -5,7 +5,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub GETGOOGLE(ByVal MYURL As String)
-        lblkey.Text = GOOGLEKEY.Count.ToString
+        Me.Invoke(New MethodInvoker(Sub() lblkey.Text = GOOGLEKEY.Count.ToString))
 
         Me.Invoke(New MethodInvoker(Sub() ListView4.View = View.Details))
         Me.Invoke(New MethodInvoker(Sub() ListView4.Columns.Clear()))
@@ -42,13 +42,13 @@ Partial Public Class Form1
             INSERT_TO_MSN(MSNRANK.Item(i), MSNKEY.Item(i), MYURL)
 
             ' Progress is 1-based, so it reaches the total shown in lblkey on the last keyword.
-            lblrank.Text = (i + 1).ToString
+            Me.Invoke(New MethodInvoker(Sub() lblrank.Text = (i + 1).ToString))
         Next
 
     End Sub
 
     Private Sub FetchGoogleYahooRanks(ByVal MYURL As String)
-        lblkeyGY.Text = GOOGLEKEY.Count.ToString
+        Me.Invoke(New MethodInvoker(Sub() lblkeyGY.Text = GOOGLEKEY.Count.ToString))
 
         Me.Invoke(New MethodInvoker(Sub() ListView6.View = View.Details))
         Me.Invoke(New MethodInvoker(Sub() ListView6.Columns.Clear()))
@@ -98,7 +98,7 @@ Partial Public Class Form1
             INSERT_TO_YAHOO(YAHOORANK.Item(i), YahooKeywords.Item(i), YahooUrls.Item(i))
 
             ' Progress is 1-based, so it reaches the total shown in lblkeyGY on the last keyword.
-            lblrankGY.Text = (i + 1).ToString
+            Me.Invoke(New MethodInvoker(Sub() lblrankGY.Text = (i + 1).ToString))
         Next
 
     End Sub
@@ -193,10 +193,8 @@ Partial Public Class Form1
 
         _yahooCommand.Dispose()
         _yahooCommand.Connection = Conn
-        ' Unlike Google and MSN, Yahoo matches with LIKE '%url%', so any stored Url that contains
-        ' this one counts.
-        _yahooCommand.CommandText = "select count(RANK) from YAHOO where Url like @url and keyword=@keyword"
-        _yahooCommand.Parameters.AddWithValue("@url", "%" & MUREL & "%")
+        _yahooCommand.CommandText = "select count(RANK) from YAHOO where Url=@url and keyword=@keyword"
+        _yahooCommand.Parameters.AddWithValue("@url", MUREL)
         _yahooCommand.Parameters.AddWithValue("@keyword", KEYWORD)
         Dim ll As Integer
         ll = Convert.ToInt32(_yahooCommand.ExecuteScalar)
@@ -204,13 +202,11 @@ Partial Public Class Form1
         If ll <> 0 Then
             _yahooCommand.Dispose()
             _yahooCommand.Connection = Conn
-            _yahooCommand.CommandText = "select RANK from YAHOO where Url like @url and keyword = @keyword"
-            _yahooCommand.Parameters.AddWithValue("@url", "%" & MUREL & "%")
+            _yahooCommand.CommandText = "select RANK from YAHOO where Url=@url and keyword = @keyword"
+            _yahooCommand.Parameters.AddWithValue("@url", MUREL)
             _yahooCommand.Parameters.AddWithValue("@keyword", KEYWORD)
 
             Dim RANK1 As String
-            ' If several rows match the LIKE pattern, ExecuteScalar returns only the first row's
-            ' rank.
             RANK1 = _yahooCommand.ExecuteScalar()
 
             If RANKK = "NC" Or RANK1 = "NC" Then
@@ -232,10 +228,8 @@ Partial Public Class Form1
 
             _yahooCommand.Dispose()
             _yahooCommand.Connection = Conn
-            ' The same LIKE pattern is used here, so every stored Url containing this one is
-            ' deleted for the keyword.
-            _yahooCommand.CommandText = "Delete from YAHOO where Url like @url and keyword = @keyword"
-            _yahooCommand.Parameters.AddWithValue("@url", "%" & MUREL & "%")
+            _yahooCommand.CommandText = "Delete from YAHOO where Url=@url and keyword = @keyword"
+            _yahooCommand.Parameters.AddWithValue("@url", MUREL)
             _yahooCommand.Parameters.AddWithValue("@keyword", KEYWORD)
             _yahooCommand.ExecuteNonQuery()
         Else

@@ -39,10 +39,11 @@ Partial Public Class Form1
         If RESYM = vbNo Then
 
         ElseIf RESYM = vbYes Then
-            ' The thread is aborted before exporting, so the report only covers the rows added so
-            ' far.
+            ' The thread is aborted and ended before exporting, so the report only covers the rows
+            ' added so far.
             If ymthread.ThreadState <> System.Threading.ThreadState.Aborted Then
                 ymthread.Abort()
+                ymthread.Join()
             End If
             ' This passes the index of the last row, which is -1 when no row was added.
             HTMLEXPORTYM(lblym.Text.Trim, ListView7.Items.Count - 1)
@@ -71,7 +72,7 @@ Partial Public Class Form1
     Private Sub GETYAHOOMSN(ByVal MYURL As String)
         Dim I As Integer
         Dim X1, X2 As Integer
-        lblkeyYM.Text = YahooKeywords.Count.ToString
+        Me.Invoke(New MethodInvoker(Sub() lblkeyYM.Text = YahooKeywords.Count.ToString))
         Me.Invoke(New MethodInvoker(Sub() ListView7.View = View.Details))
         ' The columns are cleared first so a repeated run does not append a second set of columns.
         Me.Invoke(New MethodInvoker(Sub() ListView7.Columns.Clear()))
@@ -114,7 +115,7 @@ Partial Public Class Form1
             ' keyword.
             INSERT_TO_YAHOO(YAHOORANK(I), YahooKeywords(I), YahooUrls(I))
             INSERT_TO_MSN(MSNRANK(I), MSNKEY(I), MYURL)
-            lblrankYM.Text = (I + 1).ToString
+            Me.Invoke(New MethodInvoker(Sub() lblrankYM.Text = (I + 1).ToString))
 
 
         Next I

@@ -41,24 +41,24 @@ Partial Public Class Form1
                 ADDARRAYLIST1(TURL(I))
             Else : ADDARRAYLIST(TURL(I))
             End If
-            CurrentUrlLabel.Text = TURL(I).ToString
-            lblrankG.Text = "0"
-            lblkeyG.Text = GOOGLEKEY.Count
+            Me.Invoke(New MethodInvoker(Sub() CurrentUrlLabel.Text = TURL(I).ToString))
+            Me.Invoke(New MethodInvoker(Sub() lblrankG.Text = "0"))
+            Me.Invoke(New MethodInvoker(Sub() lblkeyG.Text = GOOGLEKEY.Count))
             GETGOOGLERANK(TURL(I))
             ' The second argument is the last keyword index: 10 keywords give 9.
             HTMLEXPORTGOOGLE(TURL(I), GOOGLEKEY.Count - 1)
             HTMLEXPORT_ExternalGOOGLE(TURL(I), GOOGLEKEY.Count - 1)
         Next
-        Label65.Text = "Finished"
-        GoogleOnlyActionButton.Text = "Exit"
-        GoogleOnlySecondaryButton.Visible = False
+        Me.Invoke(New MethodInvoker(Sub() Label65.Text = "Finished"))
+        Me.Invoke(New MethodInvoker(Sub() GoogleOnlyActionButton.Text = "Exit"))
+        Me.Invoke(New MethodInvoker(Sub() GoogleOnlySecondaryButton.Visible = False))
         ShellOpen(REPPATH & "\RANKING REPORT")
         Ggthread.Abort()
     End Sub
 #End Region
 #Region " GET GOOGLE RANK "
     Private Sub GETGOOGLERANK(ByVal MYURL As String)
-        lblkeyG.Text = GOOGLEKEY.Count.ToString
+        Me.Invoke(New MethodInvoker(Sub() lblkeyG.Text = GOOGLEKEY.Count.ToString))
         Me.Invoke(New MethodInvoker(Sub() ListView8.View = View.Details))
         ' Columns are cleared first because this runs once per site, and re-adding them would
         ' otherwise stack duplicate columns.
@@ -81,7 +81,7 @@ Partial Public Class Form1
             Me.Invoke(New MethodInvoker(Sub() ListView8.Items.Add(lst)))
             INSERT_TO_GOOGLE(GOOGLERANK(I), GOOGLEKEY(I), MYURL)
             ' Shows how many keywords are done: after the first keyword it reads 1.
-            lblrankG.Text = (I + 1).ToString
+            Me.Invoke(New MethodInvoker(Sub() lblrankG.Text = (I + 1).ToString))
         Next
     End Sub
 #End Region
@@ -118,6 +118,8 @@ Partial Public Class Form1
         ElseIf Resp = MsgBoxResult.Yes Then
             If Not Ggthread.ThreadState = Threading.ThreadState.Aborted Then
                 Ggthread.Abort()
+                ' The worker has ended before the report reads its lists.
+                Ggthread.Join()
             End If
 
             ' After an early stop, only the rows already in the list are reported: 4 finished

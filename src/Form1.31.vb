@@ -45,18 +45,18 @@ Partial Public Class Form1
             Else
                 ADDARRAYLIST(TURL(m))
             End If
-            CurrentUrlLabel3.Text = TURL(m).ToString
-            lblrankY.Text = "0"
-            lblkeyY.Text = YahooKeywords.Count
+            Me.Invoke(New MethodInvoker(Sub() CurrentUrlLabel3.Text = TURL(m).ToString))
+            Me.Invoke(New MethodInvoker(Sub() lblrankY.Text = "0"))
+            Me.Invoke(New MethodInvoker(Sub() lblkeyY.Text = YahooKeywords.Count))
             GETYAHOORANK(TURL(m))
             ' The second argument is the last keyword index, so 10 keywords pass 9.
             HTMLEXPORTYAHOO(TURL(m), YahooKeywords.Count - 1)
             HTMLEXPORT_ExternalYAHOO(TURL(m), YahooKeywords.Count - 1)
 
         Next
-        Label73.Text = "Finished"
-        CloseButton.Text = "Exit"
-        FirstYearButton.Visible = False
+        Me.Invoke(New MethodInvoker(Sub() Label73.Text = "Finished"))
+        Me.Invoke(New MethodInvoker(Sub() CloseButton.Text = "Exit"))
+        Me.Invoke(New MethodInvoker(Sub() FirstYearButton.Visible = False))
 
         ShellOpen(REPPATH & "\" & "RANKING REPORT")
         Yythread.Abort()
@@ -66,7 +66,7 @@ Partial Public Class Form1
     ''' Adds one list row and one stored record per keyword, in keyword order.
     ''' </summary>
     Private Sub GETYAHOORANK(ByVal MYURL As String)
-        lblkeyY.Text = YahooKeywords.Count.ToString
+        Me.Invoke(New MethodInvoker(Sub() lblkeyY.Text = YahooKeywords.Count.ToString))
         Me.Invoke(New MethodInvoker(Sub() ListView9.View = View.Details))
         Me.Invoke(New MethodInvoker(Sub() ListView9.Columns.Clear()))
         Me.Invoke(New MethodInvoker(Sub() ListView9.Activation = ItemActivation.TwoClick))
@@ -95,7 +95,7 @@ Partial Public Class Form1
             lvi.SubItems.Add(lvis5)
             Me.Invoke(New MethodInvoker(Sub() ListView9.Items.Add(lvi)))
             INSERT_TO_YAHOO(YAHOORANK(i), YahooKeywords(i), YahooUrls(i))
-            lblrankY.Text = (i + 1).ToString
+            Me.Invoke(New MethodInvoker(Sub() lblrankY.Text = (i + 1).ToString))
 
         Next
     End Sub
@@ -128,7 +128,8 @@ Partial Public Class Form1
             Return
         ElseIf msg = MsgBoxResult.Yes Then
             If Yythread.ThreadState <> System.Threading.ThreadState.Aborted Then Yythread.Abort()
-
+            ' The worker has ended before the report reads its lists.
+            Yythread.Join()
 
             ' The stopped report covers only keywords already listed. With 4 rows shown, the last
             ' index passed is 3.

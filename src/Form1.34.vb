@@ -47,24 +47,24 @@ Partial Public Class Form1
             Else
                 ADDARRAYLIST(TURL.Item(i))
             End If
-            CurrentUrlLabel2.Text = TURL.Item(i).ToString
-            lblrankM.Text = "0"
-            lblkeyM.Text = MSNKEY.Count
+            Me.Invoke(New MethodInvoker(Sub() CurrentUrlLabel2.Text = TURL.Item(i).ToString))
+            Me.Invoke(New MethodInvoker(Sub() lblrankM.Text = "0"))
+            Me.Invoke(New MethodInvoker(Sub() lblkeyM.Text = MSNKEY.Count))
             GETMSNRANK(TURL.Item(i))
             ' The last index is the count minus one. For example, 10 keywords gives 9.
             HTMLEXPORTMSN(TURL.Item(i), MSNKEY.Count - 1)
             HTMLEXPORT_ExternalMSN(TURL.Item(i), MSNKEY.Count - 1)
 
         Next
-        Label81.Text = "Finished"
-        MonthButton.Text = "Exit"
-        FirstMonthButton.Visible = False
+        Me.Invoke(New MethodInvoker(Sub() Label81.Text = "Finished"))
+        Me.Invoke(New MethodInvoker(Sub() MonthButton.Text = "Exit"))
+        Me.Invoke(New MethodInvoker(Sub() FirstMonthButton.Visible = False))
         ShellOpen(REPPATH & "\RANKING REPORT")
         Mmthread.Abort()
     End Sub
 
     Private Sub GETMSNRANK(ByVal MYURL As String)
-        lblkeyM.Text = MSNKEY.Count.ToString
+        Me.Invoke(New MethodInvoker(Sub() lblkeyM.Text = MSNKEY.Count.ToString))
         Me.Invoke(New MethodInvoker(Sub() ListView10.View = View.Details))
         ' Columns are cleared first, so running once per URL does not add the two columns again.
         Me.Invoke(New MethodInvoker(Sub() ListView10.Columns.Clear()))
@@ -87,7 +87,7 @@ Partial Public Class Form1
             ' keywords.
             INSERT_TO_MSN(MSNRANK.Item(I2), MSNKEY.Item(I2), MYURL)
             ' Shows completed keywords, counting from 1: after the first keyword it reads 1.
-            lblrankM.Text = (I2 + 1).ToString
+            Me.Invoke(New MethodInvoker(Sub() lblrankM.Text = (I2 + 1).ToString))
         Next
     End Sub
 #End Region
@@ -130,6 +130,8 @@ Partial Public Class Form1
             If Mmthread.ThreadState = System.Threading.ThreadState.Aborted Then
             Else
                 Mmthread.Abort()
+                ' The worker has ended before the report reads its lists.
+                Mmthread.Join()
             End If
 
             ' Only the rows already shown go into the report. For example, 5 rows gives a last

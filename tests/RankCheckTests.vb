@@ -28,6 +28,7 @@ Public Class RankCheckTests
         IO.Directory.Delete(report, True)
         IO.File.Delete(opened)
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy(Environment.GetEnvironmentVariable("http_proxy"))
+        Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 
     ''' <summary>
@@ -144,6 +145,8 @@ Public Class RankCheckTests
     <InlineData("YM", "alpha 3 3 beta 12 12 gamma - -", "xls")>
     <InlineData("GYM", "alpha 3 3 3 beta 12 12 12 gamma - - -", "htm")>
     Public Sub CheckRanksShowsAndReportsEachRank(ByVal engines As String, ByVal ranks As String, ByVal ext As String)
+        ' The worker changes the panel's labels and buttons on the window's thread.
+        Control.CheckForIllegalCrossThreadCalls = True
         Using f As Form1 = Open(Site & "=alpha,beta,gamma")
             Dim format As RadioButton = If(ext = "doc", f.RadioButton3, If(ext = "xls", f.RadioButton2, f.RadioButton1))
             Check(f, engines, 2, format, detailed:=(ext = "doc"))
@@ -180,6 +183,21 @@ Public Class RankCheckTests
         Assert.Equal({Site & "/beta.html", Site}, GURL.Cast(Of String))
         ' MSN cuts the found link at its host.
         Assert.Equal({Site, Site}, MURL.Cast(Of String))
+    End Sub
+
+    ''' <summary>
+    ''' A keyword with "&" is searched as typed, and a short bare domain (as Edit Project stores
+    ''' it) is ranked: the site's page has all three words, the other page only "fish".
+    ''' </summary>
+    <Fact>
+    Public Sub AKeywordIsSearchedAsTypedForAShortDomain()
+        IO.File.WriteAllLines(pagesFile, {"http://www.other1.org/fish" & vbTab & "Fish" & vbTab & "Fresh fish", "http://ab.com/chips.html" & vbTab & "Fish & chips" & vbTab & "Our fish and chips"})
+        TPAGES = 1
+        GOOGLERANK.Clear() : YAHOORANK.Clear() : MSNRANK.Clear()
+        Call New RankingLib.GoogleRankChecker().CALL_GOOGLE("fish & chips", "ab.com")
+        Call New RankingLib.YahooRanker().CALL_YAHOO("fish & chips", "ab.com")
+        Call New RankingLib.MsnRanker().CALL_MSN("fish & chips", "ab.com")
+        Assert.Equal({"1", "1", "1"}, {GOOGLERANK(0), YAHOORANK(0), MSNRANK(0)})
     End Sub
 
     <Fact>
@@ -260,6 +278,24 @@ Public Class RankCheckTests
             Assert.Contains("alpha 3 3 beta 12 12 Clear", ReportText("Internal", "mysite.doc"))
             Assert.Contains("alpha 6 6 beta 5 5 gamma 5 5 Clear", ReportText("External", "other5.doc"))
             Assert.Equal({"mysite.doc", "other5.doc"}, IO.Directory.GetFiles(IO.Path.Combine(report, "RANKING REPORT", "Internal")).Select(Function(p) IO.Path.GetFileName(p)).OrderBy(Function(n) n))
+        End Using
+    End Sub
+
+    ''' <summary>A Yahoo check keeps the rows of a URL that holds the checked one.</summary>
+    <Fact>
+    Public Sub AutoStartKeepsTheYahooRowsOfEachUrl()
+        Using f As Form1 = Open(Site & "/shop=alpha", Site & "=alpha"), w As New ModalWatcher
+            f.btnckrank.PerformClick()
+            f.chkgoogle.Checked = False
+            f.YahooCheck.Checked = True
+            f.ComboBox2.Text = "2"
+            f.btnchkauto.PerformClick()
+            f.CheckBox1.Checked = True
+            f.btnokauto.PerformClick()
+            Browse(f, f.Button10, report)
+            f.Button7.PerformClick()
+            Until(Function() f.Label73.Text = "Finished")
+            Assert.Equal({Site, Site & "/shop"}, Stored("Yahoo").OrderBy(Function(u) u))
         End Using
     End Sub
 

@@ -27,8 +27,9 @@ Public Class GoogleRankChecker
         ' the position within a page.
         GOOGLE_COUNTER = 0
 
-        ' Spaces become "+" so the keyword fits in the query string.
-        KEYWORD = KEYWORD.Replace(" ", "+")
+        ' Encoded for the query string: a space becomes "+", and "&", "#", "+" or a non-ASCII
+        ' letter becomes %xx.
+        KEYWORD = System.Net.WebUtility.UrlEncode(KEYWORD)
 
         GOOGLE_URL = "http://www.google.com/search?sourceid=navclient&ie=UTF-8&rls=GGLG,GGLG:2006-20,GGLG:en&q=" & KEYWORD
 
@@ -82,12 +83,15 @@ Public Class GoogleRankChecker
 RetryRequest:
         Try
             web = System.Net.WebRequest.Create(GOOGLE_URL)
-            Dim response As System.Net.WebResponse = web.GetResponse()
-            reading = New System.IO.StreamReader(response.GetResponseStream(), System.Text.Encoding.ASCII)
+            Using response As System.Net.WebResponse = web.GetResponse()
+                reading = New System.IO.StreamReader(response.GetResponseStream(), System.Text.Encoding.ASCII)
 
-            STR = reading.ReadToEnd
-            response.Close()
+                STR = reading.ReadToEnd
+                reading.Close()
+            End Using
         Catch ex As System.Net.WebException
+            ' An error page holds its connection until it is closed.
+            If ex.Response IsNot Nothing Then ex.Response.Close()
             RANK_COUNTER = RANK_COUNTER + 1
             If RANK_COUNTER >= 3 Then
                 GURL.Add(URL)
@@ -141,7 +145,7 @@ RetryRequest:
                 GGL = GGL.Replace(Chr(34), "")
                 chck = GGL
                 Dim findex As Integer
-                findex = URL.IndexOf("/", 8)
+                findex = URL.IndexOf("/", Math.Min(8, URL.Length))
                 If findex = -1 Then
                     url1 = URL
                 Else

@@ -45,7 +45,7 @@ Public Class MsnRanker
         MSN_RANKCOUNTER = 0
         MSN_COUNT = 1
 
-        KEYWORD = KEYWORD.Replace(" ", "+")
+        KEYWORD = WebUtility.UrlEncode(KEYWORD)
 
         MSN_URL = "http://search.msn.com/results.aspx?q=" & KEYWORD & "&autoredir=0&FORM=OPTOUT"
 
@@ -94,14 +94,17 @@ Retry:
         Try
             Dim MSN As System.Net.WebRequest
             MSN = System.Net.WebRequest.Create(MSN_URL)
-            Dim MSNResp As WebResponse = MSN.GetResponse
+            Using MSNResp As WebResponse = MSN.GetResponse
 
-            Dim sr As StreamReader
-            sr = New StreamReader(MSNResp.GetResponseStream, System.Text.Encoding.ASCII)
+                Dim sr As StreamReader
+                sr = New StreamReader(MSNResp.GetResponseStream, System.Text.Encoding.ASCII)
 
-            rtn_MSN = sr.ReadToEnd
-            MSNResp.Close()
+                rtn_MSN = sr.ReadToEnd
+                sr.Close()
+            End Using
         Catch ex As Exception
+            ' An error page holds its connection until it is closed.
+            If TypeOf ex Is WebException AndAlso CType(ex, WebException).Response IsNot Nothing Then CType(ex, WebException).Response.Close()
 
             COUNTER = COUNTER + 1
 
@@ -154,7 +157,7 @@ Retry:
 
                 Dim ERRORCHECKURL As String = rtn_url
 
-                Dim Slash As Integer = URL.IndexOf("/", 8)
+                Dim Slash As Integer = URL.IndexOf("/", Math.Min(8, URL.Length))
                 If Slash = -1 Then
                     NURL = URL
                 Else

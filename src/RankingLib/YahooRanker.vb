@@ -46,7 +46,7 @@ Public Class YahooRanker
         ' Reset only here, so the rank counts results across all pages for this keyword.
         YAHOO_COUNTER = 0
 
-        KEYWORD = KEYWORD.Replace(" ", "+")
+        KEYWORD = WebUtility.UrlEncode(KEYWORD)
 
         YAHOO_URL = "http://search.yahoo.com/search?p=" & KEYWORD & "&fr=FP-tab-web-t&toggle=1&cop=&ei=UTF-8"
         YAHOO_PAGE = YAHOO_COUNT
@@ -98,14 +98,17 @@ Retry:
             Dim yahoo As System.Net.WebRequest
             yahoo = System.Net.WebRequest.Create(YAHOO_URL)
 
-            Dim yahooResp As WebResponse = yahoo.GetResponse
+            Using yahooResp As WebResponse = yahoo.GetResponse
 
-            Dim sr As StreamReader
-            sr = New StreamReader(yahooResp.GetResponseStream, System.Text.Encoding.ASCII)
+                Dim sr As StreamReader
+                sr = New StreamReader(yahooResp.GetResponseStream, System.Text.Encoding.ASCII)
 
-            rtn_yahoo1 = sr.ReadToEnd
-            yahooResp.Close()
+                rtn_yahoo1 = sr.ReadToEnd
+                sr.Close()
+            End Using
         Catch ex As Exception
+            ' An error page holds its connection until it is closed.
+            If TypeOf ex Is WebException AndAlso CType(ex, WebException).Response IsNot Nothing Then CType(ex, WebException).Response.Close()
 
             ' Three attempts in all; after the third failure -5 is returned, which also ends
             ' paging.
@@ -150,7 +153,7 @@ Retry:
                 Dim ERRORCHECKURL As String = rtn_url
 
                 Dim NURL As String
-                Dim Slash As Integer = URL.Trim.IndexOf("/", 8)
+                Dim Slash As Integer = URL.Trim.IndexOf("/", Math.Min(8, URL.Trim.Length))
                 If Slash = -1 Then
                     NURL = URL.Trim
                 Else
