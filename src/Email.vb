@@ -48,73 +48,86 @@ Public Class Email
     ''' otherwise both buttons would stay disabled.
     ''' </summary>
     Private Sub ResetWaitState()
-        Label2.Visible = False
-        PictureBox1.Visible = False
-        Button1.Enabled = True
-        Button5.Enabled = True
+        OnFormThread(Sub() Label2.Visible = False)
+        OnFormThread(Sub() PictureBox1.Visible = False)
+        OnFormThread(Sub() Button1.Enabled = True)
+        OnFormThread(Sub() Button5.Enabled = True)
     End Sub
+    ''' <summary>
+    ''' Changes the form's controls, or shows a message over them, on the form's own thread, as
+    ''' CLICKK runs on a worker thread; once the window is closed it has no thread to ask, and the
+    ''' change is made here.
+    ''' </summary>
+    Private Sub OnFormThread(ByVal change As MethodInvoker)
+        If IsHandleCreated Then Me.Invoke(change) Else change()
+    End Sub
+    ''' <summary>Reads a box's text on the form's own thread, as OnFormThread changes one.</summary>
+    Private Function FormText(ByVal box As TextBox) As String
+        If IsHandleCreated Then Return CStr(Me.Invoke(New Func(Of String)(Function() box.Text)))
+        Return box.Text
+    End Function
     ''' <summary>
     ''' Checks run in form order: your name, your e-mail, friend's name, friend's e-mail. The first
     ''' failure shows a message, focuses that box and stops, so the network is only contacted once
     ''' all four pass.
     ''' </summary>
     Private Sub CLICKK()
-        If txtyname.Text = "" Then
-            MsgBox("Please Enter your  Name", MsgBoxStyle.OkOnly, "Seo Scores Version 1.1")
-            txtyname.Focus()
+        If FormText(txtyname) = "" Then
+            OnFormThread(Sub() MsgBox("Please Enter your  Name", MsgBoxStyle.OkOnly, "Seo Scores Version 1.1"))
+            OnFormThread(Sub() txtyname.Focus())
             ResetWaitState()
             Exit Sub
         End If
-        If txtyemail.Text = "" Then
-            MsgBox("Please Enter your 'Email Address'", MsgBoxStyle.Information, "Seo Scores Version 1.1")
-            txtyemail.Focus()
+        If FormText(txtyemail) = "" Then
+            OnFormThread(Sub() MsgBox("Please Enter your 'Email Address'", MsgBoxStyle.Information, "Seo Scores Version 1.1"))
+            OnFormThread(Sub() txtyemail.Focus())
             ResetWaitState()
             Exit Sub
         End If
         ' An address that fails the pattern is cleared, unlike an empty box, so the user retypes
         ' it from scratch.
-        If Not IsValidEmail(txtyemail.Text) Then
-            MsgBox("Please Enter Correct 'Email Address'", MsgBoxStyle.Information, "Seo Scores Version 1.1")
-            txtyemail.Text = ""
-            txtyemail.Focus()
+        If Not IsValidEmail(FormText(txtyemail)) Then
+            OnFormThread(Sub() MsgBox("Please Enter Correct 'Email Address'", MsgBoxStyle.Information, "Seo Scores Version 1.1"))
+            OnFormThread(Sub() txtyemail.Text = "")
+            OnFormThread(Sub() txtyemail.Focus())
             ResetWaitState()
             Exit Sub
         End If
 
-        If txtmainname.Text = "" Then
-            MsgBox("Please Enter Name", MsgBoxStyle.OkOnly, "Seo Scores Version 1.1")
-            txtmainname.Focus()
+        If FormText(txtmainname) = "" Then
+            OnFormThread(Sub() MsgBox("Please Enter Name", MsgBoxStyle.OkOnly, "Seo Scores Version 1.1"))
+            OnFormThread(Sub() txtmainname.Focus())
             ResetWaitState()
             Exit Sub
         End If
-        If txtmainemail.Text = "" Then
-            MsgBox("Please Enter 'Email Address'", MsgBoxStyle.Information, "Seo Scores Version 1.1")
-            txtmainemail.Focus()
+        If FormText(txtmainemail) = "" Then
+            OnFormThread(Sub() MsgBox("Please Enter 'Email Address'", MsgBoxStyle.Information, "Seo Scores Version 1.1"))
+            OnFormThread(Sub() txtmainemail.Focus())
             ResetWaitState()
             Exit Sub
         End If
-        If Not IsValidEmail(txtmainemail.Text) Then
-            MsgBox("Please Enter Correct 'Email Address'", MsgBoxStyle.Information, "Seo Scores Version 1.1")
-            txtmainemail.Clear()
-            txtmainemail.Focus()
+        If Not IsValidEmail(FormText(txtmainemail)) Then
+            OnFormThread(Sub() MsgBox("Please Enter Correct 'Email Address'", MsgBoxStyle.Information, "Seo Scores Version 1.1"))
+            OnFormThread(Sub() txtmainemail.Clear())
+            OnFormThread(Sub() txtmainemail.Focus())
             ResetWaitState()
             Exit Sub
         End If
         Web_Request()
 
         If Not net_status Then
-            MsgBox("You should be connected to internet before submitting the form", MsgBoxStyle.OkOnly, "Seo Scores Version 1.1")
-            Label2.Visible = False
-            PictureBox1.Visible = False
-            Button1.Enabled = True
-            Button5.Enabled = True
+            OnFormThread(Sub() MsgBox("You should be connected to internet before submitting the form", MsgBoxStyle.OkOnly, "Seo Scores Version 1.1"))
+            OnFormThread(Sub() Label2.Visible = False)
+            OnFormThread(Sub() PictureBox1.Visible = False)
+            OnFormThread(Sub() Button1.Enabled = True)
+            OnFormThread(Sub() Button5.Enabled = True)
             If Not th Is Nothing Then th.Abort()
             Return
         Else
             ' Only the sender's name is trimmed before it goes into the From header and the body;
             ' the friend's name is kept as typed.
-            yname = txtyname.Text.Trim
-            mainformname = txtmainname.Text
+            yname = FormText(txtyname).Trim
+            mainformname = FormText(txtmainname)
             SendMailOneAttachment()
         End If
 
@@ -132,14 +145,14 @@ Public Class Email
             msg = New MailMessage
             With msg
                 ' A value of "1" selects basic authentication with the user name and password
-                ' below.
+                ' of the MailUserName and MailPassword settings.
                 .Fields.Add("http://schemas.microsoft.com/cdo/configuration/smtpauthenticate", "1")
-                .Fields.Add("http://schemas.microsoft.com/cdo/configuration/sendusername", "sender@mailhost.example")
-                .Fields.Add("http://schemas.microsoft.com/cdo/configuration/sendpassword", "YOUR_SMTP_PASSWORD")
+                .Fields.Add("http://schemas.microsoft.com/cdo/configuration/sendusername", System.Configuration.ConfigurationManager.AppSettings("MailUserName"))
+                .Fields.Add("http://schemas.microsoft.com/cdo/configuration/sendpassword", System.Configuration.ConfigurationManager.AppSettings("MailPassword"))
                 .Fields.Add("http://schemas.microsoft.com/cdo/configuration/smtpserverport", 25)
                 .Fields.Add("http://schemas.microsoft.com/cdo/configuration/smtpusessl", False)
                 .Fields.Add("http://schemas.microsoft.com/cdo/configuration/smtpconnectiontimeout", 60)
-                .To = txtmainemail.Text
+                .To = FormText(txtmainemail)
                 .From = yname + "<info@rankingproduct.example>"
                 .Subject = "Free Seo Scores software for you"
                 .Body = "<style type=text/css><!--.style1 {font-family: Arial, Helvetica, sans-serif;font-size: 12px;color: #000033;}--></style><p class=style1> Hi!!  " & yname & " has invited you to download this software and try it for free.<br><br>To accept this invitation and and download the software please click on the following link:<br><br><a href=http://www.rankingproduct.example/download/><a href=http://www.rankingproduct.example/download/>http://www.rankingproduct.example/download/</a><br><br>If you haven't already heard about SeoScores, it's new ranking search based software service that offers:<br><br>- Check Ranking of various sites for different keywords on all search engines Yahoo, MSN and Google simultaneously.<br> - You can enter same keywords for different Sites.<br> - SEO Scores Report shows the comparison among previous and latest report.<br> - Compatible with Yahoo, MSN and Google Searching techniques.<br> - SEO Scores provides auto start facility that enables you to select more than one site, one after another in just one Go.<br> - Easy Export/Import Database facility.</p><p class=style1>To learn more about SeoScores and its functionality, visit:<a href=http://www.rankingproduct.example/>http://www.rankingproduct.example/</a></p><p class=style1>And, to see how easy it can be to switch to a new Ranking Software services,check out our support guide: <br><br><a href=http://www.rankingproduct.example/support.htm>http://www.rankingproduct.example/support.htm</a></p><p class=style1>We're still working every day to improve this software, so we might ask for your comments and suggestions periodically.  We hope you'll like SeoScores.We do.  And, it's only going to get better and better.</p><p class=style1>Thanks,</p><p class=style1>The SeoScores Team</p><p class=style1>&nbsp;</p><p class=style1>(If clicking the URLs in this message does not work, copy and paste them into the address bar of your browser).</pre></p>"
@@ -149,20 +162,22 @@ Public Class Email
             SmtpMail.Send(msg)
             ' The friend's boxes are cleared only after Send returns, so a failed send leaves them
             ' filled for a retry.
-            txtmainname.Text = ""
-            txtmainemail.Text = ""
-            Label2.Visible = False
-            PictureBox1.Visible = False
-            Me.Close()
+            OnFormThread(Sub() txtmainname.Text = "")
+            OnFormThread(Sub() txtmainemail.Text = "")
+            OnFormThread(Sub() Label2.Visible = False)
+            OnFormThread(Sub() PictureBox1.Visible = False)
+            OnFormThread(Sub() Me.Close())
+            ' The confirmation runs its own modal loop on this thread: the form just closed may
+            ' have no window left to run it on.
             Dim proj As New Emil
             proj.ShowDialog()
         Catch
-            MsgBox("Please Check the connection", MsgBoxStyle.Critical, "Seo Scores v1.1")
-            MsgBox("Message Not Sent", MsgBoxStyle.Information, "SEO Scores v1.1")
-            Label2.Visible = False
-            PictureBox1.Visible = False
-            Button1.Enabled = True
-            Button5.Enabled = True
+            OnFormThread(Sub() MsgBox("Please Check the connection", MsgBoxStyle.Critical, "Seo Scores v1.1"))
+            OnFormThread(Sub() MsgBox("Message Not Sent", MsgBoxStyle.Information, "SEO Scores v1.1"))
+            OnFormThread(Sub() Label2.Visible = False)
+            OnFormThread(Sub() PictureBox1.Visible = False)
+            OnFormThread(Sub() Button1.Enabled = True)
+            OnFormThread(Sub() Button5.Enabled = True)
             If Not th Is Nothing Then th.Abort()
         End Try
     End Sub
@@ -200,8 +215,8 @@ Public Class Email
 
     Private Sub txtmainemail_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtmainemail.KeyDown
         ' Key code 13 is Enter. This path calls CLICKK directly without disabling Submit or
-        ' Cancel.
-        If e.KeyValue = 13 Then
+        ' Cancel; while a Submit-started send runs (Submit disabled) Enter does nothing.
+        If e.KeyValue = 13 AndAlso Button5.Enabled Then
             Label2.Visible = True
             Call CLICKK()
             Label2.Visible = False

@@ -100,9 +100,10 @@ Partial Public Class Form1
         ' ExecuteScalar yields only the first column of the first row, so only one row of the
         ' version table is ever compared.
         i = CStr(cmd.ExecuteScalar)
+        conn.Close()
         ' The installed version comes from the Version value under
-        ' HKLM\SOFTWARE\Microsoft\RenvaTro, opened writable although it is only read.
-        j = CStr(Registry.LocalMachine.OpenSubKey("SOFTWARE", True).OpenSubKey("Microsoft", True).OpenSubKey("RenvaTro", True).GetValue("Version"))
+        ' HKLM\SOFTWARE\Microsoft\RenvaTro, opened read-only as it is only read.
+        j = CStr(Registry.LocalMachine.OpenSubKey("SOFTWARE").OpenSubKey("Microsoft").OpenSubKey("RenvaTro").GetValue("Version"))
 
         ' Any mismatch between the two strings counts as an update, so a remote version lower than
         ' the installed one also offers the download.

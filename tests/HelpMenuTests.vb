@@ -15,10 +15,24 @@ Public Class HelpMenuTests
         Return mail
     End Function
 
-    ''' <summary>Types the four boxes, clicks Submit and waits until the worker thread is done.</summary>
+    ''' <summary>
+    ''' Types the four boxes, clicks Submit and waits until the worker thread is done. The boxes,
+    ''' the wait indicator, the buttons and the window must change on the window's own thread.
+    ''' </summary>
     Private Shared Function Submit(ByVal mail As Email, ByVal w As ModalWatcher, ByVal ParamArray boxes() As String) As Email
         mail.txtyname.Text = boxes(0) : mail.txtyemail.Text = boxes(1)
         mail.txtmainname.Text = boxes(2) : mail.txtmainemail.Text = boxes(3)
+        Dim ui As Threading.Thread = Threading.Thread.CurrentThread, offThread As New List(Of String)
+        Dim watch As Action(Of String) = Sub(change) If Threading.Thread.CurrentThread IsNot ui Then offThread.Add(change)
+        For Each c As Control In {mail.txtyname, mail.txtyemail, mail.txtmainname, mail.txtmainemail}
+            AddHandler c.TextChanged, Sub() watch(c.Name & ".Text")
+            AddHandler c.GotFocus, Sub() watch(c.Name & ".Focus")
+        Next
+        For Each c As Control In {mail.Label2, mail.PictureBox1, mail.Button1, mail.Button5}
+            AddHandler c.VisibleChanged, Sub() watch(c.Name & ".Visible")
+            AddHandler c.EnabledChanged, Sub() watch(c.Name & ".Enabled")
+        Next
+        AddHandler mail.FormClosed, Sub() watch("Close")
         mail.Button5.PerformClick()
         Dim th As Threading.Thread = CType(GetType(Email).GetField("th", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(mail), Threading.Thread)
         Dim until As Date = Now.AddSeconds(60)
@@ -27,6 +41,7 @@ Public Class HelpMenuTests
             Threading.Thread.Sleep(20)
         Loop
         Application.DoEvents()
+        Assert.Empty(offThread)
         Return mail
     End Function
 
