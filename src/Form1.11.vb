@@ -63,6 +63,8 @@ Partial Public Class Form1
                 ' Empty cells are skipped, so columns of unequal length import cleanly.
                 If Not IsDBNull(mydb.Tables(0).Rows(s)(i)) Then
                     strurl = mydb.Tables(0).Columns(i).ToString
+                    ' A secure address is stored as its http form.
+                    If strurl.StartsWith("https://") Then strurl = strurl.Substring(8)
                     If Not strurl.StartsWith("http://") Then strurl = "http://" + strurl
                     strurl = strurl.Replace("#", ".")
                     strurl = RemoveQuote(strurl)
@@ -446,8 +448,9 @@ Partial Public Class Form1
         count = cmd.ExecuteScalar
         If count <> 0 Then
             ' A match is allowed when the text equals the keyword being edited, so saving it
-            ' unchanged is not rejected.
-            If kw = COMPARE_KEY Then
+            ' unchanged is not rejected. kw has its quotes doubled, so it is compared with the
+            ' keyword quoted the same way.
+            If kw = RemoveQuote(COMPARE_KEY) Then
             Else
                 MsgBox("This Keyword already exists with this Url.", MsgBoxStyle.Information, "SEO Scores")
                 Exit Sub
@@ -473,8 +476,9 @@ Partial Public Class Form1
         _dataAdapter.SelectCommand = cmd
         mydb.Reset()
         _dataAdapter.Fill(mydb)
-        If mydb.Tables(0).Rows.Count = 0 Then Exit Sub
+        ' Cleared before the empty test, so a URL with no keywords shows none.
         listBox2.Items.Clear()
+        If mydb.Tables(0).Rows.Count = 0 Then Exit Sub
         For i = 0 To mydb.Tables(0).Rows.Count - 1
             listBox2.Items.Add(mydb.Tables(0).Rows(i).Item(0))
         Next

@@ -17,6 +17,8 @@ Partial Public Class Form1
     Function check(ByVal url As String) As Boolean
 
         url = RemoveQuote(url)
+        ' A secure address is looked up as its http form.
+        If url.StartsWith("https://") Then url = "http://" + url.Substring(8)
         If url.StartsWith("http://") Then url = url.Replace("http://", "")
         If url.StartsWith("www.") Then
             url = url.Replace("www.", "")
@@ -228,6 +230,14 @@ Partial Public Class Form1
         cmd.Parameters.AddWithValue("@Url", U)
         cmd.ExecuteNonQuery()
         cmd.Parameters.Clear()
+        ' The URL's stored results in the Google, YAHOO and MSN tables are renamed with it.
+        For Each table As String In New String() {"Google", "YAHOO", "MSN"}
+            cmd.CommandText = "Update " & table & " set Url=? where Url=?"
+            cmd.Parameters.AddWithValue("@NewUrl", txturled.Text)
+            cmd.Parameters.AddWithValue("@Url", U)
+            cmd.ExecuteNonQuery()
+            cmd.Parameters.Clear()
+        Next
         listBox1.Items.Clear()
         LoadData()
         pnlurledit.Hide()

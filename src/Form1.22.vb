@@ -239,6 +239,8 @@ Partial Public Class Form1
     End Sub
     Private Sub BROWSEEXCEL()
         pnlbrowse.Hide()
+        ' Cleared first, since a cancelled dialog keeps the file name of the previous pick.
+        OpenFileDialog2.FileName = ""
         OpenFileDialog2.ShowDialog()
         ' fname is a form field, so the chosen path is still set after this method returns.
         fname = OpenFileDialog2.FileName
@@ -327,6 +329,8 @@ Partial Public Class Form1
         url = RemoveQuote(url)
 
         url = url.ToLower()
+        ' A secure address is stored as its http form.
+        If url.StartsWith("https://") Then url = "http://" & url.Substring(8)
         If url.StartsWith("http://www.") Then
             url = url.Replace("http://www.", "")
         ElseIf url.StartsWith("www.") Then
@@ -344,8 +348,8 @@ Partial Public Class Form1
 
     End Function
     ''' <summary>
-    ''' Adds one row per pair of address and keyword. For example, 3 addresses and 2 keywords make 6
-    ''' calls to insert_values.
+    ''' Adds one row per pair of address and non-blank keyword. For example, 3 addresses and 2
+    ''' keywords make 6 calls to insert_values.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim KeyWords() As String
@@ -383,7 +387,7 @@ Partial Public Class Form1
                     url1 = urls1(k)
                     url1 = ReturnURL(url1)
                     keyword = KeyWords(j).Trim
-                    insert_values(url1.Trim, keyword)
+                    If keyword <> "" Then insert_values(url1.Trim, keyword)
                 Next
             Next
 
@@ -405,7 +409,7 @@ Partial Public Class Form1
                     tempkeyword = KeyWords(j)
                     tempkeyword = tempkeyword.Trim
 
-                    insert_values(tempurl.Trim(), tempkeyword)
+                    If tempkeyword <> "" Then insert_values(tempurl.Trim(), tempkeyword)
 
 
                 Next
@@ -413,7 +417,7 @@ Partial Public Class Form1
         End If
 
         ' This check comes after the insert loops, so it only decides whether the list is reloaded
-        ' and the panel closed.
+        ' and the panel closed. An empty box inserted nothing, because blank keywords are skipped.
         If Trim(KeyTextBox.Text) = "" Then
             MsgBox("You must enter some keywords to add url", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "SEO Scores")
             Exit Sub
@@ -511,6 +515,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        ' Cleared first, since a cancelled dialog keeps the file name of the previous pick.
+        OpenFileDialog3.FileName = ""
         OpenFileDialog3.ShowDialog()
         If OpenFileDialog3.FileName = "" Then
             Exit Sub
@@ -526,20 +532,25 @@ Partial Public Class Form1
             txtpathDB.Focus()
             Exit Sub
         End If
-        ' The chosen file replaces Ranking.mdb outright, overwriting the existing database.
-        IO.File.Copy(txtpathDB.Text, DBPATH & "\Ranking.mdb", True)
+        ' Jet locks the open database file, so an open connection is closed for the copy and then
+        ' reopened, even when the copy fails, so later queries read the restored file. A closed
+        ' connection is left as it is.
+        Dim reopen As Boolean = Conn.State = ConnectionState.Open
+        If reopen Then Conn.Close()
+        Try
+            ' The chosen file replaces Ranking.mdb outright, overwriting the existing database.
+            IO.File.Copy(txtpathDB.Text, DBPATH & "\Ranking.mdb", True)
+        Finally
+            If reopen Then
+                ' The Jet 4.0 OLE DB provider opens the .mdb file.
+                Conn.ConnectionString = "Provider=Microsoft.Jet.OleDB.4.0; Data Source=" & DBPATH & "\Ranking.mdb"
+                Conn.Open()
+            End If
+        End Try
         Panel7.Hide()
         Me.Location = New System.Drawing.Point(400, 190)
         Me.Size = New System.Drawing.Size(224, 445)
         MsgBox("DataBase Imported", MsgBoxStyle.OkOnly, "SEO Scores")
-        ' An open connection is closed and reopened so later queries read the restored file. A
-        ' closed connection is left as it is.
-        If Conn.State = ConnectionState.Open Then
-            Conn.Close()
-            ' The Jet 4.0 OLE DB provider opens the .mdb file.
-            Conn.ConnectionString = "Provider=Microsoft.Jet.OleDB.4.0; Data Source=" & DBPATH & "\Ranking.mdb"
-            Conn.Open()
-        End If
         BUTTONVISIBLETRUE()
     End Sub
 

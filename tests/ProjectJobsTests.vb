@@ -79,7 +79,8 @@ Public Class ProjectJobsTests
             AddProject(f, "www.third.net", "men's shoes")
             f.listBox1.SelectedItem = "http://www.third.net"
             Assert.Equal({"men's shoes"}, Items(f.listBox2))
-            Assert.Equal({"http://www.example.com", "http://www.second.org", "http://www.third.net"}, Items(f.listBox1))
+            AddProject(f, "https://www.fourth.com", "seo")
+            Assert.Equal({"http://www.example.com", "http://www.fourth.com", "http://www.second.org", "http://www.third.net"}, Items(f.listBox1))
             Assert.Empty(w.Texts)
         End Using
     End Sub
@@ -90,14 +91,14 @@ Public Class ProjectJobsTests
         Using f As Form1 = OpenMainWindow(folder), w As New ModalWatcher
             AddProject(f, "example.com", "seo")
             ' Any spelling of a stored URL is refused at Next, and the keyword step does not open.
-            For Each url As String In {"http://www.example.com", "www.example.com", "example.com"}
+            For Each url As String In {"http://www.example.com", "www.example.com", "example.com", "https://www.example.com"}
                 f.btnurladd.PerformClick()
                 f.txturl1.Text = url
                 f.btnurl.PerformClick()
                 Assert.False(f.txtkeyword.Visible)
             Next
             AddProject(f, "empty.com", "  ")
-            Assert.Equal({"This url already Exists", "This url already Exists", "This url already Exists", "You must enter some keywords to add url"}, w.Texts)
+            Assert.Equal({"This url already Exists", "This url already Exists", "This url already Exists", "This url already Exists", "You must enter some keywords to add url"}, w.Texts)
             Assert.Equal(1L, Sql(folder, "select count(*) from RankingTable"))
         End Using
     End Sub
@@ -108,15 +109,31 @@ Public Class ProjectJobsTests
         Using f As Form1 = OpenMainWindow(folder), w As New ModalWatcher
             f.AddProfileButton.PerformClick()
             f.Button1.PerformClick()
-            f.txturls.Text = "one.com" & vbLf & "www.two.com"
+            f.txturls.Text = "one.com" & vbLf & "www.two.com" & vbLf & "https://three.com"
             f.NextButton.PerformClick()
-            f.KeyTextBox.Text = "seo" & vbLf & "links"
+            f.KeyTextBox.Text = "seo" & vbLf & vbLf & "links"
             f.Button5.PerformClick()
-            Assert.Equal({"http://www.one.com", "http://www.two.com"}, Items(f.listBox1))
+            Assert.Equal({"http://www.one.com", "http://www.three.com", "http://www.two.com"}, Items(f.listBox1))
             Assert.Equal({"links", "seo"}, Items(f.listBox2))
-            Assert.Equal(4L, Sql(folder, "select count(*) from RankingTable"))
+            Assert.Equal(6L, Sql(folder, "select count(*) from RankingTable"))
             Assert.Equal(1L, Sql(folder, "select count(*) from RankingTable where Url='http://www.two.com' and Keyword='links'"))
             Assert.False(f.pnlmultiple.Visible)
+            ' Comma mode drops the blank piece after a trailing comma.
+            f.Button1.PerformClick()
+            f.txturls.Text = "four.com"
+            f.NextButton.PerformClick()
+            f.KeyTextBox.Text = "seo, links,"
+            f.rbcomma.Checked = True
+            f.Button5.PerformClick()
+            Assert.Equal(8L, Sql(folder, "select count(*) from RankingTable"))
+            ' No keywords: the warning comes and no row is added.
+            f.Button1.PerformClick()
+            f.txturls.Text = "five.com"
+            f.NextButton.PerformClick()
+            f.KeyTextBox.Text = "  "
+            f.Button5.PerformClick()
+            Assert.Equal({"You must enter some keywords to add url"}, w.Texts)
+            Assert.Equal(8L, Sql(folder, "select count(*) from RankingTable"))
         End Using
     End Sub
 
@@ -126,7 +143,7 @@ Public Class ProjectJobsTests
         Using f As Form1 = OpenMainWindow(folder), w As New ModalWatcher
             Dim xls As String = IO.Path.Combine(folder, "projects.xls")
             Dim py As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-c ""import xlwt,sys; b=xlwt.Workbook(); s=b.add_sheet('Sites')" &
-                "; [s.write(r, c, v) for r, c, v in [(0,0,'www.alpha.com'),(1,0,'seo'),(2,0,'links'),(0,1,'http://www.beta.com'),(1,1,'ranks')]]; b.save(sys.argv[1])"" " & xls) With {.UseShellExecute = False})
+                "; [s.write(r, c, v) for r, c, v in [(0,0,'www.alpha.com'),(1,0,'seo'),(2,0,'links'),(0,1,'http://www.beta.com'),(1,1,'ranks'),(0,2,'https://www.gamma.com'),(1,2,'seo')]]; b.save(sys.argv[1])"" " & xls) With {.UseShellExecute = False})
             py.WaitForExit()
             f.AddProfileButton.PerformClick()
             f.btnexcel.PerformClick()
@@ -135,9 +152,18 @@ Public Class ProjectJobsTests
             w.OnForm = PickFile(xls)
             f.BrowseOkButton.PerformClick()
             Assert.Equal({"Inserted"}, w.Texts)
-            Assert.Equal({"http://www.alpha.com", "http://www.beta.com"}, Items(f.listBox1))
-            Assert.Equal(3L, Sql(folder, "select count(*) from RankingTable"))
+            Assert.Equal({"http://www.alpha.com", "http://www.beta.com", "http://www.gamma.com"}, Items(f.listBox1))
+            Assert.Equal(4L, Sql(folder, "select count(*) from RankingTable"))
             Assert.Equal(1L, Sql(folder, "select count(*) from RankingTable where Url='http://www.alpha.com' and Keyword='links'"))
+            ' Browsing again and cancelling loads nothing (a new watcher: the dialog's window is reused).
+            Using w2 As New ModalWatcher With {.OnForm = Sub(d) d.Controls.Cast(Of Control).OfType(Of Button).First(Function(b) b.Text = "Cancel").PerformClick()}
+                f.btnexcel.PerformClick()
+                f.TextBox4.Text = "Sites"
+                f.BrowseOkButton.PerformClick()
+                Assert.Single(w2.Forms)
+            End Using
+            Assert.Equal({"Inserted"}, w.Texts)
+            Assert.Equal(4L, Sql(folder, "select count(*) from RankingTable"))
         End Using
     End Sub
 
