@@ -158,6 +158,7 @@ Partial Public Class Form1
             ' report is written.
             If gthread.ThreadState <> Threading.ThreadState.Aborted Then
                 gthread.Abort()
+                gthread.Join()
             End If
 
             ' Count - 1 is passed as the index of the last row. An empty list gives -1.
@@ -215,6 +216,7 @@ Partial Public Class Form1
         ElseIf msg = MsgBoxResult.Yes Then
             If ythread.ThreadState <> Threading.ThreadState.Aborted Then
                 ythread.Abort()
+                ythread.Join()
             End If
 
             ' The ythread results come from ListView5 and the site address from Label33.
@@ -623,6 +625,7 @@ Partial Public Class Form1
         ElseIf msg = MsgBoxResult.Yes Then
             If gythread.ThreadState <> Threading.ThreadState.Aborted Then
                 gythread.Abort()
+                gythread.Join()
             End If
 
             ' The gythread results come from ListView6 and the site address from
