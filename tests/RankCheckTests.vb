@@ -97,7 +97,8 @@ Public Class RankCheckTests
 
     ''' <summary>
     ''' Check Ranks from the main menu: all keywords, the engines (letters G, Y, M), the pages, the
-    ''' format radio and the mode radio, Browse, Check Ranks. Waits for "Finished" unless told not to.
+    ''' format radio and the mode radio, Browse, Check Ranks. Unless told not to, waits for "Finished" and
+    ''' the stop button hidden, the last change the worker makes to the window.
     ''' </summary>
     Private Sub Check(ByVal f As Form1, ByVal engines As String, ByVal pages As Integer, Optional ByVal format As RadioButton = Nothing, Optional ByVal detailed As Boolean = False, Optional ByVal wait As Boolean = True)
         f.btnckrank.PerformClick()
@@ -111,7 +112,7 @@ Public Class RankCheckTests
         If detailed Then f.RadioButton10.Checked = True
         Browse(f, f.btnbrowse, report)
         f.btnchkgo.PerformClick()
-        If wait Then Until(Function() Panel(f, engines).Item1.Text = "Finished")
+        If wait Then Until(Function() Panel(f, engines).Item1.Text = "Finished" AndAlso Not Panel(f, engines).Item4.Visible)
     End Sub
 
     Private Shared Sub Until(ByVal done As Func(Of Boolean))
@@ -291,7 +292,7 @@ Public Class RankCheckTests
             Assert.False(f.GroupBox11.Visible)
             Browse(f, f.Button10, report)
             f.Button7.PerformClick()
-            Until(Function() f.Label24.Text = "Finished")
+            Until(Function() f.Label24.Text = "Finished" AndAlso Not f.GoogleMsnStopAlt.Visible)
             Assert.Contains("alpha 3 3 beta 12 12 Clear", ReportText("Internal", "mysite.doc"))
             Assert.Contains("alpha 6 6 beta 5 5 gamma 5 5 Clear", ReportText("External", "other5.doc"))
             Assert.Equal({"mysite.doc", "other5.doc"}, IO.Directory.GetFiles(IO.Path.Combine(report, "RANKING REPORT", "Internal")).Select(Function(p) IO.Path.GetFileName(p)).OrderBy(Function(n) n))
@@ -311,7 +312,7 @@ Public Class RankCheckTests
             f.btnokauto.PerformClick()
             Browse(f, f.Button10, report)
             f.Button7.PerformClick()
-            Until(Function() f.Label73.Text = "Finished")
+            Until(Function() f.Label73.Text = "Finished" AndAlso Not f.FirstYearButton.Visible)
             Assert.Equal({Site, Site & "/shop"}, Stored("Yahoo").OrderBy(Function(u) u))
         End Using
     End Sub
