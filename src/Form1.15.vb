@@ -50,7 +50,7 @@ Partial Public Class Form1
         Dim fstyle As String = "<font size=" + """2""" + "face=" + """Verdana, Arial, Helvetica, sans-serif""" + ">"
 
         'String representing a temporary file for storing html contents and comment.
-        Dim TextFile45 As New FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
+        Dim TextFile45 As New FileStream(ScratchReportFile, FileMode.Create)
         Dim objStream2 As New StreamWriter(TextFile45)
 
 
@@ -725,7 +725,7 @@ Partial Public Class Form1
         If File.Exists(Txt45Path) Then
             File.Delete(Txt45Path)
         End If
-        File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), Txt45Path, True)
+        File.Move(ScratchReportFile, Txt45Path)
     End Sub
 
 End Class

@@ -55,7 +55,7 @@ Partial Public Class Form1
         ' Every run writes to this same fixed file in the temp folder, and FileMode.Create
         ' truncates whatever is left there. The finished file is moved to its final name at the
         ' end of the method.
-        writer1 = New FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
+        writer1 = New FileStream(ScratchReportFile, FileMode.Create)
         Dim streamw1 As StreamWriter
         streamw1 = New StreamWriter(writer1)
         logopath = LogoPathBox.Text.Trim
@@ -609,7 +609,7 @@ Partial Public Class Form1
             File.Delete(cfilewriter)
         End If
 
-        File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), cfilewriter, True)
+        File.Move(ScratchReportFile, cfilewriter)
 
     End Sub
 End Class

@@ -70,7 +70,7 @@ Partial Public Class Form1
         Dim f As String = "<font size=""2""face=""Verdana, Arial, Helvetica, sans-serif"">"
         ' The report is built at this fixed path and moved into place only after it is closed, so
         ' the target file is replaced in one step at the end.
-        Dim g As New System.IO.FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), System.IO.FileMode.Create)
+        Dim g As New System.IO.FileStream(ScratchReportFile, System.IO.FileMode.Create)
         Dim h As New System.IO.StreamWriter(g)
         Dim m As String
 
@@ -640,7 +640,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(rstring) Then
             System.IO.File.Delete(rstring)
         End If
-        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), rstring, True)
+        System.IO.File.Move(ScratchReportFile, rstring)
 
     End Sub
 

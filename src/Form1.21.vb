@@ -80,7 +80,7 @@ Partial Public Class Form1
         sresult = "<font size=""2""" & "face=""Verdana, Arial, Helvetica, sans-serif"">"
         ' Everything is written to this fixed path first and moved into place at the end. Two
         ' reports generated at the same time would share this file.
-        fstream1 = New FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
+        fstream1 = New FileStream(ScratchReportFile, FileMode.Create)
         sw = New StreamWriter(fstream1)
 
         ext1 = LogoPathBox.Text.Trim
@@ -556,7 +556,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(myfile) Then
             System.IO.File.Delete(myfile)
         End If
-        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), myfile, True)
+        System.IO.File.Move(ScratchReportFile, myfile)
 
     End Sub
 

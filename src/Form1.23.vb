@@ -56,7 +56,7 @@ Partial Public Class Form1
 
         ' The whole report is built in a fixed scratch file in the user's temp folder.
         ' FileMode.Create empties any earlier copy of that file.
-        fs = New System.IO.FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), System.IO.FileMode.Create)
+        fs = New System.IO.FileStream(ScratchReportFile, System.IO.FileMode.Create)
         Dim S1 As New System.IO.StreamWriter(fs)
         logo = LogoPathBox.Text.Trim
         S1.WriteLine("<center><img src=""" & logo & """" & "></img></center>")
@@ -479,7 +479,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(S8) = True Then
             System.IO.File.Delete(S8)
         End If
-        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), S8, True)
+        System.IO.File.Move(ScratchReportFile, S8)
     End Sub
 
 End Class

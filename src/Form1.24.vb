@@ -41,7 +41,7 @@ Partial Public Class Form1
         ' FileMode.Create empties any earlier copy of this temporary file. Because the path is
         ' fixed, only one report can be built at a time, or two runs would write into the same
         ' file.
-        outFile = New System.IO.FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), System.IO.FileMode.Create)
+        outFile = New System.IO.FileStream(ScratchReportFile, System.IO.FileMode.Create)
         Dim writer As New System.IO.StreamWriter(outFile)
         Dim extension As String
         Dim m As Integer
@@ -573,7 +573,7 @@ Partial Public Class Form1
         ' File.Move throws if the target already exists, so an earlier report for the same domain
         ' is deleted first and replaced.
         If File.Exists(file3) Then File.Delete(file3)
-        File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), file3, True)
+        File.Move(ScratchReportFile, file3)
 
     End Sub
 #End Region

@@ -44,7 +44,7 @@ Partial Public Class Form1
         Dim FS As FileStream
         ' The report is built in a fixed temporary file and only moved to its final name once it
         ' is complete. FileMode.Create truncates whatever an earlier run left there.
-        FS = New FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
+        FS = New FileStream(ScratchReportFile, FileMode.Create)
         Dim sw As New StreamWriter(FS)
         Dim logopath As String
         Dim fntstr As String
@@ -475,7 +475,7 @@ Partial Public Class Form1
         If (System.IO.File.Exists(path)) Then
             System.IO.File.Delete(path)
         End If
-        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), path, True)
+        System.IO.File.Move(ScratchReportFile, path)
     End Sub
 
 End Class

@@ -60,7 +60,7 @@ Partial Public Class Form1
         ' The report is built in this fixed temporary file and moved into place at the end.
         ' FileMode.Create truncates anything left there. If an exception stops the method before
         ' the move, the file stays at this path.
-        fs = New FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
+        fs = New FileStream(ScratchReportFile, FileMode.Create)
         Objwrite = New StreamWriter(fs)
         logostr = LogoPathBox.Text.Trim
 
@@ -493,7 +493,7 @@ Partial Public Class Form1
         If File.Exists(path) Then
             File.Delete(path)
         End If
-        File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), path, True)
+        File.Move(ScratchReportFile, path)
 
     End Sub
 

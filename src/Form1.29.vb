@@ -60,7 +60,7 @@ Partial Public Class Form1
 
         ' The report is written to a fixed scratch file and moved into place only after it is
         ' complete. FileMode.Create empties any file left there by an earlier run.
-        Dim file3 As New filestream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), IO.FileMode.Create)
+        Dim file3 As New filestream(ScratchReportFile, IO.FileMode.Create)
         Dim write3 As New IO.StreamWriter(file3)
 
         Logofilename = LogoPathBox.Text.Trim()
@@ -384,7 +384,7 @@ Partial Public Class Form1
         ' File.Move will not overwrite an existing file, so an earlier report for the same site is
         ' deleted first.
         If File.Exists(reppath1) = True Then File.Delete(reppath1)
-        File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), reppath1, True)
+        File.Move(ScratchReportFile, reppath1)
 
     End Sub
 

@@ -46,7 +46,7 @@ Partial Public Class Form1
         Dim header As String = ("<font size=" + """" + "2" + """" + "face=" + """" + "Verdana, Arial, Helvetica, sans-serif" + """" + ">")
         ' The report is written to a fixed scratch file first and only moved to its final name
         ' after both writers are closed.
-        Dim FS As New System.IO.FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
+        Dim FS As New System.IO.FileStream(ScratchReportFile, FileMode.Create)
         Dim SW As New System.IO.StreamWriter(FS)
         Dim i As Integer
         logoimage = LogoPathBox.Text.Trim
@@ -314,7 +314,7 @@ Partial Public Class Form1
             System.IO.File.Delete(img)
         End If
 
-        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), img, True)
+        System.IO.File.Move(ScratchReportFile, img)
 
     End Sub
 End Class

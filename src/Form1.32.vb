@@ -50,7 +50,7 @@ Partial Public Class Form1
         Dim myFile As FileStream
         ' The report is built in a fixed scratch file and only moved into place once it is
         ' complete. Two runs at the same time would share this file.
-        myFile = New FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
+        myFile = New FileStream(ScratchReportFile, FileMode.Create)
         Dim BanWrt As New System.IO.StreamWriter(myFile)
         Dim UseLogo, Key1 As String
         Dim J As Integer
@@ -322,7 +322,7 @@ Partial Public Class Form1
         If (System.IO.File.Exists(FN)) Then
             System.IO.File.Delete(FN)
         End If
-        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FN, True)
+        System.IO.File.Move(ScratchReportFile, FN)
 
     End Sub
 End Class

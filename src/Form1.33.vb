@@ -43,7 +43,7 @@ Partial Public Class Form1
         Dim fs9 As System.IO.FileStream
         Dim logo As String
         ' FileMode.Create overwrites any earlier scratch file at this fixed path.
-        fs9 = New System.IO.FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), System.IO.FileMode.Create)
+        fs9 = New System.IO.FileStream(ScratchReportFile, System.IO.FileMode.Create)
         Dim dtr9 As System.IO.StreamWriter
         dtr9 = New System.IO.StreamWriter(fs9)
         logo = LogoPathBox.Text.Trim
@@ -309,7 +309,7 @@ Partial Public Class Form1
         ' File.Move throws if the destination exists, so an earlier report for the same name is
         ' deleted first.
         If (File.Exists(path) = True) Then File.Delete(path)
-        File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), path, True)
+        File.Move(ScratchReportFile, path)
 
 
     End Sub

@@ -77,7 +77,7 @@ Partial Public Class Form1
         For I2 = 0 To MSNKEY.Count - 1
             twl.CALL_MSN(MSNKEY.Item(I2), MYURL)
             Dim lvi As New ListViewItem(Convert.ToString(MSNKEY.Item(I2)))
-            ' The row reads MSNRANK and the report MURL at index I2, so both lists must gain exactly one
+            ' The row reads MSNRANK, and the report MURL, at index I2, so both lists must gain exactly one
             ' entry per keyword, in keyword order.
             Dim lvisb As New ListViewItem.ListViewSubItem(lvi, MSNRANK.Item(I2))
 

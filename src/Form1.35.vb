@@ -49,7 +49,7 @@ Partial Public Class Form1
         Dim head As String = "<font size=" & """" & "2" & """" & "face=" & """" & "Verdana, Arial, Helvetica, sans-serif" & """" & ">"
         ' The report is written to this fixed temporary file first and moved to its final name at
         ' the end.
-        fs = New FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), FileMode.Create)
+        fs = New FileStream(ScratchReportFile, FileMode.Create)
         Dim Writer As New StreamWriter(fs)
         Dim logoname As String = LogoPathBox.Text.Trim
         Writer.WriteLine("<center><img src=" & """" & logoname & """" & "></img></center>")
@@ -335,7 +335,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(filename) = True Then
             System.IO.File.Delete(filename)
         End If
-        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), filename, True)
+        System.IO.File.Move(ScratchReportFile, filename)
 
     End Sub
 

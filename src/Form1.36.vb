@@ -55,7 +55,7 @@ Partial Public Class Form1
 
         ' The report is built in a fixed scratch file and moved into place at the end, so the
         ' target file is only replaced once the whole report has been written.
-        Dim fs As New IO.FileStream(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), IO.FileMode.Create)
+        Dim fs As New IO.FileStream(ScratchReportFile, IO.FileMode.Create)
         Dim sw As New IO.StreamWriter(fs)
 
 
@@ -359,7 +359,7 @@ Partial Public Class Form1
         If System.IO.File.Exists(filepath) Then
             System.IO.File.Delete(filepath)
         End If
-        System.IO.File.Copy(IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt"), filepath, True)
+        System.IO.File.Move(ScratchReportFile, filepath)
     End Sub
 
     ''' <summary>

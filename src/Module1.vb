@@ -32,6 +32,8 @@ Public Module Module1
     Public Trial_Bool As Boolean
     Public REGTIME As String
     Public NEW_TIME As Integer
+    ''' <summary>The scratch file each report writer builds its report in, then moves into the report folder.</summary>
+    Public ReadOnly ScratchReportFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "p45rac.txt")
 
     ''' <summary>
     ''' Hands a URL, file or folder (its backslashes made slashes) to the desktop's opener, xdg-open.

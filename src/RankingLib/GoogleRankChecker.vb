@@ -91,7 +91,7 @@ RetryRequest:
             End Using
         Catch ex As System.Net.WebException
             ' An error page holds its connection until it is closed.
-            If ex.Response IsNot Nothing Then ex.Response.Close()
+            ex.Response?.Close()
             RANK_COUNTER = RANK_COUNTER + 1
             If RANK_COUNTER >= 3 Then
                 GURL.Add(URL)

@@ -104,7 +104,7 @@ Retry:
             End Using
         Catch ex As Exception
             ' An error page holds its connection until it is closed.
-            If TypeOf ex Is WebException AndAlso CType(ex, WebException).Response IsNot Nothing Then CType(ex, WebException).Response.Close()
+            TryCast(ex, WebException)?.Response?.Close()
 
             COUNTER = COUNTER + 1
 

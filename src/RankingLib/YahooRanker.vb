@@ -108,7 +108,7 @@ Retry:
             End Using
         Catch ex As Exception
             ' An error page holds its connection until it is closed.
-            If TypeOf ex Is WebException AndAlso CType(ex, WebException).Response IsNot Nothing Then CType(ex, WebException).Response.Close()
+            TryCast(ex, WebException)?.Response?.Close()
 
             ' Three attempts in all; after the third failure -5 is returned, which also ends
             ' paging.
