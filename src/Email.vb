@@ -40,11 +40,11 @@ Public Class Email
         PictureBox1.Visible = True
         Button1.Enabled = False
         Button5.Enabled = False
-        th = New System.Threading.Thread(AddressOf CLICKK)
+        th = New System.Threading.Thread(AddressOf CheckAndSend)
         th.Start()
     End Sub
     ''' <summary>
-    ''' Undoes exactly the four changes made by CALL_THREAD; every early exit from CLICKK calls it,
+    ''' Undoes exactly the four changes made by CALL_THREAD; every early exit from CheckAndSend calls it,
     ''' otherwise both buttons would stay disabled.
     ''' </summary>
     Private Sub ResetWaitState()
@@ -55,7 +55,7 @@ Public Class Email
     End Sub
     ''' <summary>
     ''' Changes the form's controls, or shows a message over them, on the form's own thread, as
-    ''' CLICKK runs on a worker thread; once the window is closed it has no thread to ask, and the
+    ''' CheckAndSend runs on a worker thread; once the window is closed it has no thread to ask, and the
     ''' change is made here.
     ''' </summary>
     Private Sub OnFormThread(ByVal change As MethodInvoker)
@@ -71,7 +71,7 @@ Public Class Email
     ''' failure shows a message, focuses that box and stops, so the network is only contacted once
     ''' all four pass.
     ''' </summary>
-    Private Sub CLICKK()
+    Private Sub CheckAndSend()
         If FormText(txtyname) = "" Then
             OnFormThread(Sub() MsgBox("Please Enter your  Name", MsgBoxStyle.OkOnly, "Seo Scores Version 1.1"))
             OnFormThread(Sub() txtyname.Focus())
@@ -214,11 +214,11 @@ Public Class Email
     End Sub
 
     Private Sub txtmainemail_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtmainemail.KeyDown
-        ' Key code 13 is Enter. This path calls CLICKK directly without disabling Submit or
+        ' Key code 13 is Enter. This path calls CheckAndSend directly without disabling Submit or
         ' Cancel; while a Submit-started send runs (Submit disabled) Enter does nothing.
         If e.KeyValue = 13 AndAlso Button5.Enabled Then
             Label2.Visible = True
-            Call CLICKK()
+            Call CheckAndSend()
             Label2.Visible = False
         End If
 
