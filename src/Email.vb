@@ -128,7 +128,7 @@ Public Class Email
             ' the friend's name is kept as typed.
             yname = FormText(txtyname).Trim
             mainformname = FormText(txtmainname)
-            SendMailOneAttachment()
+            SendInvitation()
         End If
 
     End Sub
@@ -138,7 +138,7 @@ Public Class Email
     ''' Sends over port 25 with authentication, no SSL and a 60-second connection timeout. Any
     ''' exception shows two messages and re-enables the buttons.
     ''' </summary>
-    Public Sub SendMailOneAttachment()
+    Public Sub SendInvitation()
         Dim msg As MailMessage
         Dim viewname As String = mainformname
         Try
