@@ -140,7 +140,6 @@ Public Class Email
     ''' </summary>
     Public Sub SendInvitation()
         Dim msg As MailMessage
-        Dim viewname As String = mainformname
         Try
             msg = New MailMessage
             With msg
