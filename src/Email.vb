@@ -26,7 +26,7 @@ Public Class Email
     End Sub
 
     Dim th As Thread
-    Public mainformname As String
+    Public FriendName As String
     Dim yname As String
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         CALL_THREAD()
@@ -127,7 +127,7 @@ Public Class Email
             ' Only the sender's name is trimmed before it goes into the From header and the body;
             ' the friend's name is kept as typed.
             yname = FormText(txtyname).Trim
-            mainformname = FormText(txtmainname)
+            FriendName = FormText(txtmainname)
             SendInvitation()
         End If
 
