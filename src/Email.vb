@@ -168,8 +168,8 @@ Public Class Email
             OnFormThread(Sub() Me.Close())
             ' The confirmation runs its own modal loop on this thread: the form just closed may
             ' have no window left to run it on.
-            Dim proj As New Emil
-            proj.ShowDialog()
+            Dim confirmation As New Emil
+            confirmation.ShowDialog()
         Catch
             OnFormThread(Sub() MsgBox("Please Check the connection", MsgBoxStyle.Critical, "Seo Scores v1.1"))
             OnFormThread(Sub() MsgBox("Message Not Sent", MsgBoxStyle.Information, "SEO Scores v1.1"))
