@@ -213,9 +213,9 @@ Public Class Email
     End Sub
 
     Private Sub txtmainemail_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtmainemail.KeyDown
-        ' Key code 13 is Enter. This path calls CheckAndSend directly without disabling Submit or
+        ' Enter calls CheckAndSend directly without disabling Submit or
         ' Cancel; while a Submit-started send runs (Submit disabled) Enter does nothing.
-        If e.KeyValue = 13 AndAlso Button5.Enabled Then
+        If e.KeyValue = Keys.Enter AndAlso Button5.Enabled Then
             Label2.Visible = True
             Call CheckAndSend()
             Label2.Visible = False
