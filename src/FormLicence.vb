@@ -61,7 +61,7 @@ Public Class FormLicence
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncancel.Click
+    Private Sub btncancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncancel.Click
         pnllicense.Hide()
     End Sub
 
