@@ -167,8 +167,8 @@ Partial Public Class Form1
             YahooOnlyPanel.Location = New System.Drawing.Point(8, 16)
             YahooOnlyPanel.Size = New System.Drawing.Size(680, 590)
             YahooOnlyPanel.Show()
-            CloseButton.Text = "Stop"
-            FirstYearButton.Visible = True
+            YahooOnlyActionButton.Text = "Stop"
+            YahooOnlySecondaryButton.Visible = True
             GroupBox11.Location = New System.Drawing.Point(0, 0)
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()

@@ -183,8 +183,8 @@ Partial Public Class Form1
             YahooOnlyPanel.Location = New Point(8, 16)
             YahooOnlyPanel.Size = New Size(680, 590)
             YahooOnlyPanel.Show()
-            CloseButton.Text = "Stop"
-            FirstYearButton.Visible = True
+            YahooOnlyActionButton.Text = "Stop"
+            YahooOnlySecondaryButton.Visible = True
             GroupBox11.Location = New Point(0, 0)
             GroupBox11.Size = New Size(725, 610)
             GroupBox11.Show()

@@ -55,8 +55,8 @@ Partial Public Class Form1
 
         Next
         Me.Invoke(New MethodInvoker(Sub() Label73.Text = "Finished"))
-        Me.Invoke(New MethodInvoker(Sub() CloseButton.Text = "Exit"))
-        Me.Invoke(New MethodInvoker(Sub() FirstYearButton.Visible = False))
+        Me.Invoke(New MethodInvoker(Sub() YahooOnlyActionButton.Text = "Exit"))
+        Me.Invoke(New MethodInvoker(Sub() YahooOnlySecondaryButton.Visible = False))
 
         ShellOpen(REPPATH & "\" & "RANKING REPORT")
         Yythread.Abort()
@@ -100,7 +100,7 @@ Partial Public Class Form1
         Next
     End Sub
 
-    Private Sub btnstY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+    Private Sub btnstY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YahooOnlyActionButton.Click
         Dim msg As MsgBoxResult
         msg = MsgBox("Do you want to Close SEO Scores?", MsgBoxStyle.YesNo, "SEO Scores")
         If msg = MsgBoxResult.No Then
@@ -121,7 +121,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub btnst1Y_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstYearButton.Click
+    Private Sub btnst1Y_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YahooOnlySecondaryButton.Click
         Dim msg As MsgBoxResult
         msg = MsgBox("Do you want to Stop SEO Scores & wants to Generate Report?", MsgBoxStyle.YesNo, "SEO Scores")
         If msg = MsgBoxResult.No Then

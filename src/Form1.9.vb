@@ -81,8 +81,8 @@ Partial Public Class Form1
         Me.YahooOnlyPanel.Controls.Add(Me.Label75)
         Me.YahooOnlyPanel.Controls.Add(Me.Label76)
         Me.YahooOnlyPanel.Controls.Add(Me.Label77)
-        Me.YahooOnlyPanel.Controls.Add(Me.FirstYearButton)
-        Me.YahooOnlyPanel.Controls.Add(Me.CloseButton)
+        Me.YahooOnlyPanel.Controls.Add(Me.YahooOnlySecondaryButton)
+        Me.YahooOnlyPanel.Controls.Add(Me.YahooOnlyActionButton)
         Me.YahooOnlyPanel.Location = New System.Drawing.Point(160, 224)
         Me.YahooOnlyPanel.Name = "YahooOnlyPanel"
         Me.YahooOnlyPanel.Size = New System.Drawing.Size(488, 408)
@@ -173,20 +173,20 @@ Partial Public Class Form1
         Me.Label77.TabIndex = 58
         Me.Label77.Text = "Waiting for"
         Me.Label77.Visible = False
-        Me.FirstYearButton.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.FirstYearButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FirstYearButton.Location = New System.Drawing.Point(440, 552)
-        Me.FirstYearButton.Name = "FirstYearButton"
-        Me.FirstYearButton.Size = New System.Drawing.Size(168, 24)
-        Me.FirstYearButton.TabIndex = 14
-        Me.FirstYearButton.Text = "Stop && Generate Report"
-        Me.CloseButton.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.CloseButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CloseButton.Location = New System.Drawing.Point(312, 552)
-        Me.CloseButton.Name = "CloseButton"
-        Me.CloseButton.Size = New System.Drawing.Size(96, 24)
-        Me.CloseButton.TabIndex = 14
-        Me.CloseButton.Text = "Stop"
+        Me.YahooOnlySecondaryButton.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.YahooOnlySecondaryButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.YahooOnlySecondaryButton.Location = New System.Drawing.Point(440, 552)
+        Me.YahooOnlySecondaryButton.Name = "YahooOnlySecondaryButton"
+        Me.YahooOnlySecondaryButton.Size = New System.Drawing.Size(168, 24)
+        Me.YahooOnlySecondaryButton.TabIndex = 14
+        Me.YahooOnlySecondaryButton.Text = "Stop && Generate Report"
+        Me.YahooOnlyActionButton.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.YahooOnlyActionButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.YahooOnlyActionButton.Location = New System.Drawing.Point(312, 552)
+        Me.YahooOnlyActionButton.Name = "YahooOnlyActionButton"
+        Me.YahooOnlyActionButton.Size = New System.Drawing.Size(96, 24)
+        Me.YahooOnlyActionButton.TabIndex = 14
+        Me.YahooOnlyActionButton.Text = "Stop"
         Me.pnlGgrnkfund.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(213, Byte), Integer), CType(CType(214, Byte), Integer))
         Me.pnlGgrnkfund.Controls.Add(Me.lblGSRE)
         Me.pnlGgrnkfund.Controls.Add(Me.Label62)

@@ -83,8 +83,8 @@ Partial Public Class Form1
     Friend WithEvents pnlMmrnkfund As System.Windows.Forms.Panel
     Friend WithEvents ColumnHeader20 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader19 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents CloseButton As System.Windows.Forms.Button
-    Friend WithEvents FirstYearButton As System.Windows.Forms.Button
+    Friend WithEvents YahooOnlyActionButton As System.Windows.Forms.Button
+    Friend WithEvents YahooOnlySecondaryButton As System.Windows.Forms.Button
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label77 As System.Windows.Forms.Label
     Friend WithEvents Label76 As System.Windows.Forms.Label

@@ -86,7 +86,7 @@ Public Class RankCheckTests
     Private Shared Function Panel(ByVal f As Form1, ByVal engines As String) As Tuple(Of Label, ListView, Button, Button)
         Select Case engines
             Case "G" : Return Tuple.Create(f.Label65, f.ListView8, f.GoogleOnlyActionButton, f.GoogleOnlySecondaryButton)
-            Case "Y" : Return Tuple.Create(f.Label73, f.ListView9, f.CloseButton, f.FirstYearButton)
+            Case "Y" : Return Tuple.Create(f.Label73, f.ListView9, f.YahooOnlyActionButton, f.YahooOnlySecondaryButton)
             Case "M" : Return Tuple.Create(f.Label81, f.ListView10, f.MonthButton, f.FirstMonthButton)
             Case "GY" : Return Tuple.Create(f.Label50, f.ListView6, f.GoogleYahooActionButton, f.GoogleYahooSecondaryButton)
             Case "GM" : Return Tuple.Create(f.Label24, f.ListView4, f.GoogleActionButton, f.GoogleMsnStopAlt)
@@ -312,7 +312,7 @@ Public Class RankCheckTests
             f.btnokauto.PerformClick()
             Browse(f, f.Button10, report)
             f.Button7.PerformClick()
-            Until(Function() f.Label73.Text = "Finished" AndAlso Not f.FirstYearButton.Visible)
+            Until(Function() f.Label73.Text = "Finished" AndAlso Not f.YahooOnlySecondaryButton.Visible)
             Assert.Equal({Site, Site & "/shop"}, Stored("Yahoo").OrderBy(Function(u) u))
         End Using
     End Sub
