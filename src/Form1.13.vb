@@ -189,8 +189,8 @@ Partial Public Class Form1
             pnlMmrnkfund.Location = New System.Drawing.Point(8, 16)
             pnlMmrnkfund.Size = New System.Drawing.Size(680, 590)
             pnlMmrnkfund.Show()
-            MonthButton.Text = "Stop"
-            FirstMonthButton.Visible = True
+            MsnOnlyActionButton.Text = "Stop"
+            MsnOnlySecondaryButton.Visible = True
             GroupBox11.Location = New System.Drawing.Point(0, 0)
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()

@@ -207,8 +207,8 @@ Partial Public Class Form1
             pnlMmrnkfund.Location = New Point(8, 16)
             pnlMmrnkfund.Size = New Size(680, 590)
             pnlMmrnkfund.Show()
-            MonthButton.Text = "Stop"
-            FirstMonthButton.Visible = True
+            MsnOnlyActionButton.Text = "Stop"
+            MsnOnlySecondaryButton.Visible = True
             GroupBox11.Location = New Point(0, 0)
             GroupBox11.Size = New Size(725, 610)
             GroupBox11.Show()

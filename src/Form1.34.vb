@@ -57,8 +57,8 @@ Partial Public Class Form1
 
         Next
         Me.Invoke(New MethodInvoker(Sub() Label81.Text = "Finished"))
-        Me.Invoke(New MethodInvoker(Sub() MonthButton.Text = "Exit"))
-        Me.Invoke(New MethodInvoker(Sub() FirstMonthButton.Visible = False))
+        Me.Invoke(New MethodInvoker(Sub() MsnOnlyActionButton.Text = "Exit"))
+        Me.Invoke(New MethodInvoker(Sub() MsnOnlySecondaryButton.Visible = False))
         ShellOpen(REPPATH & "\RANKING REPORT")
         Mmthread.Abort()
     End Sub
@@ -92,7 +92,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-    Private Sub btnstM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonthButton.Click
+    Private Sub btnstM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MsnOnlyActionButton.Click
         Dim MA As MsgBoxResult
         MA = MsgBox("Do you want to Close SEO Scores?", MsgBoxStyle.YesNo, "SEO Scores")
         If MA = MsgBoxResult.No Then Exit Sub
@@ -121,7 +121,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub btnst1M_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstMonthButton.Click
+    Private Sub btnst1M_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MsnOnlySecondaryButton.Click
         Dim MA As MsgBoxResult
         MA = MsgBox("Do you want to Stop SEO Scores & wants to Generate Report?", MsgBoxStyle.YesNo, "SEO Scores")
         If MA = MsgBoxResult.No Then Exit Sub

@@ -714,8 +714,8 @@ Partial Public Class Form1
         Me.pnlMmrnkfund.Controls.Add(Me.Label83)
         Me.pnlMmrnkfund.Controls.Add(Me.Label84)
         Me.pnlMmrnkfund.Controls.Add(Me.Label85)
-        Me.pnlMmrnkfund.Controls.Add(Me.FirstMonthButton)
-        Me.pnlMmrnkfund.Controls.Add(Me.MonthButton)
+        Me.pnlMmrnkfund.Controls.Add(Me.MsnOnlySecondaryButton)
+        Me.pnlMmrnkfund.Controls.Add(Me.MsnOnlyActionButton)
         Me.pnlMmrnkfund.Location = New System.Drawing.Point(488, 32)
         Me.pnlMmrnkfund.Name = "pnlMmrnkfund"
         Me.pnlMmrnkfund.Size = New System.Drawing.Size(80, 56)

@@ -53,20 +53,20 @@ Partial Public Class Form1
         Me.Label85.TabIndex = 58
         Me.Label85.Text = "Waiting for"
         Me.Label85.Visible = False
-        Me.FirstMonthButton.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.FirstMonthButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FirstMonthButton.Location = New System.Drawing.Point(440, 552)
-        Me.FirstMonthButton.Name = "FirstMonthButton"
-        Me.FirstMonthButton.Size = New System.Drawing.Size(168, 24)
-        Me.FirstMonthButton.TabIndex = 14
-        Me.FirstMonthButton.Text = "Stop && Generate Report"
-        Me.MonthButton.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.MonthButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MonthButton.Location = New System.Drawing.Point(312, 552)
-        Me.MonthButton.Name = "MonthButton"
-        Me.MonthButton.Size = New System.Drawing.Size(96, 24)
-        Me.MonthButton.TabIndex = 14
-        Me.MonthButton.Text = "Stop"
+        Me.MsnOnlySecondaryButton.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.MsnOnlySecondaryButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MsnOnlySecondaryButton.Location = New System.Drawing.Point(440, 552)
+        Me.MsnOnlySecondaryButton.Name = "MsnOnlySecondaryButton"
+        Me.MsnOnlySecondaryButton.Size = New System.Drawing.Size(168, 24)
+        Me.MsnOnlySecondaryButton.TabIndex = 14
+        Me.MsnOnlySecondaryButton.Text = "Stop && Generate Report"
+        Me.MsnOnlyActionButton.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.MsnOnlyActionButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MsnOnlyActionButton.Location = New System.Drawing.Point(312, 552)
+        Me.MsnOnlyActionButton.Name = "MsnOnlyActionButton"
+        Me.MsnOnlyActionButton.Size = New System.Drawing.Size(96, 24)
+        Me.MsnOnlyActionButton.TabIndex = 14
+        Me.MsnOnlyActionButton.Text = "Stop"
         Me.YahooOnlyPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(213, Byte), Integer), CType(CType(214, Byte), Integer))
         Me.YahooOnlyPanel.Controls.Add(Me.SearchEngineLabel)
         Me.YahooOnlyPanel.Controls.Add(Me.Label70)

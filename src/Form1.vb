@@ -34,8 +34,8 @@ Partial Public Class Form1
     Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
     Friend WithEvents ColumnHeader22 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader21 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents MonthButton As System.Windows.Forms.Button
-    Friend WithEvents FirstMonthButton As System.Windows.Forms.Button
+    Friend WithEvents MsnOnlyActionButton As System.Windows.Forms.Button
+    Friend WithEvents MsnOnlySecondaryButton As System.Windows.Forms.Button
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Label85 As System.Windows.Forms.Label
     Friend WithEvents btndone As System.Windows.Forms.Button

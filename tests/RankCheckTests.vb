@@ -87,7 +87,7 @@ Public Class RankCheckTests
         Select Case engines
             Case "G" : Return Tuple.Create(f.Label65, f.ListView8, f.GoogleOnlyActionButton, f.GoogleOnlySecondaryButton)
             Case "Y" : Return Tuple.Create(f.Label73, f.ListView9, f.YahooOnlyActionButton, f.YahooOnlySecondaryButton)
-            Case "M" : Return Tuple.Create(f.Label81, f.ListView10, f.MonthButton, f.FirstMonthButton)
+            Case "M" : Return Tuple.Create(f.Label81, f.ListView10, f.MsnOnlyActionButton, f.MsnOnlySecondaryButton)
             Case "GY" : Return Tuple.Create(f.Label50, f.ListView6, f.GoogleYahooActionButton, f.GoogleYahooSecondaryButton)
             Case "GM" : Return Tuple.Create(f.Label24, f.ListView4, f.GoogleActionButton, f.GoogleMsnStopAlt)
             Case "YM" : Return Tuple.Create(f.Label57, f.ListView7, f.YahooMsnActionButton, f.YahooMsnSecondaryButton)
