@@ -98,8 +98,8 @@ Partial Public Class Form1
             GoogleMsnPanel.Location = New System.Drawing.Point(8, 16)
             GoogleMsnPanel.Size = New System.Drawing.Size(680, 590)
             GoogleMsnPanel.Show()
-            GoogleActionButton.Text = "Stop"
-            GoogleMsnStopAlt.Visible = True
+            GoogleMsnActionButton.Text = "Stop"
+            GoogleMsnSecondaryButton.Visible = True
             GroupBox11.Location = New System.Drawing.Point(0, 0)
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
@@ -376,8 +376,8 @@ Partial Public Class Form1
         Next
 
         Me.Invoke(New MethodInvoker(Sub() Label24.Text = "Finished"))
-        Me.Invoke(New MethodInvoker(Sub() GoogleActionButton.Text = "Exit"))
-        Me.Invoke(New MethodInvoker(Sub() GoogleMsnStopAlt.Visible = False))
+        Me.Invoke(New MethodInvoker(Sub() GoogleMsnActionButton.Text = "Exit"))
+        Me.Invoke(New MethodInvoker(Sub() GoogleMsnSecondaryButton.Visible = False))
         ShellOpen(REPPATH & "\RANKING REPORT")
         gthread.Abort()
 

@@ -114,8 +114,8 @@ Partial Public Class Form1
             GoogleMsnPanel.Location = New Point(8, 16)
             GoogleMsnPanel.Size = New Size(680, 592)
             GoogleMsnPanel.Show()
-            GoogleActionButton.Text = "Stop"
-            GoogleMsnStopAlt.Visible = True
+            GoogleMsnActionButton.Text = "Stop"
+            GoogleMsnSecondaryButton.Visible = True
             GroupBox11.Location = New Point(0, 0)
             GroupBox11.Size = New Size(725, 610)
             GroupBox11.Show()

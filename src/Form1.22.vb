@@ -121,7 +121,7 @@ Partial Public Class Form1
         REPMODE = "Detailed"
     End Sub
 
-    Private Sub btnst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleActionButton.Click
+    Private Sub btnst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleMsnActionButton.Click
         Dim msg As Microsoft.VisualBasic.MsgBoxResult
         msg = MsgBox("Do you want to Close " & "SEO Scores?", MsgBoxStyle.YesNo, "SEO Scores")
         If msg = MsgBoxResult.No Then
@@ -148,7 +148,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub btnst1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleMsnStopAlt.Click
+    Private Sub btnst1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleMsnSecondaryButton.Click
         Dim msg As Microsoft.VisualBasic.MsgBoxResult
         msg = MsgBox("Do you want to Stop SEO Scores & wants to Generate Report?", MsgBoxStyle.YesNo, "SEO Scores")
         If msg = MsgBoxResult.No Then

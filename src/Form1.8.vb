@@ -516,8 +516,8 @@ Partial Public Class Form1
         Me.GoogleMsnPanel.Controls.Add(Me.Label26)
         Me.GoogleMsnPanel.Controls.Add(Me.Label27)
         Me.GoogleMsnPanel.Controls.Add(Me.Label28)
-        Me.GoogleMsnPanel.Controls.Add(Me.GoogleMsnStopAlt)
-        Me.GoogleMsnPanel.Controls.Add(Me.GoogleActionButton)
+        Me.GoogleMsnPanel.Controls.Add(Me.GoogleMsnSecondaryButton)
+        Me.GoogleMsnPanel.Controls.Add(Me.GoogleMsnActionButton)
         Me.GoogleMsnPanel.Location = New System.Drawing.Point(392, 32)
         Me.GoogleMsnPanel.Name = "GoogleMsnPanel"
         Me.GoogleMsnPanel.Size = New System.Drawing.Size(72, 24)
@@ -659,25 +659,25 @@ Partial Public Class Form1
         Me.Label28.Text = "Waiting for"
         Me.Label28.Visible = False
         '
-        'GoogleMsnStopAlt
+        'GoogleMsnSecondaryButton
         '
-        Me.GoogleMsnStopAlt.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.GoogleMsnStopAlt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GoogleMsnStopAlt.Location = New System.Drawing.Point(472, 552)
-        Me.GoogleMsnStopAlt.Name = "GoogleMsnStopAlt"
-        Me.GoogleMsnStopAlt.Size = New System.Drawing.Size(168, 24)
-        Me.GoogleMsnStopAlt.TabIndex = 14
-        Me.GoogleMsnStopAlt.Text = "Stop && Generate Report"
+        Me.GoogleMsnSecondaryButton.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.GoogleMsnSecondaryButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GoogleMsnSecondaryButton.Location = New System.Drawing.Point(472, 552)
+        Me.GoogleMsnSecondaryButton.Name = "GoogleMsnSecondaryButton"
+        Me.GoogleMsnSecondaryButton.Size = New System.Drawing.Size(168, 24)
+        Me.GoogleMsnSecondaryButton.TabIndex = 14
+        Me.GoogleMsnSecondaryButton.Text = "Stop && Generate Report"
         '
-        'GoogleActionButton
+        'GoogleMsnActionButton
         '
-        Me.GoogleActionButton.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.GoogleActionButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GoogleActionButton.Location = New System.Drawing.Point(360, 552)
-        Me.GoogleActionButton.Name = "GoogleActionButton"
-        Me.GoogleActionButton.Size = New System.Drawing.Size(96, 24)
-        Me.GoogleActionButton.TabIndex = 14
-        Me.GoogleActionButton.Text = "Stop"
+        Me.GoogleMsnActionButton.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.GoogleMsnActionButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GoogleMsnActionButton.Location = New System.Drawing.Point(360, 552)
+        Me.GoogleMsnActionButton.Name = "GoogleMsnActionButton"
+        Me.GoogleMsnActionButton.Size = New System.Drawing.Size(96, 24)
+        Me.GoogleMsnActionButton.TabIndex = 14
+        Me.GoogleMsnActionButton.Text = "Stop"
         '
         'GroupBox11
         '

@@ -346,8 +346,8 @@ Partial Public Class Form1
     Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
     Friend WithEvents pnlbrowse As System.Windows.Forms.GroupBox
     Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
-    Friend WithEvents GoogleMsnStopAlt As System.Windows.Forms.Button
-    Friend WithEvents GoogleActionButton As System.Windows.Forms.Button
+    Friend WithEvents GoogleMsnSecondaryButton As System.Windows.Forms.Button
+    Friend WithEvents GoogleMsnActionButton As System.Windows.Forms.Button
     Friend WithEvents AllEnginesSecondaryButton As System.Windows.Forms.Button
     Friend WithEvents AllEnginesActionButton As System.Windows.Forms.Button
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip

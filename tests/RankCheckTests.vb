@@ -89,7 +89,7 @@ Public Class RankCheckTests
             Case "Y" : Return Tuple.Create(f.Label73, f.ListView9, f.YahooOnlyActionButton, f.YahooOnlySecondaryButton)
             Case "M" : Return Tuple.Create(f.Label81, f.ListView10, f.MsnOnlyActionButton, f.MsnOnlySecondaryButton)
             Case "GY" : Return Tuple.Create(f.Label50, f.ListView6, f.GoogleYahooActionButton, f.GoogleYahooSecondaryButton)
-            Case "GM" : Return Tuple.Create(f.Label24, f.ListView4, f.GoogleActionButton, f.GoogleMsnStopAlt)
+            Case "GM" : Return Tuple.Create(f.Label24, f.ListView4, f.GoogleMsnActionButton, f.GoogleMsnSecondaryButton)
             Case "YM" : Return Tuple.Create(f.Label57, f.ListView7, f.YahooMsnActionButton, f.YahooMsnSecondaryButton)
             Case Else : Return Tuple.Create(f.Label34, f.ListView5, f.AllEnginesActionButton, f.AllEnginesSecondaryButton)
         End Select
@@ -263,7 +263,7 @@ Public Class RankCheckTests
             Until(Function() f.ListView4.Items.Count = 1)
             ' From here on the engines do not answer, so the run waits on gamma.
             Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & CType(hole.LocalEndpoint, Net.IPEndPoint).Port)
-            f.GoogleMsnStopAlt.PerformClick()
+            f.GoogleMsnSecondaryButton.PerformClick()
             Assert.Equal({"Do you want to Stop SEO Scores & wants to Generate Report?"}, w.Texts)
             Assert.True(f.Panel2.Visible)
             For Each kind As String In {"Internal", "External"}
@@ -292,7 +292,7 @@ Public Class RankCheckTests
             Assert.False(f.GroupBox11.Visible)
             Browse(f, f.Button10, report)
             f.Button7.PerformClick()
-            Until(Function() f.Label24.Text = "Finished" AndAlso Not f.GoogleMsnStopAlt.Visible)
+            Until(Function() f.Label24.Text = "Finished" AndAlso Not f.GoogleMsnSecondaryButton.Visible)
             Assert.Contains("alpha 3 3 beta 12 12 Clear", ReportText("Internal", "mysite.doc"))
             Assert.Contains("alpha 6 6 beta 5 5 gamma 5 5 Clear", ReportText("External", "other5.doc"))
             Assert.Equal({"mysite.doc", "other5.doc"}, IO.Directory.GetFiles(IO.Path.Combine(report, "RANKING REPORT", "Internal")).Select(Function(p) IO.Path.GetFileName(p)).OrderBy(Function(n) n))
