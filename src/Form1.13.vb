@@ -366,7 +366,7 @@ Partial Public Class Form1
             Else
                 ADDARRAYLIST(TURL(ua))
             End If
-            Me.Invoke(New MethodInvoker(Sub() txturl.Text = TURL(ua).ToString))
+            Me.Invoke(New MethodInvoker(Sub() GoogleMsnUrlLabel.Text = TURL(ua).ToString))
             Me.Invoke(New MethodInvoker(Sub() lblrank.Text = "0"))
             Me.Invoke(New MethodInvoker(Sub() lblkey.Text = GOOGLEKEY.Count))
             GETGOOGLE(TURL(ua))

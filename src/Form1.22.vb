@@ -162,8 +162,8 @@ Partial Public Class Form1
             End If
 
             ' Count - 1 is passed as the index of the last row. An empty list gives -1.
-            HTMLEXPORT(txturl.Text.Trim, ListView4.Items.Count - 1)
-            HTMLEXPORT_External(txturl.Text.Trim, ListView4.Items.Count - 1)
+            HTMLEXPORT(GoogleMsnUrlLabel.Text.Trim, ListView4.Items.Count - 1)
+            HTMLEXPORT_External(GoogleMsnUrlLabel.Text.Trim, ListView4.Items.Count - 1)
 
             ' The report folder is opened after both exports have written into it.
             ShellOpen(REPPATH & "\RANKING REPORT")

@@ -179,7 +179,7 @@ Partial Public Class Form1
         Me.ColumnHeader9 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.ColumnHeader10 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.Label23 = New System.Windows.Forms.Label()
-        Me.txturl = New System.Windows.Forms.Label()
+        Me.GoogleMsnUrlLabel = New System.Windows.Forms.Label()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.lblrank = New System.Windows.Forms.Label()

@@ -509,7 +509,7 @@ Partial Public Class Form1
         Me.GoogleMsnPanel.Controls.Add(Me.Label22)
         Me.GoogleMsnPanel.Controls.Add(Me.ListView4)
         Me.GoogleMsnPanel.Controls.Add(Me.Label23)
-        Me.GoogleMsnPanel.Controls.Add(Me.txturl)
+        Me.GoogleMsnPanel.Controls.Add(Me.GoogleMsnUrlLabel)
         Me.GoogleMsnPanel.Controls.Add(Me.Label24)
         Me.GoogleMsnPanel.Controls.Add(Me.Label25)
         Me.GoogleMsnPanel.Controls.Add(Me.lblrank)
@@ -593,13 +593,13 @@ Partial Public Class Form1
         Me.Label23.TabIndex = 47
         Me.Label23.Text = "Description: This report shows the postion of your website in the search engine."
         '
-        'txturl
+        'GoogleMsnUrlLabel
         '
-        Me.txturl.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txturl.Location = New System.Drawing.Point(56, 9)
-        Me.txturl.Name = "txturl"
-        Me.txturl.Size = New System.Drawing.Size(408, 16)
-        Me.txturl.TabIndex = 46
+        Me.GoogleMsnUrlLabel.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GoogleMsnUrlLabel.Location = New System.Drawing.Point(56, 9)
+        Me.GoogleMsnUrlLabel.Name = "GoogleMsnUrlLabel"
+        Me.GoogleMsnUrlLabel.Size = New System.Drawing.Size(408, 16)
+        Me.GoogleMsnUrlLabel.TabIndex = 46
         '
         'Label24
         '

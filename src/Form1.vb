@@ -49,10 +49,7 @@ Partial Public Class Form1
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents lblrank As System.Windows.Forms.Label
     Friend WithEvents Label25 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' txturl is declared as a Label, not a TextBox, so it displays Text but accepts no typing.
-    ''' </summary>
-    Friend WithEvents txturl As System.Windows.Forms.Label
+    Friend WithEvents GoogleMsnUrlLabel As System.Windows.Forms.Label
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label83 As System.Windows.Forms.Label
