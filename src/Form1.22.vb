@@ -284,7 +284,7 @@ Partial Public Class Form1
         KeyTextBox.Text = ""
         txturls.Text = ""
         txturls.Focus()
-        CancelButton.Visible = True
+        btnccl.Visible = True
         NextButton.Visible = True
     End Sub
 
@@ -308,7 +308,7 @@ Partial Public Class Form1
         ' runs.
         rbbreak.Checked = True
         rbcomma.Visible = True
-        CancelButton.Visible = False
+        btnccl.Visible = False
 
         Button8.Visible = True
 
@@ -316,7 +316,7 @@ Partial Public Class Form1
         Label41.Text = "Enter Keywords Seprated By:"
     End Sub
 
-    Private Sub btnccl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+    Private Sub btnccl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnccl.Click
         pnlmultiple.Visible = False
     End Sub
 

@@ -19,7 +19,7 @@ Partial Public Class Form1
         Me.NextButton = New System.Windows.Forms.Button()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.txturls = New System.Windows.Forms.TextBox()
-        Me.CancelButton = New System.Windows.Forms.Button()
+        Me.btnccl = New System.Windows.Forms.Button()
         Me.KeyTextBox = New System.Windows.Forms.TextBox()
         Me.Button5 = New System.Windows.Forms.Button()
         Me.Button8 = New System.Windows.Forms.Button()
@@ -420,7 +420,7 @@ Partial Public Class Form1
         Me.pnlmultiple.Controls.Add(Me.NextButton)
         Me.pnlmultiple.Controls.Add(Me.Label41)
         Me.pnlmultiple.Controls.Add(Me.txturls)
-        Me.pnlmultiple.Controls.Add(Me.CancelButton)
+        Me.pnlmultiple.Controls.Add(Me.btnccl)
         Me.pnlmultiple.Controls.Add(Me.KeyTextBox)
         Me.pnlmultiple.Controls.Add(Me.Button5)
         Me.pnlmultiple.Controls.Add(Me.Button8)
@@ -493,17 +493,17 @@ Partial Public Class Form1
         Me.txturls.TabIndex = 0
         Me.txturls.Text = ""
         '
-        'CancelButton
+        'btnccl
         '
-        Me.CancelButton.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.CancelButton.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Location = New System.Drawing.Point(272, 184)
-        Me.CancelButton.Name = "btnccl"
-        Me.CancelButton.Size = New System.Drawing.Size(72, 24)
-        Me.CancelButton.TabIndex = 2
-        Me.CancelButton.TabStop = False
-        Me.CancelButton.Text = "&Cancel"
-        Me.ToolTip1.SetToolTip(Me.CancelButton, "Click to Exit")
+        Me.btnccl.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.btnccl.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnccl.Location = New System.Drawing.Point(272, 184)
+        Me.btnccl.Name = "btnccl"
+        Me.btnccl.Size = New System.Drawing.Size(72, 24)
+        Me.btnccl.TabIndex = 2
+        Me.btnccl.TabStop = False
+        Me.btnccl.Text = "&Cancel"
+        Me.ToolTip1.SetToolTip(Me.btnccl, "Click to Exit")
         '
         'KeyTextBox
         '

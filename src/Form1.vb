@@ -227,12 +227,7 @@ Partial Public Class Form1
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents txturls As System.Windows.Forms.TextBox
     Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
-    ''' <summary>
-    ''' This field shadows the inherited Form.CancelButton property, so inside this class the name
-    ''' means this Button. Setting the button that Esc triggers on the form has to go through
-    ''' MyBase.CancelButton.
-    ''' </summary>
-    Friend WithEvents CancelButton As System.Windows.Forms.Button
+    Friend WithEvents btnccl As System.Windows.Forms.Button
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents rbcomma As System.Windows.Forms.RadioButton
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
