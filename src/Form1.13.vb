@@ -56,7 +56,7 @@ Partial Public Class Form1
             GroupBox11.Location = New System.Drawing.Point(0, 0)
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
-            ' The three-engine run uses AllEnginesPanel, ListView5 and ythread through
+            ' The three-engine run uses AllEnginesPanel, ListView5 and gymthread through
             ' LOAD_YRANKFOUND and YCCLICK.
             Call LOAD_YRANKFOUND()
         ElseIf chkgoogle.Checked = True And YahooCheck.Checked = True Then
@@ -103,7 +103,7 @@ Partial Public Class Form1
             GroupBox11.Location = New System.Drawing.Point(0, 0)
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
-            ' The Google+MSN run uses GoogleMsnPanel, ListView4 and gthread through
+            ' The Google+MSN run uses GoogleMsnPanel, ListView4 and gmthread through
             ' LOAD_RANKFOUND.
             Call LOAD_RANKFOUND()
         ElseIf YahooCheck.Checked = True And MsnCheck.Checked = True Then
@@ -216,11 +216,11 @@ Partial Public Class Form1
         ListView4.Items.Clear()
         Label24.Visible = True
         Label24.Text = "Searching the Results......"
-        gthread = New System.Threading.Thread(AddressOf CCLICK)
-        gthread.Priority = ThreadPriority.Highest
+        gmthread = New System.Threading.Thread(AddressOf CCLICK)
+        gmthread.Priority = ThreadPriority.Highest
         ' As a background thread it does not keep the process alive once the form closes.
-        gthread.IsBackground = True
-        gthread.Start()
+        gmthread.IsBackground = True
+        gmthread.Start()
     End Sub
     ''' <summary>
     ''' Google+Yahoo counterpart of LOAD_RANKFOUND; starts GYCCLICK.
@@ -288,10 +288,10 @@ Partial Public Class Form1
         ListView5.Items.Clear()
         Label34.Visible = True
         Label34.Text = "Searching the Results......"
-        ythread = New System.Threading.Thread(AddressOf YCCLICK)
-        ythread.Priority = ThreadPriority.Highest
-        ythread.IsBackground = True
-        ythread.Start()
+        gymthread = New System.Threading.Thread(AddressOf YCCLICK)
+        gymthread.Priority = ThreadPriority.Highest
+        gymthread.IsBackground = True
+        gymthread.Start()
 
     End Sub
     ''' <summary>
@@ -379,7 +379,7 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() GoogleMsnActionButton.Text = "Exit"))
         Me.Invoke(New MethodInvoker(Sub() GoogleMsnSecondaryButton.Visible = False))
         ShellOpen(REPPATH & "\RANKING REPORT")
-        gthread.Abort()
+        gmthread.Abort()
 
 
     End Sub
@@ -462,7 +462,7 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() AllEnginesActionButton.Text = "Exit"))
         Me.Invoke(New MethodInvoker(Sub() AllEnginesSecondaryButton.Visible = False))
         ShellOpen(REPPATH & "\RANKING REPORT")
-        ythread.Abort()
+        gymthread.Abort()
 
 
     End Sub

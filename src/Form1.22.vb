@@ -129,8 +129,8 @@ Partial Public Class Form1
         ElseIf msg = MsgBoxResult.Yes Then
             ' The thread is only aborted if it is not already in the Aborted state. This lets the
             ' stop button be used after a run has already been stopped.
-            If gthread.ThreadState <> Threading.ThreadState.Aborted Then
-                gthread.Abort()
+            If gmthread.ThreadState <> Threading.ThreadState.Aborted Then
+                gmthread.Abort()
             End If
             GroupBox11.Visible = False
             Me.Location = New System.Drawing.Point(400, 190)
@@ -156,9 +156,9 @@ Partial Public Class Form1
         ElseIf msg = MsgBoxResult.Yes Then
             ' The thread is stopped before the export so the list view is not changed while the
             ' report is written.
-            If gthread.ThreadState <> Threading.ThreadState.Aborted Then
-                gthread.Abort()
-                gthread.Join()
+            If gmthread.ThreadState <> Threading.ThreadState.Aborted Then
+                gmthread.Abort()
+                gmthread.Join()
             End If
 
             ' Count - 1 is passed as the index of the last row. An empty list gives -1.
@@ -189,9 +189,9 @@ Partial Public Class Form1
         If msg = MsgBoxResult.No Then
             Exit Sub
         ElseIf msg = MsgBoxResult.Yes Then
-            ' This is the same stop sequence as for gthread, applied to ythread.
-            If ythread.ThreadState <> Threading.ThreadState.Aborted Then
-                ythread.Abort()
+            ' This is the same stop sequence as for gmthread, applied to gymthread.
+            If gymthread.ThreadState <> Threading.ThreadState.Aborted Then
+                gymthread.Abort()
             End If
             GroupBox11.Visible = False
             Me.Location = New System.Drawing.Point(400, 190)
@@ -214,12 +214,12 @@ Partial Public Class Form1
         If msg = MsgBoxResult.No Then
             Exit Sub
         ElseIf msg = MsgBoxResult.Yes Then
-            If ythread.ThreadState <> Threading.ThreadState.Aborted Then
-                ythread.Abort()
-                ythread.Join()
+            If gymthread.ThreadState <> Threading.ThreadState.Aborted Then
+                gymthread.Abort()
+                gymthread.Join()
             End If
 
-            ' The ythread results come from ListView5 and the site address from Label33.
+            ' The gymthread results come from ListView5 and the site address from Label33.
             HTMLEXPORT1(Label33.Text.Trim, ListView5.Items.Count - 1)
             HTMLEXPORT1_External(Label33.Text.Trim, ListView5.Items.Count - 1)
 

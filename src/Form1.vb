@@ -385,9 +385,9 @@ Partial Public Class Form1
     ''' Code running on it must not touch controls directly, since Windows Forms controls belong to
     ''' the thread that created them, so use Invoke or BeginInvoke.
     ''' </summary>
-    Dim gthread As System.Threading.Thread
+    Dim gmthread As System.Threading.Thread
     Dim gythread As System.Threading.Thread
-    Dim ythread As System.Threading.Thread
+    Dim gymthread As System.Threading.Thread
     ''' <summary>
     ''' String fields declared here start as Nothing until assigned. VB's &amp; operator and =
     ''' comparison treat Nothing as an empty string, but calling a member such as Length or Trim on
@@ -414,9 +414,7 @@ Partial Public Class Form1
     Dim KEYTOTALCOMMENT As Integer
     Dim fname As String
     ''' <summary>
-    ''' The single-start and cross-thread rules above apply to these four thread fields too. VB
-    ''' identifiers ignore case, so ythread and Yythread, and gthread and Ggthread, differ only by
-    ''' the doubled letter, not by capitalisation.
+    ''' The single-start and cross-thread rules above apply to these four thread fields too.
     ''' </summary>
     Dim ymthread As System.Threading.Thread
     Dim Ggthread As System.Threading.Thread
