@@ -243,7 +243,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
 
-        Dim ch As String = LogoPathBox.Text
         cmd.Dispose()
         cmd.Connection = Conn
         ' With no WHERE clause this writes the same path into every row of the logo table.
