@@ -131,7 +131,7 @@ Partial Public Class Form1
         btneditpro.Enabled = False
         ButtonViewProject.Enabled = False
         btnckrank.Enabled = False
-        HelpButton.Enabled = False
+        btnhelp.Enabled = False
         btnexit.Enabled = False
     End Sub
     'BUTTON VISIBLE FALSE ends here
@@ -141,7 +141,7 @@ Partial Public Class Form1
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
-        HelpButton.Enabled = True
+        btnhelp.Enabled = True
         btnexit.Enabled = True
     End Sub
     'BUTTON VISIBLE TRUE ends here
@@ -222,7 +222,7 @@ Partial Public Class Form1
 #End Region
 
 #Region "Help Starts"
-    Private Sub btnhelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButton.Click
+    Private Sub btnhelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnhelp.Click
         ShellOpen(DBPATH + "\prac.chm")
     End Sub
 #End Region
@@ -271,7 +271,7 @@ Partial Public Class Form1
         btneditpro.Enabled = False
         ButtonViewProject.Enabled = False
         btnckrank.Enabled = False
-        HelpButton.Enabled = False
+        btnhelp.Enabled = False
         btnexit.Enabled = False
         pnlcheckrank.Show()
         VISIBLEFALSE()

@@ -412,7 +412,7 @@ Partial Public Class Form1
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
-        HelpButton.Enabled = True
+        btnhelp.Enabled = True
         btnexit.Enabled = True
 
     End Sub
@@ -429,7 +429,7 @@ Partial Public Class Form1
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
-        HelpButton.Enabled = True
+        btnhelp.Enabled = True
         btnexit.Enabled = True
     End Sub
 
@@ -444,7 +444,7 @@ Partial Public Class Form1
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
-        HelpButton.Enabled = True
+        btnhelp.Enabled = True
         btnexit.Enabled = True
     End Sub
 
@@ -459,7 +459,7 @@ Partial Public Class Form1
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
-        HelpButton.Enabled = True
+        btnhelp.Enabled = True
         btnexit.Enabled = True
     End Sub
 

@@ -29,7 +29,7 @@ Partial Public Class Form1
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
 
-        HelpButton.Enabled = True
+        btnhelp.Enabled = True
         btnexit.Enabled = True
     End Sub
 
@@ -78,7 +78,7 @@ Partial Public Class Form1
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
         End If
 
@@ -141,7 +141,7 @@ Partial Public Class Form1
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
 
         End If
@@ -176,7 +176,7 @@ Partial Public Class Form1
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
         End If
     End Sub
@@ -202,7 +202,7 @@ Partial Public Class Form1
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
 
         End If
@@ -233,7 +233,7 @@ Partial Public Class Form1
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
 
         End If
@@ -609,7 +609,7 @@ Partial Public Class Form1
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
 
 
@@ -643,7 +643,7 @@ Partial Public Class Form1
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
 
         End If

@@ -26,7 +26,7 @@ Partial Public Class Form1
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
         End If
 
@@ -60,7 +60,7 @@ Partial Public Class Form1
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
         End If
 

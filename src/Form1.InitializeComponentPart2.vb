@@ -130,7 +130,7 @@ Partial Public Class Form1
         Me.Panel2.Size = New System.Drawing.Size(200, 376)
         Me.Panel2.TabIndex = 2
         Me.GroupBox3.Controls.Add(Me.btnexit)
-        Me.GroupBox3.Controls.Add(Me.HelpButton)
+        Me.GroupBox3.Controls.Add(Me.btnhelp)
         Me.GroupBox3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.GroupBox3.Location = New System.Drawing.Point(8, 264)
@@ -147,14 +147,14 @@ Partial Public Class Form1
         Me.btnexit.TabIndex = 47
         Me.btnexit.Text = "E&xit"
         Me.ToolTip1.SetToolTip(Me.btnexit, "Click here to Exit")
-        Me.HelpButton.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.HelpButton.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Location = New System.Drawing.Point(8, 23)
-        Me.HelpButton.Name = "HelpButton"
-        Me.HelpButton.Size = New System.Drawing.Size(168, 24)
-        Me.HelpButton.TabIndex = 46
-        Me.HelpButton.Text = "&Help"
-        Me.ToolTip1.SetToolTip(Me.HelpButton, "Click to view Help")
+        Me.btnhelp.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.btnhelp.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnhelp.Location = New System.Drawing.Point(8, 23)
+        Me.btnhelp.Name = "btnhelp"
+        Me.btnhelp.Size = New System.Drawing.Size(168, 24)
+        Me.btnhelp.TabIndex = 46
+        Me.btnhelp.Text = "&Help"
+        Me.ToolTip1.SetToolTip(Me.btnhelp, "Click to view Help")
         Me.GroupBox2.Controls.Add(Me.Button3)
         Me.GroupBox2.Controls.Add(Me.btnckrank)
         Me.GroupBox2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -283,12 +283,7 @@ Partial Public Class Form1
     Friend WithEvents Label39 As System.Windows.Forms.Label
     Friend WithEvents AddProfileButton As System.Windows.Forms.Button
     Friend WithEvents ButtonViewProject As System.Windows.Forms.Button
-    ''' <summary>
-    ''' This field shadows the inherited Form.HelpButton Boolean property, so code here that writes
-    ''' HelpButton reaches this Button. The title-bar help box is reachable only through
-    ''' MyBase.HelpButton.
-    ''' </summary>
-    Friend WithEvents HelpButton As System.Windows.Forms.Button
+    Friend WithEvents btnhelp As System.Windows.Forms.Button
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents Label9 As System.Windows.Forms.Label
