@@ -127,7 +127,7 @@ Partial Public Class Form1
     'private function
     'BUTTON VISIBLE FALSE starts here
     Private Sub BUTTONVISIBLEFALSE()
-        AddProfileButton.Enabled = False
+        AddProjectButton.Enabled = False
         btneditpro.Enabled = False
         ButtonViewProject.Enabled = False
         btnckrank.Enabled = False
@@ -137,7 +137,7 @@ Partial Public Class Form1
     'BUTTON VISIBLE FALSE ends here
     'BUTTON VISIBLE TRUE starts here
     Private Sub BUTTONVISIBLETRUE()
-        AddProfileButton.Enabled = True
+        AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
@@ -177,7 +177,7 @@ Partial Public Class Form1
 
 #Region "Add Project Starts"
     'Handles buttonclick events of AddProject
-    Private Sub btnaddpro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddProfileButton.Click
+    Private Sub btnaddpro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddProjectButton.Click
         Me.Location = New Point(200, 100)
         Me.Size = New Size(690, 580)
         VISIBLEFALSE()
@@ -267,7 +267,7 @@ Partial Public Class Form1
         logopath = cmd.ExecuteScalar
         LogoPathBox.Text = logopath
         'Code added here for Upgrade
-        AddProfileButton.Enabled = False
+        AddProjectButton.Enabled = False
         btneditpro.Enabled = False
         ButtonViewProject.Enabled = False
         btnckrank.Enabled = False

@@ -304,7 +304,7 @@ Partial Public Class Form1
 
         Panel2.Show()
         pnlhelp.Hide()
-        AddProfileButton.Enabled = True
+        AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True

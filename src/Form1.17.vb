@@ -408,7 +408,7 @@ Partial Public Class Form1
         Me.Size = New Size(224, 445)
 
         Panel2.Show()
-        AddProfileButton.Enabled = True
+        AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
@@ -425,7 +425,7 @@ Partial Public Class Form1
 
         pnladdproject.Hide()
 
-        AddProfileButton.Enabled = True
+        AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
@@ -440,7 +440,7 @@ Partial Public Class Form1
         Me.Size = New Size(224, 445)
 
         Panel2.Show()
-        AddProfileButton.Enabled = True
+        AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
@@ -455,7 +455,7 @@ Partial Public Class Form1
         Panel2.Show()
 
         pnlcheckrank.Hide()
-        AddProfileButton.Enabled = True
+        AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True

@@ -24,7 +24,7 @@ Partial Public Class Form1
         Me.Size = New System.Drawing.Size(224, 416)
         Panel2.Show()
         pnlcheckrank.Hide()
-        AddProfileButton.Enabled = True
+        AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
@@ -74,7 +74,7 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
@@ -137,7 +137,7 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
@@ -172,7 +172,7 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
@@ -198,7 +198,7 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
@@ -229,7 +229,7 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
@@ -605,7 +605,7 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
@@ -639,7 +639,7 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True

@@ -22,7 +22,7 @@ Partial Public Class Form1
             Panel2.Visible = True
             Me.ControlBox = True
 
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
@@ -56,7 +56,7 @@ Partial Public Class Form1
             Panel2.Visible = True
             Me.ControlBox = True
 
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True

@@ -102,7 +102,7 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
@@ -133,7 +133,7 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True

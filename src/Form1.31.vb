@@ -112,7 +112,7 @@ Partial Public Class Form1
             Me.Size = New Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
@@ -141,7 +141,7 @@ Partial Public Class Form1
             Me.Size = New Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True

@@ -75,7 +75,7 @@ Partial Public Class Form1
         Me.Button3 = New System.Windows.Forms.Button()
         Me.btnckrank = New System.Windows.Forms.Button()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.AddProfileButton = New System.Windows.Forms.Button()
+        Me.AddProjectButton = New System.Windows.Forms.Button()
         Me.ButtonViewProject = New System.Windows.Forms.Button()
         Me.btneditpro = New System.Windows.Forms.Button()
         Me.imageList1 = New System.Windows.Forms.ImageList(Me.components)

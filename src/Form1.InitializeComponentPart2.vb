@@ -183,7 +183,7 @@ Partial Public Class Form1
         Me.btnckrank.Text = "Check &Ranks"
         Me.ToolTip1.SetToolTip(Me.btnckrank, "Click to Check Ranks")
         Me.GroupBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(213, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.GroupBox1.Controls.Add(Me.AddProfileButton)
+        Me.GroupBox1.Controls.Add(Me.AddProjectButton)
         Me.GroupBox1.Controls.Add(Me.ButtonViewProject)
         Me.GroupBox1.Controls.Add(Me.btneditpro)
         Me.GroupBox1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -194,15 +194,15 @@ Partial Public Class Form1
         Me.GroupBox1.TabIndex = 48
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Select Project Options:"
-        Me.AddProfileButton.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.AddProfileButton.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AddProfileButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.AddProfileButton.Location = New System.Drawing.Point(8, 24)
-        Me.AddProfileButton.Name = "AddProfileButton"
-        Me.AddProfileButton.Size = New System.Drawing.Size(166, 24)
-        Me.AddProfileButton.TabIndex = 48
-        Me.AddProfileButton.Text = "&Add New Project"
-        Me.ToolTip1.SetToolTip(Me.AddProfileButton, "Click here to Add New Project")
+        Me.AddProjectButton.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.AddProjectButton.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AddProjectButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.AddProjectButton.Location = New System.Drawing.Point(8, 24)
+        Me.AddProjectButton.Name = "AddProjectButton"
+        Me.AddProjectButton.Size = New System.Drawing.Size(166, 24)
+        Me.AddProjectButton.TabIndex = 48
+        Me.AddProjectButton.Text = "&Add New Project"
+        Me.ToolTip1.SetToolTip(Me.AddProjectButton, "Click here to Add New Project")
         Me.ButtonViewProject.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.ButtonViewProject.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonViewProject.Location = New System.Drawing.Point(8, 88)

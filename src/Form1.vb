@@ -281,7 +281,7 @@ Partial Public Class Form1
     Friend WithEvents pnlhelp As System.Windows.Forms.Panel
     Friend WithEvents btneditpro As System.Windows.Forms.Button
     Friend WithEvents Label39 As System.Windows.Forms.Label
-    Friend WithEvents AddProfileButton As System.Windows.Forms.Button
+    Friend WithEvents AddProjectButton As System.Windows.Forms.Button
     Friend WithEvents ButtonViewProject As System.Windows.Forms.Button
     Friend WithEvents btnhelp As System.Windows.Forms.Button
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader

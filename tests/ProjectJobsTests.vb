@@ -33,7 +33,7 @@ Public Class ProjectJobsTests
 
     ''' <summary>Add New Project, Add: the URL, Next, the keywords (line breaks unless comma), Finish.</summary>
     Private Shared Sub AddProject(ByVal f As Form1, ByVal url As String, ByVal keywords As String, Optional ByVal comma As Boolean = False)
-        If f.AddProfileButton.Enabled Then f.AddProfileButton.PerformClick()
+        If f.AddProjectButton.Enabled Then f.AddProjectButton.PerformClick()
         f.btnurladd.PerformClick()
         f.txturl1.Text = url
         f.btnurl.PerformClick()
@@ -107,7 +107,7 @@ Public Class ProjectJobsTests
     Public Sub SeveralUrlsWithTheSameKeywordsGetOneRowPerPair()
         Dim folder As String = Nothing
         Using f As Form1 = OpenMainWindow(folder), w As New ModalWatcher
-            f.AddProfileButton.PerformClick()
+            f.AddProjectButton.PerformClick()
             f.Button1.PerformClick()
             f.txturls.Text = "one.com" & vbLf & "www.two.com" & vbLf & "https://three.com"
             f.NextButton.PerformClick()
@@ -145,7 +145,7 @@ Public Class ProjectJobsTests
             Dim py As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-c ""import xlwt,sys; b=xlwt.Workbook(); s=b.add_sheet('Sites')" &
                 "; [s.write(r, c, v) for r, c, v in [(0,0,'www.alpha.com'),(1,0,'seo'),(2,0,'links'),(0,1,'http://www.beta.com'),(1,1,'ranks'),(0,2,'https://www.gamma.com'),(1,2,'seo')]]; b.save(sys.argv[1])"" " & xls) With {.UseShellExecute = False})
             py.WaitForExit()
-            f.AddProfileButton.PerformClick()
+            f.AddProjectButton.PerformClick()
             f.btnexcel.PerformClick()
             Assert.Equal("sheet1", f.TextBox4.Text)
             f.TextBox4.Text = "Sites"
@@ -175,7 +175,7 @@ Public Class ProjectJobsTests
             Sql(folder, "insert into RankingTable values('http://www.a.com','links')")
             Sql(folder, "insert into RankingTable values('http://www.b.com','web')")
             ' Keywords are added to a stored URL on the Add New Project screen.
-            f.AddProfileButton.PerformClick()
+            f.AddProjectButton.PerformClick()
             f.listBox1.SelectedItem = "http://www.a.com"
             For Each kw As String In {"ranks", "seo"}
                 f.btnkeyadd.PerformClick()
