@@ -304,11 +304,11 @@ Partial Public Class Form1
 
         Panel2.Show()
         pnlhelp.Hide()
-        AddProfileButton.Enabled = True
+        AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
-        HelpButton.Enabled = True
+        btnhelp.Enabled = True
         btnexit.Enabled = True
 
     End Sub

@@ -408,11 +408,11 @@ Partial Public Class Form1
         Me.Size = New Size(224, 445)
 
         Panel2.Show()
-        AddProfileButton.Enabled = True
+        AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
-        HelpButton.Enabled = True
+        btnhelp.Enabled = True
         btnexit.Enabled = True
 
     End Sub
@@ -425,11 +425,11 @@ Partial Public Class Form1
 
         pnladdproject.Hide()
 
-        AddProfileButton.Enabled = True
+        AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
-        HelpButton.Enabled = True
+        btnhelp.Enabled = True
         btnexit.Enabled = True
     End Sub
 
@@ -440,11 +440,11 @@ Partial Public Class Form1
         Me.Size = New Size(224, 445)
 
         Panel2.Show()
-        AddProfileButton.Enabled = True
+        AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
-        HelpButton.Enabled = True
+        btnhelp.Enabled = True
         btnexit.Enabled = True
     End Sub
 
@@ -455,11 +455,11 @@ Partial Public Class Form1
         Panel2.Show()
 
         pnlcheckrank.Hide()
-        AddProfileButton.Enabled = True
+        AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
-        HelpButton.Enabled = True
+        btnhelp.Enabled = True
         btnexit.Enabled = True
     End Sub
 

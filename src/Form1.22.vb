@@ -24,12 +24,12 @@ Partial Public Class Form1
         Me.Size = New System.Drawing.Size(224, 416)
         Panel2.Show()
         pnlcheckrank.Hide()
-        AddProfileButton.Enabled = True
+        AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
         btnckrank.Enabled = True
 
-        HelpButton.Enabled = True
+        btnhelp.Enabled = True
         btnexit.Enabled = True
     End Sub
 
@@ -74,11 +74,11 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
         End If
 
@@ -121,7 +121,7 @@ Partial Public Class Form1
         REPMODE = "Detailed"
     End Sub
 
-    Private Sub btnst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleActionButton.Click
+    Private Sub btnst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleMsnActionButton.Click
         Dim msg As Microsoft.VisualBasic.MsgBoxResult
         msg = MsgBox("Do you want to Close " & "SEO Scores?", MsgBoxStyle.YesNo, "SEO Scores")
         If msg = MsgBoxResult.No Then
@@ -129,26 +129,26 @@ Partial Public Class Form1
         ElseIf msg = MsgBoxResult.Yes Then
             ' The thread is only aborted if it is not already in the Aborted state. This lets the
             ' stop button be used after a run has already been stopped.
-            If gthread.ThreadState <> Threading.ThreadState.Aborted Then
-                gthread.Abort()
+            If gmthread.ThreadState <> Threading.ThreadState.Aborted Then
+                gmthread.Abort()
             End If
             GroupBox11.Visible = False
             Me.Location = New System.Drawing.Point(400, 190)
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
 
         End If
 
     End Sub
 
-    Private Sub btnst1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleMsnStopAlt.Click
+    Private Sub btnst1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoogleMsnSecondaryButton.Click
         Dim msg As Microsoft.VisualBasic.MsgBoxResult
         msg = MsgBox("Do you want to Stop SEO Scores & wants to Generate Report?", MsgBoxStyle.YesNo, "SEO Scores")
         If msg = MsgBoxResult.No Then
@@ -156,14 +156,14 @@ Partial Public Class Form1
         ElseIf msg = MsgBoxResult.Yes Then
             ' The thread is stopped before the export so the list view is not changed while the
             ' report is written.
-            If gthread.ThreadState <> Threading.ThreadState.Aborted Then
-                gthread.Abort()
-                gthread.Join()
+            If gmthread.ThreadState <> Threading.ThreadState.Aborted Then
+                gmthread.Abort()
+                gmthread.Join()
             End If
 
             ' Count - 1 is passed as the index of the last row. An empty list gives -1.
-            HTMLEXPORT(txturl.Text.Trim, ListView4.Items.Count - 1)
-            HTMLEXPORT_External(txturl.Text.Trim, ListView4.Items.Count - 1)
+            HTMLEXPORT(GoogleMsnUrlLabel.Text.Trim, ListView4.Items.Count - 1)
+            HTMLEXPORT_External(GoogleMsnUrlLabel.Text.Trim, ListView4.Items.Count - 1)
 
             ' The report folder is opened after both exports have written into it.
             ShellOpen(REPPATH & "\RANKING REPORT")
@@ -172,11 +172,11 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
         End If
     End Sub
@@ -189,20 +189,20 @@ Partial Public Class Form1
         If msg = MsgBoxResult.No Then
             Exit Sub
         ElseIf msg = MsgBoxResult.Yes Then
-            ' This is the same stop sequence as for gthread, applied to ythread.
-            If ythread.ThreadState <> Threading.ThreadState.Aborted Then
-                ythread.Abort()
+            ' This is the same stop sequence as for gmthread, applied to gymthread.
+            If gymthread.ThreadState <> Threading.ThreadState.Aborted Then
+                gymthread.Abort()
             End If
             GroupBox11.Visible = False
             Me.Location = New System.Drawing.Point(400, 190)
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
 
         End If
@@ -214,12 +214,12 @@ Partial Public Class Form1
         If msg = MsgBoxResult.No Then
             Exit Sub
         ElseIf msg = MsgBoxResult.Yes Then
-            If ythread.ThreadState <> Threading.ThreadState.Aborted Then
-                ythread.Abort()
-                ythread.Join()
+            If gymthread.ThreadState <> Threading.ThreadState.Aborted Then
+                gymthread.Abort()
+                gymthread.Join()
             End If
 
-            ' The ythread results come from ListView5 and the site address from Label33.
+            ' The gymthread results come from ListView5 and the site address from Label33.
             HTMLEXPORT1(Label33.Text.Trim, ListView5.Items.Count - 1)
             HTMLEXPORT1_External(Label33.Text.Trim, ListView5.Items.Count - 1)
 
@@ -229,11 +229,11 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
 
         End If
@@ -284,7 +284,7 @@ Partial Public Class Form1
         KeyTextBox.Text = ""
         txturls.Text = ""
         txturls.Focus()
-        CancelButton.Visible = True
+        btnccl.Visible = True
         NextButton.Visible = True
     End Sub
 
@@ -308,7 +308,7 @@ Partial Public Class Form1
         ' runs.
         rbbreak.Checked = True
         rbcomma.Visible = True
-        CancelButton.Visible = False
+        btnccl.Visible = False
 
         Button8.Visible = True
 
@@ -316,7 +316,7 @@ Partial Public Class Form1
         Label41.Text = "Enter Keywords Seprated By:"
     End Sub
 
-    Private Sub btnccl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+    Private Sub btnccl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnccl.Click
         pnlmultiple.Visible = False
     End Sub
 
@@ -605,11 +605,11 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
 
 
@@ -639,11 +639,11 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             Me.ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
 
         End If

@@ -22,11 +22,11 @@ Partial Public Class Form1
             Panel2.Visible = True
             Me.ControlBox = True
 
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
         End If
 
@@ -56,11 +56,11 @@ Partial Public Class Form1
             Panel2.Visible = True
             Me.ControlBox = True
 
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
         End If
 

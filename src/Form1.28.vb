@@ -102,11 +102,11 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
         End If
     End Sub
@@ -133,11 +133,11 @@ Partial Public Class Form1
             Me.Size = New System.Drawing.Size(224, 445)
             Panel2.Visible = True
             ControlBox = True
-            AddProfileButton.Enabled = True
+            AddProjectButton.Enabled = True
             btneditpro.Enabled = True
             ButtonViewProject.Enabled = True
             btnckrank.Enabled = True
-            HelpButton.Enabled = True
+            btnhelp.Enabled = True
             btnexit.Enabled = True
         End If
     End Sub

@@ -34,8 +34,8 @@ Partial Public Class Form1
     Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
     Friend WithEvents ColumnHeader22 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader21 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents MonthButton As System.Windows.Forms.Button
-    Friend WithEvents FirstMonthButton As System.Windows.Forms.Button
+    Friend WithEvents MsnOnlyActionButton As System.Windows.Forms.Button
+    Friend WithEvents MsnOnlySecondaryButton As System.Windows.Forms.Button
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Label85 As System.Windows.Forms.Label
     Friend WithEvents btndone As System.Windows.Forms.Button
@@ -49,10 +49,7 @@ Partial Public Class Form1
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents lblrank As System.Windows.Forms.Label
     Friend WithEvents Label25 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' txturl is declared as a Label, not a TextBox, so it displays Text but accepts no typing.
-    ''' </summary>
-    Friend WithEvents txturl As System.Windows.Forms.Label
+    Friend WithEvents GoogleMsnUrlLabel As System.Windows.Forms.Label
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Label83 As System.Windows.Forms.Label
@@ -83,8 +80,8 @@ Partial Public Class Form1
     Friend WithEvents pnlMmrnkfund As System.Windows.Forms.Panel
     Friend WithEvents ColumnHeader20 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader19 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents CloseButton As System.Windows.Forms.Button
-    Friend WithEvents FirstYearButton As System.Windows.Forms.Button
+    Friend WithEvents YahooOnlyActionButton As System.Windows.Forms.Button
+    Friend WithEvents YahooOnlySecondaryButton As System.Windows.Forms.Button
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label77 As System.Windows.Forms.Label
     Friend WithEvents Label76 As System.Windows.Forms.Label
@@ -230,12 +227,7 @@ Partial Public Class Form1
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents txturls As System.Windows.Forms.TextBox
     Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
-    ''' <summary>
-    ''' This field shadows the inherited Form.CancelButton property, so inside this class the name
-    ''' means this Button. Setting the button that Esc triggers on the form has to go through
-    ''' MyBase.CancelButton.
-    ''' </summary>
-    Friend WithEvents CancelButton As System.Windows.Forms.Button
+    Friend WithEvents btnccl As System.Windows.Forms.Button
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents rbcomma As System.Windows.Forms.RadioButton
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
@@ -289,14 +281,9 @@ Partial Public Class Form1
     Friend WithEvents pnlhelp As System.Windows.Forms.Panel
     Friend WithEvents btneditpro As System.Windows.Forms.Button
     Friend WithEvents Label39 As System.Windows.Forms.Label
-    Friend WithEvents AddProfileButton As System.Windows.Forms.Button
+    Friend WithEvents AddProjectButton As System.Windows.Forms.Button
     Friend WithEvents ButtonViewProject As System.Windows.Forms.Button
-    ''' <summary>
-    ''' This field shadows the inherited Form.HelpButton Boolean property, so code here that writes
-    ''' HelpButton reaches this Button. The title-bar help box is reachable only through
-    ''' MyBase.HelpButton.
-    ''' </summary>
-    Friend WithEvents HelpButton As System.Windows.Forms.Button
+    Friend WithEvents btnhelp As System.Windows.Forms.Button
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents Label9 As System.Windows.Forms.Label
@@ -346,8 +333,8 @@ Partial Public Class Form1
     Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
     Friend WithEvents pnlbrowse As System.Windows.Forms.GroupBox
     Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
-    Friend WithEvents GoogleMsnStopAlt As System.Windows.Forms.Button
-    Friend WithEvents GoogleActionButton As System.Windows.Forms.Button
+    Friend WithEvents GoogleMsnSecondaryButton As System.Windows.Forms.Button
+    Friend WithEvents GoogleMsnActionButton As System.Windows.Forms.Button
     Friend WithEvents AllEnginesSecondaryButton As System.Windows.Forms.Button
     Friend WithEvents AllEnginesActionButton As System.Windows.Forms.Button
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
@@ -393,9 +380,9 @@ Partial Public Class Form1
     ''' Code running on it must not touch controls directly, since Windows Forms controls belong to
     ''' the thread that created them, so use Invoke or BeginInvoke.
     ''' </summary>
-    Dim gthread As System.Threading.Thread
+    Dim gmthread As System.Threading.Thread
     Dim gythread As System.Threading.Thread
-    Dim ythread As System.Threading.Thread
+    Dim gymthread As System.Threading.Thread
     ''' <summary>
     ''' String fields declared here start as Nothing until assigned. VB's &amp; operator and =
     ''' comparison treat Nothing as an empty string, but calling a member such as Length or Trim on
@@ -422,9 +409,7 @@ Partial Public Class Form1
     Dim KEYTOTALCOMMENT As Integer
     Dim fname As String
     ''' <summary>
-    ''' The single-start and cross-thread rules above apply to these four thread fields too. VB
-    ''' identifiers ignore case, so ythread and Yythread, and gthread and Ggthread, differ only by
-    ''' the doubled letter, not by capitalisation.
+    ''' The single-start and cross-thread rules above apply to these four thread fields too.
     ''' </summary>
     Dim ymthread As System.Threading.Thread
     Dim Ggthread As System.Threading.Thread

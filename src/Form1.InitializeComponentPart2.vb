@@ -130,7 +130,7 @@ Partial Public Class Form1
         Me.Panel2.Size = New System.Drawing.Size(200, 376)
         Me.Panel2.TabIndex = 2
         Me.GroupBox3.Controls.Add(Me.btnexit)
-        Me.GroupBox3.Controls.Add(Me.HelpButton)
+        Me.GroupBox3.Controls.Add(Me.btnhelp)
         Me.GroupBox3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(153, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.GroupBox3.Location = New System.Drawing.Point(8, 264)
@@ -147,14 +147,14 @@ Partial Public Class Form1
         Me.btnexit.TabIndex = 47
         Me.btnexit.Text = "E&xit"
         Me.ToolTip1.SetToolTip(Me.btnexit, "Click here to Exit")
-        Me.HelpButton.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.HelpButton.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Location = New System.Drawing.Point(8, 23)
-        Me.HelpButton.Name = "HelpButton"
-        Me.HelpButton.Size = New System.Drawing.Size(168, 24)
-        Me.HelpButton.TabIndex = 46
-        Me.HelpButton.Text = "&Help"
-        Me.ToolTip1.SetToolTip(Me.HelpButton, "Click to view Help")
+        Me.btnhelp.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.btnhelp.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnhelp.Location = New System.Drawing.Point(8, 23)
+        Me.btnhelp.Name = "btnhelp"
+        Me.btnhelp.Size = New System.Drawing.Size(168, 24)
+        Me.btnhelp.TabIndex = 46
+        Me.btnhelp.Text = "&Help"
+        Me.ToolTip1.SetToolTip(Me.btnhelp, "Click to view Help")
         Me.GroupBox2.Controls.Add(Me.Button3)
         Me.GroupBox2.Controls.Add(Me.btnckrank)
         Me.GroupBox2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -183,7 +183,7 @@ Partial Public Class Form1
         Me.btnckrank.Text = "Check &Ranks"
         Me.ToolTip1.SetToolTip(Me.btnckrank, "Click to Check Ranks")
         Me.GroupBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(213, Byte), Integer), CType(CType(214, Byte), Integer))
-        Me.GroupBox1.Controls.Add(Me.AddProfileButton)
+        Me.GroupBox1.Controls.Add(Me.AddProjectButton)
         Me.GroupBox1.Controls.Add(Me.ButtonViewProject)
         Me.GroupBox1.Controls.Add(Me.btneditpro)
         Me.GroupBox1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -194,15 +194,15 @@ Partial Public Class Form1
         Me.GroupBox1.TabIndex = 48
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Select Project Options:"
-        Me.AddProfileButton.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.AddProfileButton.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AddProfileButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.AddProfileButton.Location = New System.Drawing.Point(8, 24)
-        Me.AddProfileButton.Name = "AddProfileButton"
-        Me.AddProfileButton.Size = New System.Drawing.Size(166, 24)
-        Me.AddProfileButton.TabIndex = 48
-        Me.AddProfileButton.Text = "&Add New Project"
-        Me.ToolTip1.SetToolTip(Me.AddProfileButton, "Click here to Add New Project")
+        Me.AddProjectButton.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.AddProjectButton.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AddProjectButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.AddProjectButton.Location = New System.Drawing.Point(8, 24)
+        Me.AddProjectButton.Name = "AddProjectButton"
+        Me.AddProjectButton.Size = New System.Drawing.Size(166, 24)
+        Me.AddProjectButton.TabIndex = 48
+        Me.AddProjectButton.Text = "&Add New Project"
+        Me.ToolTip1.SetToolTip(Me.AddProjectButton, "Click here to Add New Project")
         Me.ButtonViewProject.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.ButtonViewProject.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonViewProject.Location = New System.Drawing.Point(8, 88)

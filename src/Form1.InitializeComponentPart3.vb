@@ -509,15 +509,15 @@ Partial Public Class Form1
         Me.GoogleMsnPanel.Controls.Add(Me.Label22)
         Me.GoogleMsnPanel.Controls.Add(Me.ListView4)
         Me.GoogleMsnPanel.Controls.Add(Me.Label23)
-        Me.GoogleMsnPanel.Controls.Add(Me.txturl)
+        Me.GoogleMsnPanel.Controls.Add(Me.GoogleMsnUrlLabel)
         Me.GoogleMsnPanel.Controls.Add(Me.Label24)
         Me.GoogleMsnPanel.Controls.Add(Me.Label25)
         Me.GoogleMsnPanel.Controls.Add(Me.lblrank)
         Me.GoogleMsnPanel.Controls.Add(Me.Label26)
         Me.GoogleMsnPanel.Controls.Add(Me.Label27)
         Me.GoogleMsnPanel.Controls.Add(Me.Label28)
-        Me.GoogleMsnPanel.Controls.Add(Me.GoogleMsnStopAlt)
-        Me.GoogleMsnPanel.Controls.Add(Me.GoogleActionButton)
+        Me.GoogleMsnPanel.Controls.Add(Me.GoogleMsnSecondaryButton)
+        Me.GoogleMsnPanel.Controls.Add(Me.GoogleMsnActionButton)
         Me.GoogleMsnPanel.Location = New System.Drawing.Point(392, 32)
         Me.GoogleMsnPanel.Name = "GoogleMsnPanel"
         Me.GoogleMsnPanel.Size = New System.Drawing.Size(72, 24)
@@ -593,13 +593,13 @@ Partial Public Class Form1
         Me.Label23.TabIndex = 47
         Me.Label23.Text = "Description: This report shows the postion of your website in the search engine."
         '
-        'txturl
+        'GoogleMsnUrlLabel
         '
-        Me.txturl.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txturl.Location = New System.Drawing.Point(56, 9)
-        Me.txturl.Name = "txturl"
-        Me.txturl.Size = New System.Drawing.Size(408, 16)
-        Me.txturl.TabIndex = 46
+        Me.GoogleMsnUrlLabel.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GoogleMsnUrlLabel.Location = New System.Drawing.Point(56, 9)
+        Me.GoogleMsnUrlLabel.Name = "GoogleMsnUrlLabel"
+        Me.GoogleMsnUrlLabel.Size = New System.Drawing.Size(408, 16)
+        Me.GoogleMsnUrlLabel.TabIndex = 46
         '
         'Label24
         '
@@ -659,25 +659,25 @@ Partial Public Class Form1
         Me.Label28.Text = "Waiting for"
         Me.Label28.Visible = False
         '
-        'GoogleMsnStopAlt
+        'GoogleMsnSecondaryButton
         '
-        Me.GoogleMsnStopAlt.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.GoogleMsnStopAlt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GoogleMsnStopAlt.Location = New System.Drawing.Point(472, 552)
-        Me.GoogleMsnStopAlt.Name = "GoogleMsnStopAlt"
-        Me.GoogleMsnStopAlt.Size = New System.Drawing.Size(168, 24)
-        Me.GoogleMsnStopAlt.TabIndex = 14
-        Me.GoogleMsnStopAlt.Text = "Stop && Generate Report"
+        Me.GoogleMsnSecondaryButton.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.GoogleMsnSecondaryButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GoogleMsnSecondaryButton.Location = New System.Drawing.Point(472, 552)
+        Me.GoogleMsnSecondaryButton.Name = "GoogleMsnSecondaryButton"
+        Me.GoogleMsnSecondaryButton.Size = New System.Drawing.Size(168, 24)
+        Me.GoogleMsnSecondaryButton.TabIndex = 14
+        Me.GoogleMsnSecondaryButton.Text = "Stop && Generate Report"
         '
-        'GoogleActionButton
+        'GoogleMsnActionButton
         '
-        Me.GoogleActionButton.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.GoogleActionButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GoogleActionButton.Location = New System.Drawing.Point(360, 552)
-        Me.GoogleActionButton.Name = "GoogleActionButton"
-        Me.GoogleActionButton.Size = New System.Drawing.Size(96, 24)
-        Me.GoogleActionButton.TabIndex = 14
-        Me.GoogleActionButton.Text = "Stop"
+        Me.GoogleMsnActionButton.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.GoogleMsnActionButton.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GoogleMsnActionButton.Location = New System.Drawing.Point(360, 552)
+        Me.GoogleMsnActionButton.Name = "GoogleMsnActionButton"
+        Me.GoogleMsnActionButton.Size = New System.Drawing.Size(96, 24)
+        Me.GoogleMsnActionButton.TabIndex = 14
+        Me.GoogleMsnActionButton.Text = "Stop"
         '
         'GroupBox11
         '
@@ -714,8 +714,8 @@ Partial Public Class Form1
         Me.pnlMmrnkfund.Controls.Add(Me.Label83)
         Me.pnlMmrnkfund.Controls.Add(Me.Label84)
         Me.pnlMmrnkfund.Controls.Add(Me.Label85)
-        Me.pnlMmrnkfund.Controls.Add(Me.FirstMonthButton)
-        Me.pnlMmrnkfund.Controls.Add(Me.MonthButton)
+        Me.pnlMmrnkfund.Controls.Add(Me.MsnOnlySecondaryButton)
+        Me.pnlMmrnkfund.Controls.Add(Me.MsnOnlyActionButton)
         Me.pnlMmrnkfund.Location = New System.Drawing.Point(488, 32)
         Me.pnlMmrnkfund.Name = "pnlMmrnkfund"
         Me.pnlMmrnkfund.Size = New System.Drawing.Size(80, 56)

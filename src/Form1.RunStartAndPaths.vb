@@ -114,8 +114,8 @@ Partial Public Class Form1
             GoogleMsnPanel.Location = New Point(8, 16)
             GoogleMsnPanel.Size = New Size(680, 592)
             GoogleMsnPanel.Show()
-            GoogleActionButton.Text = "Stop"
-            GoogleMsnStopAlt.Visible = True
+            GoogleMsnActionButton.Text = "Stop"
+            GoogleMsnSecondaryButton.Visible = True
             GroupBox11.Location = New Point(0, 0)
             GroupBox11.Size = New Size(725, 610)
             GroupBox11.Show()
@@ -183,8 +183,8 @@ Partial Public Class Form1
             YahooOnlyPanel.Location = New Point(8, 16)
             YahooOnlyPanel.Size = New Size(680, 590)
             YahooOnlyPanel.Show()
-            CloseButton.Text = "Stop"
-            FirstYearButton.Visible = True
+            YahooOnlyActionButton.Text = "Stop"
+            YahooOnlySecondaryButton.Visible = True
             GroupBox11.Location = New Point(0, 0)
             GroupBox11.Size = New Size(725, 610)
             GroupBox11.Show()
@@ -207,8 +207,8 @@ Partial Public Class Form1
             pnlMmrnkfund.Location = New Point(8, 16)
             pnlMmrnkfund.Size = New Size(680, 590)
             pnlMmrnkfund.Show()
-            MonthButton.Text = "Stop"
-            FirstMonthButton.Visible = True
+            MsnOnlyActionButton.Text = "Stop"
+            MsnOnlySecondaryButton.Visible = True
             GroupBox11.Location = New Point(0, 0)
             GroupBox11.Size = New Size(725, 610)
             GroupBox11.Show()
@@ -243,7 +243,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
 
-        Dim ch As String = LogoPathBox.Text
         cmd.Dispose()
         cmd.Connection = Conn
         ' With no WHERE clause this writes the same path into every row of the logo table.

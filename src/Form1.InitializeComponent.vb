@@ -19,7 +19,7 @@ Partial Public Class Form1
         Me.NextButton = New System.Windows.Forms.Button()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.txturls = New System.Windows.Forms.TextBox()
-        Me.CancelButton = New System.Windows.Forms.Button()
+        Me.btnccl = New System.Windows.Forms.Button()
         Me.KeyTextBox = New System.Windows.Forms.TextBox()
         Me.Button5 = New System.Windows.Forms.Button()
         Me.Button8 = New System.Windows.Forms.Button()
@@ -70,12 +70,12 @@ Partial Public Class Form1
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.btnexit = New System.Windows.Forms.Button()
-        Me.HelpButton = New System.Windows.Forms.Button()
+        Me.btnhelp = New System.Windows.Forms.Button()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.btnckrank = New System.Windows.Forms.Button()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.AddProfileButton = New System.Windows.Forms.Button()
+        Me.AddProjectButton = New System.Windows.Forms.Button()
         Me.ButtonViewProject = New System.Windows.Forms.Button()
         Me.btneditpro = New System.Windows.Forms.Button()
         Me.imageList1 = New System.Windows.Forms.ImageList(Me.components)
@@ -179,15 +179,15 @@ Partial Public Class Form1
         Me.ColumnHeader9 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.ColumnHeader10 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.Label23 = New System.Windows.Forms.Label()
-        Me.txturl = New System.Windows.Forms.Label()
+        Me.GoogleMsnUrlLabel = New System.Windows.Forms.Label()
         Me.Label24 = New System.Windows.Forms.Label()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.lblrank = New System.Windows.Forms.Label()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.Label28 = New System.Windows.Forms.Label()
-        Me.GoogleMsnStopAlt = New System.Windows.Forms.Button()
-        Me.GoogleActionButton = New System.Windows.Forms.Button()
+        Me.GoogleMsnSecondaryButton = New System.Windows.Forms.Button()
+        Me.GoogleMsnActionButton = New System.Windows.Forms.Button()
         Me.GroupBox11 = New System.Windows.Forms.GroupBox()
         Me.pnlMmrnkfund = New System.Windows.Forms.Panel()
         Me.lblMSRE = New System.Windows.Forms.Label()
@@ -205,8 +205,8 @@ Partial Public Class Form1
         Me.Label83 = New System.Windows.Forms.Label()
         Me.Label84 = New System.Windows.Forms.Label()
         Me.Label85 = New System.Windows.Forms.Label()
-        Me.FirstMonthButton = New System.Windows.Forms.Button()
-        Me.MonthButton = New System.Windows.Forms.Button()
+        Me.MsnOnlySecondaryButton = New System.Windows.Forms.Button()
+        Me.MsnOnlyActionButton = New System.Windows.Forms.Button()
         Me.YahooOnlyPanel = New System.Windows.Forms.Panel()
         Me.SearchEngineLabel = New System.Windows.Forms.Label()
         Me.Label70 = New System.Windows.Forms.Label()
@@ -223,8 +223,8 @@ Partial Public Class Form1
         Me.Label75 = New System.Windows.Forms.Label()
         Me.Label76 = New System.Windows.Forms.Label()
         Me.Label77 = New System.Windows.Forms.Label()
-        Me.FirstYearButton = New System.Windows.Forms.Button()
-        Me.CloseButton = New System.Windows.Forms.Button()
+        Me.YahooOnlySecondaryButton = New System.Windows.Forms.Button()
+        Me.YahooOnlyActionButton = New System.Windows.Forms.Button()
         Me.pnlGgrnkfund = New System.Windows.Forms.Panel()
         Me.lblGSRE = New System.Windows.Forms.Label()
         Me.Label62 = New System.Windows.Forms.Label()
@@ -420,7 +420,7 @@ Partial Public Class Form1
         Me.pnlmultiple.Controls.Add(Me.NextButton)
         Me.pnlmultiple.Controls.Add(Me.Label41)
         Me.pnlmultiple.Controls.Add(Me.txturls)
-        Me.pnlmultiple.Controls.Add(Me.CancelButton)
+        Me.pnlmultiple.Controls.Add(Me.btnccl)
         Me.pnlmultiple.Controls.Add(Me.KeyTextBox)
         Me.pnlmultiple.Controls.Add(Me.Button5)
         Me.pnlmultiple.Controls.Add(Me.Button8)
@@ -493,17 +493,17 @@ Partial Public Class Form1
         Me.txturls.TabIndex = 0
         Me.txturls.Text = ""
         '
-        'CancelButton
+        'btnccl
         '
-        Me.CancelButton.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.CancelButton.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Location = New System.Drawing.Point(272, 184)
-        Me.CancelButton.Name = "btnccl"
-        Me.CancelButton.Size = New System.Drawing.Size(72, 24)
-        Me.CancelButton.TabIndex = 2
-        Me.CancelButton.TabStop = False
-        Me.CancelButton.Text = "&Cancel"
-        Me.ToolTip1.SetToolTip(Me.CancelButton, "Click to Exit")
+        Me.btnccl.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.btnccl.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnccl.Location = New System.Drawing.Point(272, 184)
+        Me.btnccl.Name = "btnccl"
+        Me.btnccl.Size = New System.Drawing.Size(72, 24)
+        Me.btnccl.TabIndex = 2
+        Me.btnccl.TabStop = False
+        Me.btnccl.Text = "&Cancel"
+        Me.ToolTip1.SetToolTip(Me.btnccl, "Click to Exit")
         '
         'KeyTextBox
         '
