@@ -108,7 +108,7 @@ Partial Public Class Form1
         MUREL = URL.ToString
         MUREL = MUREL.Replace("'", "''")
 
-        KEYWORD = RemoveQuote(KEYWORD)
+        KEYWORD = EscapeQuotes(KEYWORD)
         cmd.Dispose()
         cmd.Connection = Conn
         cmd.CommandText = "select count(RANK) from GOOGLE where Url=@url and keyword=@keyword"
@@ -189,7 +189,7 @@ Partial Public Class Form1
         Dim MUREL As String
         MUREL = URL.ToString
         MUREL = MUREL.Replace("'", "''")
-        KEYWORD = RemoveQuote(KEYWORD)
+        KEYWORD = EscapeQuotes(KEYWORD)
 
         _yahooCommand.Dispose()
         _yahooCommand.Connection = Conn
@@ -256,7 +256,7 @@ Partial Public Class Form1
         MUREL = URL.ToString
         MUREL = MUREL.Replace("'", "''")
 
-        KEYWORD = RemoveQuote(KEYWORD)
+        KEYWORD = EscapeQuotes(KEYWORD)
         cmd.Dispose()
         cmd.Connection = Conn
         cmd.CommandText = "select count(RANK) from MSN where Url=@url and keyword = @keyword"

@@ -328,7 +328,7 @@ Partial Public Class Form1
         Dim str As String
 
         url = url.Trim()
-        url = RemoveQuote(url)
+        url = EscapeQuotes(url)
 
         url = url.ToLower()
         ' A secure address is stored as its http form.

@@ -67,10 +67,10 @@ Partial Public Class Form1
                     If strurl.StartsWith("https://") Then strurl = strurl.Substring(8)
                     If Not strurl.StartsWith("http://") Then strurl = "http://" + strurl
                     strurl = strurl.Replace("#", ".")
-                    strurl = RemoveQuote(strurl)
+                    strurl = EscapeQuotes(strurl)
                     strurl = strurl.ToLower
                     strkeyword = mydb.Tables(0).Rows(s)(i).ToString
-                    strkeyword = RemoveQuote(strkeyword)
+                    strkeyword = EscapeQuotes(strkeyword)
                     ' cmd was bound to the Excel connection for the select; the inserts go to the
                     ' ranking database on Conn.
                     cmd.Dispose()
@@ -95,7 +95,7 @@ Partial Public Class Form1
     ''' joe''s. Apply it only once per value, since a second pass doubles the quotes again. Nothing
     ''' is returned unchanged.
     ''' </summary>
-    Private Function RemoveQuote(ByVal SS As String) As String
+    Private Function EscapeQuotes(ByVal SS As String) As String
         Dim Variable As String
         If SS Is Nothing Then Return SS
         SS = SS.Replace("'", "''")
@@ -119,7 +119,7 @@ Partial Public Class Form1
             cmd.Dispose()
             cmd.Connection = Conn
             ' This update has no WHERE clause, so every row of Logo gets the path.
-            cmd.CommandText = "update Logo set Logopath='" & RemoveQuote(pic.Trim) & "'"
+            cmd.CommandText = "update Logo set Logopath='" & EscapeQuotes(pic.Trim) & "'"
             cmd.ExecuteNonQuery()
         End If
     End Sub
@@ -383,7 +383,7 @@ Partial Public Class Form1
         strurl = Trim(strurl.Replace("}", ""))
         cmd.Dispose()
         cmd.Connection = Conn
-        cmd.CommandText = "Select keyword from RankingTable where Url='" + RemoveQuote(strurl) + "'"
+        cmd.CommandText = "Select keyword from RankingTable where Url='" + EscapeQuotes(strurl) + "'"
         _dataAdapter.SelectCommand = cmd
         _dataAdapter.Fill(viewds)
         If viewds.Tables(0).Rows.Count = 0 Then Exit Sub
@@ -416,9 +416,9 @@ Partial Public Class Form1
         Dim count As Integer
         url = listBox1.SelectedItem
         kw = Trim(txtked.Text)
-        kw = RemoveQuote(kw)
+        kw = EscapeQuotes(kw)
         ' kw is already quoted, so it is used as is. url is quoted here.
-        cmd.CommandText = "Select count(*) from RankingTable where Url='" + RemoveQuote(url) + "' and Keyword='" + kw + "'"
+        cmd.CommandText = "Select count(*) from RankingTable where Url='" + EscapeQuotes(url) + "' and Keyword='" + kw + "'"
         count = cmd.ExecuteScalar
         ' A URL never gets the same keyword twice through this path.
         If count <> 0 Then
@@ -429,7 +429,7 @@ Partial Public Class Form1
                 MsgBox("Cannot edit a blank keyword ", MsgBoxStyle.Information, "SEO Scores")
                 Exit Sub
             Else
-                cmd.CommandText = "Insert into RankingTable Values('" + RemoveQuote(url) + "','" + kw + "')"
+                cmd.CommandText = "Insert into RankingTable Values('" + EscapeQuotes(url) + "','" + kw + "')"
                 cmd.ExecuteNonQuery()
                 ' Cleared here; EDITKEY refills it from the database.
                 listBox2.Items.Clear()
@@ -443,14 +443,14 @@ Partial Public Class Form1
         url = listBox1.SelectedItem
         kwd2 = listBox2.SelectedItem
         kw = Trim(txtked.Text)
-        kw = RemoveQuote(kw)
-        cmd.CommandText = "Select count(*) from RankingTable where Url='" + RemoveQuote(url) + "' and Keyword='" + kw + "'"
+        kw = EscapeQuotes(kw)
+        cmd.CommandText = "Select count(*) from RankingTable where Url='" + EscapeQuotes(url) + "' and Keyword='" + kw + "'"
         count = cmd.ExecuteScalar
         If count <> 0 Then
             ' A match is allowed when the text equals the keyword being edited, so saving it
             ' unchanged is not rejected. kw has its quotes doubled, so it is compared with the
             ' keyword quoted the same way.
-            If kw = RemoveQuote(COMPARE_KEY) Then
+            If kw = EscapeQuotes(COMPARE_KEY) Then
             Else
                 MsgBox("This Keyword already exists with this Url.", MsgBoxStyle.Information, "SEO Scores")
                 Exit Sub
@@ -461,7 +461,7 @@ Partial Public Class Form1
             Exit Sub
         End If
         ' The row to change is found by the old keyword still selected in listBox2.
-        cmd.CommandText = "update RankingTable set Keyword='" + kw + "' where Url='" + RemoveQuote(url) + "' and Keyword='" + RemoveQuote(kwd2) + "'"
+        cmd.CommandText = "update RankingTable set Keyword='" + kw + "' where Url='" + EscapeQuotes(url) + "' and Keyword='" + EscapeQuotes(kwd2) + "'"
         cmd.ExecuteNonQuery()
         listBox2.Items.Clear()
         Exit Sub
@@ -472,7 +472,7 @@ Partial Public Class Form1
         strurl = listBox1.SelectedItem
         Dim i As Integer
         Dim mydb As New DataSet
-        cmd.CommandText = "Select Keyword from RankingTable where Url='" + RemoveQuote(strurl) + "'"
+        cmd.CommandText = "Select Keyword from RankingTable where Url='" + EscapeQuotes(strurl) + "'"
         _dataAdapter.SelectCommand = cmd
         mydb.Reset()
         _dataAdapter.Fill(mydb)
@@ -497,7 +497,7 @@ Partial Public Class Form1
         Dim i As Integer
         Dim mydb As New DataSet
 
-        cmd.CommandText = "Select Keyword from RankingTable where Url='" + RemoveQuote(strurl) + "'"
+        cmd.CommandText = "Select Keyword from RankingTable where Url='" + EscapeQuotes(strurl) + "'"
         _dataAdapter.SelectCommand = cmd
         mydb.Reset()
         _dataAdapter.Fill(mydb)
@@ -547,19 +547,19 @@ Partial Public Class Form1
                     cmd.Connection = Conn
                     ' The keyword row and its stored results in Google, YAHOO and MSN are removed
                     ' together, so no orphaned rankings remain.
-                    cmd.CommandText = "Delete from RankingTable where Url='" & RemoveQuote(listBox1.SelectedItem) & "' and Keyword='" & RemoveQuote(listBox2.Items(i)) & "'"
+                    cmd.CommandText = "Delete from RankingTable where Url='" & EscapeQuotes(listBox1.SelectedItem) & "' and Keyword='" & EscapeQuotes(listBox2.Items(i)) & "'"
                     cmd.ExecuteNonQuery()
                     cmd.Dispose()
                     cmd.Connection = Conn
-                    cmd.CommandText = "Delete from Google where Url='" & RemoveQuote(listBox1.SelectedItem) & "' and Keyword='" & RemoveQuote(listBox2.Items(i)) & "'"
+                    cmd.CommandText = "Delete from Google where Url='" & EscapeQuotes(listBox1.SelectedItem) & "' and Keyword='" & EscapeQuotes(listBox2.Items(i)) & "'"
                     cmd.ExecuteNonQuery()
                     cmd.Dispose()
                     cmd.Connection = Conn
-                    cmd.CommandText = "Delete from YAHOO where Url='" & RemoveQuote(listBox1.SelectedItem) & "' and Keyword='" & RemoveQuote(listBox2.Items(i)) & "'"
+                    cmd.CommandText = "Delete from YAHOO where Url='" & EscapeQuotes(listBox1.SelectedItem) & "' and Keyword='" & EscapeQuotes(listBox2.Items(i)) & "'"
                     cmd.ExecuteNonQuery()
                     cmd.Dispose()
                     cmd.Connection = Conn
-                    cmd.CommandText = "Delete from MSN where Url='" & RemoveQuote(listBox1.SelectedItem) & "' and Keyword='" & RemoveQuote(listBox2.Items(i)) & "'"
+                    cmd.CommandText = "Delete from MSN where Url='" & EscapeQuotes(listBox1.SelectedItem) & "' and Keyword='" & EscapeQuotes(listBox2.Items(i)) & "'"
                     cmd.ExecuteNonQuery()
                 End If
             Next

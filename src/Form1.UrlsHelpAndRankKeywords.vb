@@ -16,7 +16,7 @@ Partial Public Class Form1
 
     Function check(ByVal url As String) As Boolean
 
-        url = RemoveQuote(url)
+        url = EscapeQuotes(url)
         ' A secure address is looked up as its http form.
         If url.StartsWith("https://") Then url = "http://" + url.Substring(8)
         If url.StartsWith("http://") Then url = url.Replace("http://", "")
@@ -79,7 +79,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnfinish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfinish.Click
         Dim u As String = txturl1.Text.Trim
-        u = RemoveQuote(u)
+        u = EscapeQuotes(u)
         u = ReturnURL(u)
         Panel1.Visible = False
         Dim i As Integer
