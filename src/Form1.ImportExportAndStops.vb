@@ -470,7 +470,7 @@ Partial Public Class Form1
         txtpathDB.Focus()
         DatabasePathTextBox.Text = ""
         DatabasePathTextBox.Focus()
-        BUTTONVISIBLEFALSE()
+        DisableMenuButtons()
 
     End Sub
 
@@ -506,14 +506,14 @@ Partial Public Class Form1
         Me.Size = New System.Drawing.Size(224, 445)
         MsgBox("DataBase Exported", MsgBoxStyle.OkOnly, "SEO Scores")
         ShellOpen(DatabasePathTextBox.Text + "\Ranking Database")
-        BUTTONVISIBLETRUE()
+        EnableMenuButtons()
     End Sub
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         Panel7.Hide()
         Me.Location = New System.Drawing.Point(400, 190)
         Me.Size = New System.Drawing.Size(224, 445)
-        BUTTONVISIBLETRUE()
+        EnableMenuButtons()
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
@@ -553,7 +553,7 @@ Partial Public Class Form1
         Me.Location = New System.Drawing.Point(400, 190)
         Me.Size = New System.Drawing.Size(224, 445)
         MsgBox("DataBase Imported", MsgBoxStyle.OkOnly, "SEO Scores")
-        BUTTONVISIBLETRUE()
+        EnableMenuButtons()
     End Sub
 
 
@@ -583,7 +583,7 @@ Partial Public Class Form1
         Panel7.Hide()
         Me.Location = New System.Drawing.Point(400, 190)
         Me.Size = New System.Drawing.Size(224, 445)
-        BUTTONVISIBLETRUE()
+        EnableMenuButtons()
     End Sub
 
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

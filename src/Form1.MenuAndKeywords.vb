@@ -126,7 +126,7 @@ Partial Public Class Form1
 #End Region
     'private function
     'BUTTON VISIBLE FALSE starts here
-    Private Sub BUTTONVISIBLEFALSE()
+    Private Sub DisableMenuButtons()
         AddProfileButton.Enabled = False
         btneditpro.Enabled = False
         ButtonViewProject.Enabled = False
@@ -136,7 +136,7 @@ Partial Public Class Form1
     End Sub
     'BUTTON VISIBLE FALSE ends here
     'BUTTON VISIBLE TRUE starts here
-    Private Sub BUTTONVISIBLETRUE()
+    Private Sub EnableMenuButtons()
         AddProfileButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
@@ -164,7 +164,7 @@ Partial Public Class Form1
         Me.Location = New Point(200, 200)
         Me.Size = New Size(656, 425)
         VISIBLEFALSE()
-        BUTTONVISIBLEFALSE()
+        DisableMenuButtons()
         pnlviewproject.Location = New Point(0, 0)
         pnlviewproject.Size = New Size(656, 425)
         Panel2.Visible = False
@@ -181,7 +181,7 @@ Partial Public Class Form1
         Me.Location = New Point(200, 100)
         Me.Size = New Size(690, 580)
         VISIBLEFALSE()
-        BUTTONVISIBLEFALSE()
+        DisableMenuButtons()
         pnladdproject.Location = New Point(0, 0)
         pnladdproject.Size = New Size(680, 570)
         pnladdproject.Visible = True
@@ -204,7 +204,7 @@ Partial Public Class Form1
         Me.Location = New Point(200, 100)
         Me.Size = New Size(690, 580)
         VISIBLEFALSE()
-        BUTTONVISIBLEFALSE()
+        DisableMenuButtons()
         pnladdproject.Location = New Point(0, 0)
         pnladdproject.Size = New Size(680, 570)
         pnladdproject.Visible = True
@@ -259,7 +259,7 @@ Partial Public Class Form1
         MsnCheck.Checked = False
         ListBox4.Items.Clear()
         ListBox5.Items.Clear()
-        BUTTONVISIBLEFALSE()
+        DisableMenuButtons()
         Dim logopath As String
         cmd.Dispose()
         cmd.Connection = Conn
