@@ -14,7 +14,7 @@ Partial Public Class Form1
 
 #End Region
 
-    Function check(ByVal url As String) As Boolean
+    Function UrlExists(ByVal url As String) As Boolean
 
         url = EscapeQuotes(url)
         ' A secure address is looked up as its http form.
@@ -44,7 +44,7 @@ Partial Public Class Form1
     ''' stored. Line break is the default separator.
     ''' </summary>
     Private Sub BTNURLCLICK()
-        If check(txturl1.Text.Trim) = False Then
+        If UrlExists(txturl1.Text.Trim) = False Then
             pnladdurl.Location = New System.Drawing.Point(160, 80)
             pnladdurl.Size = New System.Drawing.Size(384, 288)
             btnurl.Visible = False
@@ -211,9 +211,9 @@ Partial Public Class Form1
             MsgBox("Cannot edit a blank keyword", 64, "SEO Scores")
             Exit Sub
         End If
-        ' check normalizes its argument, so typing a bare domain that matches a stored URL counts
+        ' UrlExists normalizes its argument, so typing a bare domain that matches a stored URL counts
         ' as existing. Resubmitting the unchanged URL passes, because it equals COMPARE_KEY.
-        If check(txturled.Text) = True Then
+        If UrlExists(txturled.Text) = True Then
             If txturled.Text <> COMPARE_KEY Then
                 MsgBox("This URL already Exists", 64, "SEO Scores")
                 Exit Sub
