@@ -411,7 +411,7 @@ Partial Public Class Form1
     End Sub
     'Add keyword... 
     'adds keyword to specified URL$
-    Private Sub keywd()
+    Private Sub AddKeyword()
         Dim url, kw As String
         Dim count As Integer
         url = listBox1.SelectedItem
@@ -437,7 +437,7 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub keywd1()
+    Private Sub UpdateKeyword()
         Dim count As Integer
         Dim url, kw, kwd2 As String
         url = listBox1.SelectedItem
@@ -488,9 +488,9 @@ Partial Public Class Form1
     Private Sub EDITKEY()
         ' Both paths run before the list is reloaded, so listBox2 shows the saved state.
         If key = "add" Then
-            keywd()
+            AddKeyword()
         Else
-            keywd1()
+            UpdateKeyword()
         End If
         Dim strurl As String
         strurl = listBox1.SelectedItem
@@ -525,7 +525,7 @@ Partial Public Class Form1
             pnlkeywd.Size = New Size(240, 73)
             pnlkeywd.Location = New Point(208, 216)
             txtked.Text = listBox2.SelectedItem
-            ' Keeps the original text for keywd1's unchanged-keyword test.
+            ' Keeps the original text for UpdateKeyword's unchanged-keyword test.
             COMPARE_KEY = txtked.Text
             txtked.Focus()
         End If
