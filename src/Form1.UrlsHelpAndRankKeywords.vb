@@ -60,8 +60,7 @@ Partial Public Class Form1
             txtkeyword.Focus()
             lblurl.Text = "Enter Keywords Seprated By:"
         Else
-            ' Style 64 is the information icon.
-            MsgBox("This url already Exists", 64, "SEO Scores")
+            MsgBox("This url already Exists", MsgBoxStyle.Information, "SEO Scores")
         End If
     End Sub
     Private Sub btnurl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnurl.Click
@@ -109,7 +108,7 @@ Partial Public Class Form1
         End If
 
         If Trim(txtkeyword.Text) = "" Then
-            MsgBox("You must enter some keywords to add url", 64, "SEO Scores")
+            MsgBox("You must enter some keywords to add url", MsgBoxStyle.Information, "SEO Scores")
             Return
         Else
             listBox1.Items.Clear()
@@ -190,7 +189,7 @@ Partial Public Class Form1
     Private Sub btnurledit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnurledit.Click
         If listBox1.Items.Count = 0 Then Exit Sub
         If listBox1.SelectedItem = "" Then
-            MsgBox("Select an edit to Modify", 64, "SEO Scores")
+            MsgBox("Select an edit to Modify", MsgBoxStyle.Information, "SEO Scores")
 
             Exit Sub
         End If
@@ -208,14 +207,14 @@ Partial Public Class Form1
     Private Sub EDITURL()
         Dim U As String = listBox1.SelectedItem
         If txturled.Text = "" Then
-            MsgBox("Cannot edit a blank keyword", 64, "SEO Scores")
+            MsgBox("Cannot edit a blank keyword", MsgBoxStyle.Information, "SEO Scores")
             Exit Sub
         End If
         ' UrlExists normalizes its argument, so typing a bare domain that matches a stored URL counts
         ' as existing. Resubmitting the unchanged URL passes, because it equals COMPARE_KEY.
         If UrlExists(txturled.Text) = True Then
             If txturled.Text <> COMPARE_KEY Then
-                MsgBox("This URL already Exists", 64, "SEO Scores")
+                MsgBox("This URL already Exists", MsgBoxStyle.Information, "SEO Scores")
                 Exit Sub
             End If
         End If
@@ -256,11 +255,10 @@ Partial Public Class Form1
         Dim msgRes As MsgBoxResult
         Dim u As String = listBox1.SelectedItem
         If u = "" Then
-            MsgBox("First Select Keyword", 64, "SEO Scores")
+            MsgBox("First Select Keyword", MsgBoxStyle.Information, "SEO Scores")
             Exit Sub
         End If
-        ' Style 3 is Yes/No/Cancel. Only Yes continues.
-        msgRes = MsgBox("Do you want to Delete  " + u, 3, "SEO Scores")
+        msgRes = MsgBox("Do you want to Delete  " + u, MsgBoxStyle.YesNoCancel, "SEO Scores")
 
         If msgRes = MsgBoxResult.Cancel Or msgRes = MsgBoxResult.No Then Exit Sub
         cmd.Dispose()
@@ -390,7 +388,7 @@ Partial Public Class Form1
         REPMODE = "Brief"
         If ComboBox1.Items.Count = 0 Then Exit Sub
         If ListBox5.Items.Count = 0 Then
-            MsgBox("First Select Keywords", 64, "SEO Scores")
+            MsgBox("First Select Keywords", MsgBoxStyle.Information, "SEO Scores")
             Exit Sub
         End If
 
