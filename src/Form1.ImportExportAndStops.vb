@@ -34,10 +34,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub txturl1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txturl1.KeyDown
-        Dim key As Integer
-        key = e.KeyValue
-        ' Key code 13 is Enter, so pressing Enter in the box submits it.
-        If key = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BTNURLCLICK()
         End If
     End Sub
@@ -85,19 +82,13 @@ Partial Public Class Form1
 
     End Sub
     Private Sub txturled_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txturled.KeyDown
-        Dim key As Integer
-        key = e.KeyValue
-        ' Key code 13 is Enter, so pressing Enter in the box submits it.
-        If key = 13 Then
+        If e.KeyValue = Keys.Enter Then
             EDITURL()
         End If
     End Sub
 
     Private Sub txtked_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtked.KeyDown
-        Dim key As Integer
-        key = e.KeyValue
-        ' Key code 13 is Enter, so pressing Enter in the box submits it.
-        If key = 13 Then
+        If e.KeyValue = Keys.Enter Then
             EDITKEY()
         End If
     End Sub
@@ -260,10 +251,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox4.KeyDown
-        Dim key As Integer
-        key = e.KeyValue
-        ' Key code 13 is Enter, so pressing Enter in the box submits it.
-        If key = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BROWSEEXCEL()
         End If
     End Sub
