@@ -313,8 +313,6 @@ Partial Public Class Form1
 
     End Sub
     Private Function ReturnURL(ByVal url As String) As String
-        Dim str As String
-
         url = url.Trim()
         url = EscapeQuotes(url)
 
@@ -333,8 +331,7 @@ Partial Public Class Form1
         ' the same way.
         url = "http://www." & url
 
-        str = url.Trim()
-        Return str
+        Return url.Trim()
 
     End Function
     ''' <summary>

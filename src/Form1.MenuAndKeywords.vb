@@ -96,11 +96,9 @@ Partial Public Class Form1
     ''' is returned unchanged.
     ''' </summary>
     Private Function EscapeQuotes(ByVal SS As String) As String
-        Dim Variable As String
         If SS Is Nothing Then Return SS
         SS = SS.Replace("'", "''")
-        Variable = SS
-        Return Variable
+        Return SS
     End Function
     'check the image path in the database
     'if not avaliable means insert the exe stored path of image
@@ -260,12 +258,10 @@ Partial Public Class Form1
         ListBox4.Items.Clear()
         ListBox5.Items.Clear()
         DisableMenuButtons()
-        Dim logopath As String
         cmd.Dispose()
         cmd.Connection = Conn
         cmd.CommandText = "select logopath from logo"
-        logopath = cmd.ExecuteScalar
-        LogoPathBox.Text = logopath
+        LogoPathBox.Text = cmd.ExecuteScalar
         'Code added here for Upgrade
         AddProfileButton.Enabled = False
         btneditpro.Enabled = False

@@ -364,8 +364,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
-        Dim c2 As Integer = ListBox3.SelectedIndex
-        SHOWHELP(c2)
+        SHOWHELP(ListBox3.SelectedIndex)
     End Sub
 
     Private Sub btnhelpnext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnhelpnext.Click
