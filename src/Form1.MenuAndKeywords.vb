@@ -122,8 +122,6 @@ Partial Public Class Form1
         End If
     End Sub
 #End Region
-    'private function
-    'BUTTON VISIBLE FALSE starts here
     Private Sub DisableMenuButtons()
         AddProfileButton.Enabled = False
         btneditpro.Enabled = False
@@ -132,8 +130,6 @@ Partial Public Class Form1
         HelpButton.Enabled = False
         btnexit.Enabled = False
     End Sub
-    'BUTTON VISIBLE FALSE ends here
-    'BUTTON VISIBLE TRUE starts here
     Private Sub EnableMenuButtons()
         AddProfileButton.Enabled = True
         btneditpro.Enabled = True
@@ -142,8 +138,6 @@ Partial Public Class Form1
         HelpButton.Enabled = True
         btnexit.Enabled = True
     End Sub
-    'BUTTON VISIBLE TRUE ends here
-    'VISIBLE FALSE starts here
     Private Sub VISIBLEFALSE()
 
         pnlviewproject.Hide()
@@ -153,7 +147,6 @@ Partial Public Class Form1
         pnlcheckrank.Hide()
         Panel7.Hide()
     End Sub
-    'VISIBLE FALSE ends here
 
 
 #Region "View Project Starts"
@@ -249,7 +242,6 @@ Partial Public Class Form1
 
 #Region "Check Ranking Starts"
     Private Sub btnckrank_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnckrank.Click
-        'Code added here for Upgrade
         Me.Location = New Point(150, 80)
         Me.Size = New Size(690, 620)
         chkgoogle.Checked = True
@@ -262,7 +254,6 @@ Partial Public Class Form1
         cmd.Connection = Conn
         cmd.CommandText = "select logopath from logo"
         LogoPathBox.Text = cmd.ExecuteScalar
-        'Code added here for Upgrade
         AddProfileButton.Enabled = False
         btneditpro.Enabled = False
         ButtonViewProject.Enabled = False
@@ -278,10 +269,8 @@ Partial Public Class Form1
         pnlcheckrank.Show()
         chkgoogle.Checked = True
         LOADURLCHK()
-        'ENDS HERE/////////////
     End Sub
-    'Added on 9th feb 2006
-    'Same thing is fill the URLs in combobox.
+    'Fills the URLs in the combobox.
 
     Private Sub LOADURLCHK()
 
@@ -293,9 +282,7 @@ Partial Public Class Form1
         ComboBox2.SelectedIndex = 9
 
     End Sub
-    'button function ends here
 
-    'This Module is added in Public so as to use in other classes.
     Public Sub LOAD_URL()
 
         ' Reset drops the previous tables so Tables(0) is this query's result. Without it, Fill
@@ -312,7 +299,6 @@ Partial Public Class Form1
         Next
 
     End Sub
-    'Code added here for Upgrade
     'to choose the directory for generate report
 
     'Button click function for Browse button
@@ -347,7 +333,6 @@ Partial Public Class Form1
         Me.BrowseCheckPanel2.Visible = False
     End Sub
 
-    'Code added here for Upgrade
 #End Region
 
     'view project listing
@@ -569,7 +554,6 @@ Partial Public Class Form1
 
 #Region "Url Creating"
     Private Sub btnurladd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnurladd.Click
-        'Newly added in 1.0.1783.2777 to show msg
         pnladdurl.Visible = True
         pnladdurl.Size = New Size(376, 108)
         pnladdurl.Location = New Point(80, 152)
@@ -588,7 +572,6 @@ Partial Public Class Form1
         txturl1.Focus()
         txtkeyword.Text = ""
         txturl1.Text = ""
-        'Newly added in 1.0.1783.2777 to show msg
         Me.lblurl.Text = "Enter URL"
     End Sub
 
