@@ -345,7 +345,7 @@ Partial Public Class Form1
         Dim k As Integer
         Dim keyword As String
         Dim url1 As String
-        Dim tempurl As Object
+        Dim tempurl As String
         Dim tempkeyword As String
 
         Dim st As String
