@@ -492,11 +492,10 @@ Partial Public Class Form1
         YahooKeywords.Clear()
         MSNKEY.Clear()
 
-        Dim i1, i As Integer
+        Dim i As Integer
         Dim myDataSet As New System.Data.DataSet
         myDataSet.Clear()
         myDataSet.Reset()
-        i1 = ListBox5.Items.Count - 1
         cmd.Dispose()
         cmd.Connection = Conn
         cmd.CommandText = "select keyword from RankingTable where URL=?"
@@ -529,11 +528,10 @@ Partial Public Class Form1
         YahooKeywords.Clear()
         MSNKEY.Clear()
 
-        Dim i1, i As Integer
+        Dim i As Integer
         Dim myDataSet As New System.Data.DataSet
         myDataSet.Clear()
         myDataSet.Reset()
-        i1 = ListBox5.Items.Count - 1
         cmd.Dispose()
         cmd.Connection = Conn
         cmd.CommandText = "select keyword from RankingTable where URL=?"
