@@ -316,12 +316,12 @@ Partial Public Class Form1
             MSNRANK.Clear()
             MSNDIFF.Clear()
             YahooDifferences.Clear()
-            ' btnchkgo_Click sets PAGESEL to "NIL", so ADDARRAYLIST is used unless PAGESEL becomes
+            ' btnchkgo_Click sets PAGESEL to "NIL", so LoadChosenKeywords is used unless PAGESEL becomes
             ' "AUTO" before this line runs.
             If PAGESEL = "AUTO" Then
-                ADDARRAYLIST1(TURL(ua))
+                LoadAllKeywords(TURL(ua))
             Else
-                ADDARRAYLIST(TURL(ua))
+                LoadChosenKeywords(TURL(ua))
             End If
             Me.Invoke(New MethodInvoker(Sub() lblym.Text = TURL(ua).ToString))
             Me.Invoke(New MethodInvoker(Sub() lblrankYM.Text = "0"))
@@ -362,9 +362,9 @@ Partial Public Class Form1
             GOOGLEDIFF.Clear()
             MSNDIFF.Clear()
             If PAGESEL = "AUTO" Then
-                ADDARRAYLIST1(TURL(ua))
+                LoadAllKeywords(TURL(ua))
             Else
-                ADDARRAYLIST(TURL(ua))
+                LoadChosenKeywords(TURL(ua))
             End If
             Me.Invoke(New MethodInvoker(Sub() txturl.Text = TURL(ua).ToString))
             Me.Invoke(New MethodInvoker(Sub() lblrank.Text = "0"))
@@ -402,9 +402,9 @@ Partial Public Class Form1
             GOOGLEDIFF.Clear()
             YahooDifferences.Clear()
             If PAGESEL = "AUTO" Then
-                ADDARRAYLIST1(TURL(ua))
+                LoadAllKeywords(TURL(ua))
             Else
-                ADDARRAYLIST(TURL(ua))
+                LoadChosenKeywords(TURL(ua))
             End If
             Me.Invoke(New MethodInvoker(Sub() GoogleYahooUrlLabel.Text = TURL(ua).ToString))
             Me.Invoke(New MethodInvoker(Sub() lblrankGY.Text = "0"))
@@ -444,9 +444,9 @@ Partial Public Class Form1
             MURL.Clear()
             GURL.Clear()
             If PAGESEL = "AUTO" Then
-                ADDARRAYLIST1(TURL(ua))
+                LoadAllKeywords(TURL(ua))
             Else
-                ADDARRAYLIST(TURL(ua))
+                LoadChosenKeywords(TURL(ua))
             End If
             Me.Invoke(New MethodInvoker(Sub() Label33.Text = TURL(ua).ToString))
             Me.Invoke(New MethodInvoker(Sub() lblyrank.Text = "0"))

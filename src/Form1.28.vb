@@ -38,8 +38,8 @@ Partial Public Class Form1
             GOOGLERANK.Clear()
             GOOGLEDIFF.Clear()
             If PAGESEL = "AUTO" Then
-                ADDARRAYLIST1(TURL(I))
-            Else : ADDARRAYLIST(TURL(I))
+                LoadAllKeywords(TURL(I))
+            Else : LoadChosenKeywords(TURL(I))
             End If
             Me.Invoke(New MethodInvoker(Sub() CurrentUrlLabel.Text = TURL(I).ToString))
             Me.Invoke(New MethodInvoker(Sub() lblrankG.Text = "0"))

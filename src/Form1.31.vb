@@ -41,9 +41,9 @@ Partial Public Class Form1
             YAHOORANK.Clear()
             YahooDifferences.Clear()
             If PAGESEL = "AUTO" Then
-                ADDARRAYLIST1(TURL(m))
+                LoadAllKeywords(TURL(m))
             Else
-                ADDARRAYLIST(TURL(m))
+                LoadChosenKeywords(TURL(m))
             End If
             Me.Invoke(New MethodInvoker(Sub() CurrentUrlLabel3.Text = TURL(m).ToString))
             Me.Invoke(New MethodInvoker(Sub() lblrankY.Text = "0"))

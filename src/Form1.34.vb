@@ -43,9 +43,9 @@ Partial Public Class Form1
             MSNDIFF.Clear()
             ' The keyword list must be loaded before MSNKEY.Count is read below.
             If PAGESEL = "AUTO" Then
-                ADDARRAYLIST1(TURL.Item(i))
+                LoadAllKeywords(TURL.Item(i))
             Else
-                ADDARRAYLIST(TURL.Item(i))
+                LoadChosenKeywords(TURL.Item(i))
             End If
             Me.Invoke(New MethodInvoker(Sub() CurrentUrlLabel2.Text = TURL.Item(i).ToString))
             Me.Invoke(New MethodInvoker(Sub() lblrankM.Text = "0"))

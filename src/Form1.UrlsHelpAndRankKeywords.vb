@@ -487,7 +487,7 @@ Partial Public Class Form1
     ''' list only when YahooCheck is ticked. All three lists are cleared first, so a failed query
     ''' leaves them empty.
     ''' </summary>
-    Private Sub ADDARRAYLIST(ByVal MYURL As String)
+    Private Sub LoadChosenKeywords(ByVal MYURL As String)
         GOOGLEKEY.Clear()
         YahooKeywords.Clear()
         MSNKEY.Clear()
@@ -520,10 +520,10 @@ Partial Public Class Form1
         End Try
     End Sub
     ''' <summary>
-    ''' Same as ADDARRAYLIST, except it uses every keyword stored for MYURL instead of only those
+    ''' Same as LoadChosenKeywords, except it uses every keyword stored for MYURL instead of only those
     ''' chosen in ListBox5.
     ''' </summary>
-    Private Sub ADDARRAYLIST1(ByVal MYURL As String)
+    Private Sub LoadAllKeywords(ByVal MYURL As String)
         GOOGLEKEY.Clear()
         YahooKeywords.Clear()
         MSNKEY.Clear()
