@@ -5,7 +5,7 @@ Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
+#Region " Startup, Excel import and report logo "
 
     ''' <summary>
     ''' Runs once at startup; the database connection and the logo row depend on the steps below.
