@@ -34,10 +34,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub txturl1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txturl1.KeyDown
-        Dim key As Integer
-        key = e.KeyValue
-        ' Key code 13 is Enter, so pressing Enter in the box submits it.
-        If key = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BTNURLCLICK()
         End If
     End Sub
@@ -85,19 +82,13 @@ Partial Public Class Form1
 
     End Sub
     Private Sub txturled_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txturled.KeyDown
-        Dim key As Integer
-        key = e.KeyValue
-        ' Key code 13 is Enter, so pressing Enter in the box submits it.
-        If key = 13 Then
+        If e.KeyValue = Keys.Enter Then
             EDITURL()
         End If
     End Sub
 
     Private Sub txtked_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtked.KeyDown
-        Dim key As Integer
-        key = e.KeyValue
-        ' Key code 13 is Enter, so pressing Enter in the box submits it.
-        If key = 13 Then
+        If e.KeyValue = Keys.Enter Then
             EDITKEY()
         End If
     End Sub
@@ -260,10 +251,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox4.KeyDown
-        Dim key As Integer
-        key = e.KeyValue
-        ' Key code 13 is Enter, so pressing Enter in the box submits it.
-        If key = 13 Then
+        If e.KeyValue = Keys.Enter Then
             BROWSEEXCEL()
         End If
     End Sub
@@ -325,10 +313,8 @@ Partial Public Class Form1
 
     End Sub
     Private Function ReturnURL(ByVal url As String) As String
-        Dim str As String
-
         url = url.Trim()
-        url = RemoveQuote(url)
+        url = EscapeQuotes(url)
 
         url = url.ToLower()
         ' A secure address is stored as its http form.
@@ -345,8 +331,7 @@ Partial Public Class Form1
         ' the same way.
         url = "http://www." & url
 
-        str = url.Trim()
-        Return str
+        Return url.Trim()
 
     End Function
     ''' <summary>
@@ -360,7 +345,7 @@ Partial Public Class Form1
         Dim k As Integer
         Dim keyword As String
         Dim url1 As String
-        Dim tempurl As Object
+        Dim tempurl As String
         Dim tempkeyword As String
 
         Dim st As String
@@ -470,7 +455,7 @@ Partial Public Class Form1
         txtpathDB.Focus()
         DatabasePathTextBox.Text = ""
         DatabasePathTextBox.Focus()
-        BUTTONVISIBLEFALSE()
+        DisableMenuButtons()
 
     End Sub
 
@@ -506,14 +491,14 @@ Partial Public Class Form1
         Me.Size = New System.Drawing.Size(224, 445)
         MsgBox("DataBase Exported", MsgBoxStyle.OkOnly, "SEO Scores")
         ShellOpen(DatabasePathTextBox.Text + "\Ranking Database")
-        BUTTONVISIBLETRUE()
+        EnableMenuButtons()
     End Sub
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         Panel7.Hide()
         Me.Location = New System.Drawing.Point(400, 190)
         Me.Size = New System.Drawing.Size(224, 445)
-        BUTTONVISIBLETRUE()
+        EnableMenuButtons()
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
@@ -553,7 +538,7 @@ Partial Public Class Form1
         Me.Location = New System.Drawing.Point(400, 190)
         Me.Size = New System.Drawing.Size(224, 445)
         MsgBox("DataBase Imported", MsgBoxStyle.OkOnly, "SEO Scores")
-        BUTTONVISIBLETRUE()
+        EnableMenuButtons()
     End Sub
 
 
@@ -583,7 +568,7 @@ Partial Public Class Form1
         Panel7.Hide()
         Me.Location = New System.Drawing.Point(400, 190)
         Me.Size = New System.Drawing.Size(224, 445)
-        BUTTONVISIBLETRUE()
+        EnableMenuButtons()
     End Sub
 
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -14,9 +14,9 @@ Partial Public Class Form1
 
 #End Region
 
-    Function check(ByVal url As String) As Boolean
+    Function UrlExists(ByVal url As String) As Boolean
 
-        url = RemoveQuote(url)
+        url = EscapeQuotes(url)
         ' A secure address is looked up as its http form.
         If url.StartsWith("https://") Then url = "http://" + url.Substring(8)
         If url.StartsWith("http://") Then url = url.Replace("http://", "")
@@ -44,7 +44,7 @@ Partial Public Class Form1
     ''' stored. Line break is the default separator.
     ''' </summary>
     Private Sub BTNURLCLICK()
-        If check(txturl1.Text.Trim) = False Then
+        If UrlExists(txturl1.Text.Trim) = False Then
             pnladdurl.Location = New System.Drawing.Point(160, 80)
             pnladdurl.Size = New System.Drawing.Size(384, 288)
             btnurl.Visible = False
@@ -60,8 +60,7 @@ Partial Public Class Form1
             txtkeyword.Focus()
             lblurl.Text = "Enter Keywords Seprated By:"
         Else
-            ' Style 64 is the information icon.
-            MsgBox("This url already Exists", 64, "SEO Scores")
+            MsgBox("This url already Exists", MsgBoxStyle.Information, "SEO Scores")
         End If
     End Sub
     Private Sub btnurl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnurl.Click
@@ -79,7 +78,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnfinish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfinish.Click
         Dim u As String = txturl1.Text.Trim
-        u = RemoveQuote(u)
+        u = EscapeQuotes(u)
         u = ReturnURL(u)
         Panel1.Visible = False
         Dim i As Integer
@@ -109,7 +108,7 @@ Partial Public Class Form1
         End If
 
         If Trim(txtkeyword.Text) = "" Then
-            MsgBox("You must enter some keywords to add url", 64, "SEO Scores")
+            MsgBox("You must enter some keywords to add url", MsgBoxStyle.Information, "SEO Scores")
             Return
         Else
             listBox1.Items.Clear()
@@ -190,7 +189,7 @@ Partial Public Class Form1
     Private Sub btnurledit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnurledit.Click
         If listBox1.Items.Count = 0 Then Exit Sub
         If listBox1.SelectedItem = "" Then
-            MsgBox("Select an edit to Modify", 64, "SEO Scores")
+            MsgBox("Select an edit to Modify", MsgBoxStyle.Information, "SEO Scores")
 
             Exit Sub
         End If
@@ -208,14 +207,14 @@ Partial Public Class Form1
     Private Sub EDITURL()
         Dim U As String = listBox1.SelectedItem
         If txturled.Text = "" Then
-            MsgBox("Cannot edit a blank keyword", 64, "SEO Scores")
+            MsgBox("Cannot edit a blank keyword", MsgBoxStyle.Information, "SEO Scores")
             Exit Sub
         End If
-        ' check normalizes its argument, so typing a bare domain that matches a stored URL counts
+        ' UrlExists normalizes its argument, so typing a bare domain that matches a stored URL counts
         ' as existing. Resubmitting the unchanged URL passes, because it equals COMPARE_KEY.
-        If check(txturled.Text) = True Then
+        If UrlExists(txturled.Text) = True Then
             If txturled.Text <> COMPARE_KEY Then
-                MsgBox("This URL already Exists", 64, "SEO Scores")
+                MsgBox("This URL already Exists", MsgBoxStyle.Information, "SEO Scores")
                 Exit Sub
             End If
         End If
@@ -256,11 +255,10 @@ Partial Public Class Form1
         Dim msgRes As MsgBoxResult
         Dim u As String = listBox1.SelectedItem
         If u = "" Then
-            MsgBox("First Select Keyword", 64, "SEO Scores")
+            MsgBox("First Select Keyword", MsgBoxStyle.Information, "SEO Scores")
             Exit Sub
         End If
-        ' Style 3 is Yes/No/Cancel. Only Yes continues.
-        msgRes = MsgBox("Do you want to Delete  " + u, 3, "SEO Scores")
+        msgRes = MsgBox("Do you want to Delete  " + u, MsgBoxStyle.YesNoCancel, "SEO Scores")
 
         If msgRes = MsgBoxResult.Cancel Or msgRes = MsgBoxResult.No Then Exit Sub
         cmd.Dispose()
@@ -366,8 +364,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
-        Dim c2 As Integer = ListBox3.SelectedIndex
-        SHOWHELP(c2)
+        SHOWHELP(ListBox3.SelectedIndex)
     End Sub
 
     Private Sub btnhelpnext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnhelpnext.Click
@@ -390,7 +387,7 @@ Partial Public Class Form1
         REPMODE = "Brief"
         If ComboBox1.Items.Count = 0 Then Exit Sub
         If ListBox5.Items.Count = 0 Then
-            MsgBox("First Select Keywords", 64, "SEO Scores")
+            MsgBox("First Select Keywords", MsgBoxStyle.Information, "SEO Scores")
             Exit Sub
         End If
 
@@ -490,16 +487,15 @@ Partial Public Class Form1
     ''' list only when YahooCheck is ticked. All three lists are cleared first, so a failed query
     ''' leaves them empty.
     ''' </summary>
-    Private Sub ADDARRAYLIST(ByVal MYURL As String)
+    Private Sub LoadChosenKeywords(ByVal MYURL As String)
         GOOGLEKEY.Clear()
         YahooKeywords.Clear()
         MSNKEY.Clear()
 
-        Dim i1, i As Integer
+        Dim i As Integer
         Dim myDataSet As New System.Data.DataSet
         myDataSet.Clear()
         myDataSet.Reset()
-        i1 = ListBox5.Items.Count - 1
         cmd.Dispose()
         cmd.Connection = Conn
         cmd.CommandText = "select keyword from RankingTable where URL=?"
@@ -524,19 +520,18 @@ Partial Public Class Form1
         End Try
     End Sub
     ''' <summary>
-    ''' Same as ADDARRAYLIST, except it uses every keyword stored for MYURL instead of only those
+    ''' Same as LoadChosenKeywords, except it uses every keyword stored for MYURL instead of only those
     ''' chosen in ListBox5.
     ''' </summary>
-    Private Sub ADDARRAYLIST1(ByVal MYURL As String)
+    Private Sub LoadAllKeywords(ByVal MYURL As String)
         GOOGLEKEY.Clear()
         YahooKeywords.Clear()
         MSNKEY.Clear()
 
-        Dim i1, i As Integer
+        Dim i As Integer
         Dim myDataSet As New System.Data.DataSet
         myDataSet.Clear()
         myDataSet.Reset()
-        i1 = ListBox5.Items.Count - 1
         cmd.Dispose()
         cmd.Connection = Conn
         cmd.CommandText = "select keyword from RankingTable where URL=?"

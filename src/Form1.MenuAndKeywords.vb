@@ -5,7 +5,7 @@ Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
+#Region " Startup, Excel import and report logo "
 
     ''' <summary>
     ''' Runs once at startup; the database connection and the logo row depend on the steps below.
@@ -67,10 +67,10 @@ Partial Public Class Form1
                     If strurl.StartsWith("https://") Then strurl = strurl.Substring(8)
                     If Not strurl.StartsWith("http://") Then strurl = "http://" + strurl
                     strurl = strurl.Replace("#", ".")
-                    strurl = RemoveQuote(strurl)
+                    strurl = EscapeQuotes(strurl)
                     strurl = strurl.ToLower
                     strkeyword = mydb.Tables(0).Rows(s)(i).ToString
-                    strkeyword = RemoveQuote(strkeyword)
+                    strkeyword = EscapeQuotes(strkeyword)
                     ' cmd was bound to the Excel connection for the select; the inserts go to the
                     ' ranking database on Conn.
                     cmd.Dispose()
@@ -95,12 +95,10 @@ Partial Public Class Form1
     ''' joe''s. Apply it only once per value, since a second pass doubles the quotes again. Nothing
     ''' is returned unchanged.
     ''' </summary>
-    Private Function RemoveQuote(ByVal SS As String) As String
-        Dim Variable As String
+    Private Function EscapeQuotes(ByVal SS As String) As String
         If SS Is Nothing Then Return SS
         SS = SS.Replace("'", "''")
-        Variable = SS
-        Return Variable
+        Return SS
     End Function
     'check the image path in the database
     'if not avaliable means insert the exe stored path of image
@@ -119,14 +117,12 @@ Partial Public Class Form1
             cmd.Dispose()
             cmd.Connection = Conn
             ' This update has no WHERE clause, so every row of Logo gets the path.
-            cmd.CommandText = "update Logo set Logopath='" & RemoveQuote(pic.Trim) & "'"
+            cmd.CommandText = "update Logo set Logopath='" & EscapeQuotes(pic.Trim) & "'"
             cmd.ExecuteNonQuery()
         End If
     End Sub
 #End Region
-    'private function
-    'BUTTON VISIBLE FALSE starts here
-    Private Sub BUTTONVISIBLEFALSE()
+    Private Sub DisableMenuButtons()
         AddProjectButton.Enabled = False
         btneditpro.Enabled = False
         ButtonViewProject.Enabled = False
@@ -134,9 +130,7 @@ Partial Public Class Form1
         btnhelp.Enabled = False
         btnexit.Enabled = False
     End Sub
-    'BUTTON VISIBLE FALSE ends here
-    'BUTTON VISIBLE TRUE starts here
-    Private Sub BUTTONVISIBLETRUE()
+    Private Sub EnableMenuButtons()
         AddProjectButton.Enabled = True
         btneditpro.Enabled = True
         ButtonViewProject.Enabled = True
@@ -144,8 +138,6 @@ Partial Public Class Form1
         btnhelp.Enabled = True
         btnexit.Enabled = True
     End Sub
-    'BUTTON VISIBLE TRUE ends here
-    'VISIBLE FALSE starts here
     Private Sub VISIBLEFALSE()
 
         pnlviewproject.Hide()
@@ -155,7 +147,6 @@ Partial Public Class Form1
         pnlcheckrank.Hide()
         Panel7.Hide()
     End Sub
-    'VISIBLE FALSE ends here
 
 
 #Region "View Project Starts"
@@ -164,7 +155,7 @@ Partial Public Class Form1
         Me.Location = New Point(200, 200)
         Me.Size = New Size(656, 425)
         VISIBLEFALSE()
-        BUTTONVISIBLEFALSE()
+        DisableMenuButtons()
         pnlviewproject.Location = New Point(0, 0)
         pnlviewproject.Size = New Size(656, 425)
         Panel2.Visible = False
@@ -181,7 +172,7 @@ Partial Public Class Form1
         Me.Location = New Point(200, 100)
         Me.Size = New Size(690, 580)
         VISIBLEFALSE()
-        BUTTONVISIBLEFALSE()
+        DisableMenuButtons()
         pnladdproject.Location = New Point(0, 0)
         pnladdproject.Size = New Size(680, 570)
         pnladdproject.Visible = True
@@ -204,7 +195,7 @@ Partial Public Class Form1
         Me.Location = New Point(200, 100)
         Me.Size = New Size(690, 580)
         VISIBLEFALSE()
-        BUTTONVISIBLEFALSE()
+        DisableMenuButtons()
         pnladdproject.Location = New Point(0, 0)
         pnladdproject.Size = New Size(680, 570)
         pnladdproject.Visible = True
@@ -251,7 +242,6 @@ Partial Public Class Form1
 
 #Region "Check Ranking Starts"
     Private Sub btnckrank_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnckrank.Click
-        'Code added here for Upgrade
         Me.Location = New Point(150, 80)
         Me.Size = New Size(690, 620)
         chkgoogle.Checked = True
@@ -259,14 +249,11 @@ Partial Public Class Form1
         MsnCheck.Checked = False
         ListBox4.Items.Clear()
         ListBox5.Items.Clear()
-        BUTTONVISIBLEFALSE()
-        Dim logopath As String
+        DisableMenuButtons()
         cmd.Dispose()
         cmd.Connection = Conn
         cmd.CommandText = "select logopath from logo"
-        logopath = cmd.ExecuteScalar
-        LogoPathBox.Text = logopath
-        'Code added here for Upgrade
+        LogoPathBox.Text = cmd.ExecuteScalar
         AddProjectButton.Enabled = False
         btneditpro.Enabled = False
         ButtonViewProject.Enabled = False
@@ -282,10 +269,8 @@ Partial Public Class Form1
         pnlcheckrank.Show()
         chkgoogle.Checked = True
         LOADURLCHK()
-        'ENDS HERE/////////////
     End Sub
-    'Added on 9th feb 2006
-    'Same thing is fill the URLs in combobox.
+    'Fills the URLs in the combobox.
 
     Private Sub LOADURLCHK()
 
@@ -297,9 +282,7 @@ Partial Public Class Form1
         ComboBox2.SelectedIndex = 9
 
     End Sub
-    'button function ends here
 
-    'This Module is added in Public so as to use in other classes.
     Public Sub LOAD_URL()
 
         ' Reset drops the previous tables so Tables(0) is this query's result. Without it, Fill
@@ -316,7 +299,6 @@ Partial Public Class Form1
         Next
 
     End Sub
-    'Code added here for Upgrade
     'to choose the directory for generate report
 
     'Button click function for Browse button
@@ -351,7 +333,6 @@ Partial Public Class Form1
         Me.BrowseCheckPanel2.Visible = False
     End Sub
 
-    'Code added here for Upgrade
 #End Region
 
     'view project listing
@@ -383,7 +364,7 @@ Partial Public Class Form1
         strurl = Trim(strurl.Replace("}", ""))
         cmd.Dispose()
         cmd.Connection = Conn
-        cmd.CommandText = "Select keyword from RankingTable where Url='" + RemoveQuote(strurl) + "'"
+        cmd.CommandText = "Select keyword from RankingTable where Url='" + EscapeQuotes(strurl) + "'"
         _dataAdapter.SelectCommand = cmd
         _dataAdapter.Fill(viewds)
         If viewds.Tables(0).Rows.Count = 0 Then Exit Sub
@@ -411,14 +392,14 @@ Partial Public Class Form1
     End Sub
     'Add keyword... 
     'adds keyword to specified URL$
-    Private Sub keywd()
+    Private Sub AddKeyword()
         Dim url, kw As String
         Dim count As Integer
         url = listBox1.SelectedItem
         kw = Trim(txtked.Text)
-        kw = RemoveQuote(kw)
+        kw = EscapeQuotes(kw)
         ' kw is already quoted, so it is used as is. url is quoted here.
-        cmd.CommandText = "Select count(*) from RankingTable where Url='" + RemoveQuote(url) + "' and Keyword='" + kw + "'"
+        cmd.CommandText = "Select count(*) from RankingTable where Url='" + EscapeQuotes(url) + "' and Keyword='" + kw + "'"
         count = cmd.ExecuteScalar
         ' A URL never gets the same keyword twice through this path.
         If count <> 0 Then
@@ -429,7 +410,7 @@ Partial Public Class Form1
                 MsgBox("Cannot edit a blank keyword ", MsgBoxStyle.Information, "SEO Scores")
                 Exit Sub
             Else
-                cmd.CommandText = "Insert into RankingTable Values('" + RemoveQuote(url) + "','" + kw + "')"
+                cmd.CommandText = "Insert into RankingTable Values('" + EscapeQuotes(url) + "','" + kw + "')"
                 cmd.ExecuteNonQuery()
                 ' Cleared here; EDITKEY refills it from the database.
                 listBox2.Items.Clear()
@@ -437,20 +418,20 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub keywd1()
+    Private Sub UpdateKeyword()
         Dim count As Integer
         Dim url, kw, kwd2 As String
         url = listBox1.SelectedItem
         kwd2 = listBox2.SelectedItem
         kw = Trim(txtked.Text)
-        kw = RemoveQuote(kw)
-        cmd.CommandText = "Select count(*) from RankingTable where Url='" + RemoveQuote(url) + "' and Keyword='" + kw + "'"
+        kw = EscapeQuotes(kw)
+        cmd.CommandText = "Select count(*) from RankingTable where Url='" + EscapeQuotes(url) + "' and Keyword='" + kw + "'"
         count = cmd.ExecuteScalar
         If count <> 0 Then
             ' A match is allowed when the text equals the keyword being edited, so saving it
             ' unchanged is not rejected. kw has its quotes doubled, so it is compared with the
             ' keyword quoted the same way.
-            If kw = RemoveQuote(COMPARE_KEY) Then
+            If kw = EscapeQuotes(COMPARE_KEY) Then
             Else
                 MsgBox("This Keyword already exists with this Url.", MsgBoxStyle.Information, "SEO Scores")
                 Exit Sub
@@ -461,7 +442,7 @@ Partial Public Class Form1
             Exit Sub
         End If
         ' The row to change is found by the old keyword still selected in listBox2.
-        cmd.CommandText = "update RankingTable set Keyword='" + kw + "' where Url='" + RemoveQuote(url) + "' and Keyword='" + RemoveQuote(kwd2) + "'"
+        cmd.CommandText = "update RankingTable set Keyword='" + kw + "' where Url='" + EscapeQuotes(url) + "' and Keyword='" + EscapeQuotes(kwd2) + "'"
         cmd.ExecuteNonQuery()
         listBox2.Items.Clear()
         Exit Sub
@@ -472,7 +453,7 @@ Partial Public Class Form1
         strurl = listBox1.SelectedItem
         Dim i As Integer
         Dim mydb As New DataSet
-        cmd.CommandText = "Select Keyword from RankingTable where Url='" + RemoveQuote(strurl) + "'"
+        cmd.CommandText = "Select Keyword from RankingTable where Url='" + EscapeQuotes(strurl) + "'"
         _dataAdapter.SelectCommand = cmd
         mydb.Reset()
         _dataAdapter.Fill(mydb)
@@ -488,16 +469,16 @@ Partial Public Class Form1
     Private Sub EDITKEY()
         ' Both paths run before the list is reloaded, so listBox2 shows the saved state.
         If key = "add" Then
-            keywd()
+            AddKeyword()
         Else
-            keywd1()
+            UpdateKeyword()
         End If
         Dim strurl As String
         strurl = listBox1.SelectedItem
         Dim i As Integer
         Dim mydb As New DataSet
 
-        cmd.CommandText = "Select Keyword from RankingTable where Url='" + RemoveQuote(strurl) + "'"
+        cmd.CommandText = "Select Keyword from RankingTable where Url='" + EscapeQuotes(strurl) + "'"
         _dataAdapter.SelectCommand = cmd
         mydb.Reset()
         _dataAdapter.Fill(mydb)
@@ -525,7 +506,7 @@ Partial Public Class Form1
             pnlkeywd.Size = New Size(240, 73)
             pnlkeywd.Location = New Point(208, 216)
             txtked.Text = listBox2.SelectedItem
-            ' Keeps the original text for keywd1's unchanged-keyword test.
+            ' Keeps the original text for UpdateKeyword's unchanged-keyword test.
             COMPARE_KEY = txtked.Text
             txtked.Focus()
         End If
@@ -547,19 +528,19 @@ Partial Public Class Form1
                     cmd.Connection = Conn
                     ' The keyword row and its stored results in Google, YAHOO and MSN are removed
                     ' together, so no orphaned rankings remain.
-                    cmd.CommandText = "Delete from RankingTable where Url='" & RemoveQuote(listBox1.SelectedItem) & "' and Keyword='" & RemoveQuote(listBox2.Items(i)) & "'"
+                    cmd.CommandText = "Delete from RankingTable where Url='" & EscapeQuotes(listBox1.SelectedItem) & "' and Keyword='" & EscapeQuotes(listBox2.Items(i)) & "'"
                     cmd.ExecuteNonQuery()
                     cmd.Dispose()
                     cmd.Connection = Conn
-                    cmd.CommandText = "Delete from Google where Url='" & RemoveQuote(listBox1.SelectedItem) & "' and Keyword='" & RemoveQuote(listBox2.Items(i)) & "'"
+                    cmd.CommandText = "Delete from Google where Url='" & EscapeQuotes(listBox1.SelectedItem) & "' and Keyword='" & EscapeQuotes(listBox2.Items(i)) & "'"
                     cmd.ExecuteNonQuery()
                     cmd.Dispose()
                     cmd.Connection = Conn
-                    cmd.CommandText = "Delete from YAHOO where Url='" & RemoveQuote(listBox1.SelectedItem) & "' and Keyword='" & RemoveQuote(listBox2.Items(i)) & "'"
+                    cmd.CommandText = "Delete from YAHOO where Url='" & EscapeQuotes(listBox1.SelectedItem) & "' and Keyword='" & EscapeQuotes(listBox2.Items(i)) & "'"
                     cmd.ExecuteNonQuery()
                     cmd.Dispose()
                     cmd.Connection = Conn
-                    cmd.CommandText = "Delete from MSN where Url='" & RemoveQuote(listBox1.SelectedItem) & "' and Keyword='" & RemoveQuote(listBox2.Items(i)) & "'"
+                    cmd.CommandText = "Delete from MSN where Url='" & EscapeQuotes(listBox1.SelectedItem) & "' and Keyword='" & EscapeQuotes(listBox2.Items(i)) & "'"
                     cmd.ExecuteNonQuery()
                 End If
             Next
@@ -573,7 +554,6 @@ Partial Public Class Form1
 
 #Region "Url Creating"
     Private Sub btnurladd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnurladd.Click
-        'Newly added in 1.0.1783.2777 to show msg
         pnladdurl.Visible = True
         pnladdurl.Size = New Size(376, 108)
         pnladdurl.Location = New Point(80, 152)
@@ -592,7 +572,6 @@ Partial Public Class Form1
         txturl1.Focus()
         txtkeyword.Text = ""
         txturl1.Text = ""
-        'Newly added in 1.0.1783.2777 to show msg
         Me.lblurl.Text = "Enter URL"
     End Sub
 
