@@ -57,7 +57,7 @@ Partial Public Class Form1
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
             ' The three-engine run uses AllEnginesPanel, ListView5 and ythread through
-            ' LOAD_YRANKFOUND and YCCLICK.
+            ' LOAD_YRANKFOUND and RunAllEngines.
             Call LOAD_YRANKFOUND()
         ElseIf chkgoogle.Checked = True And YahooCheck.Checked = True Then
             SearchEngines = "GOOGLE YAHOO"
@@ -200,7 +200,7 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Prepares a Google+MSN run: clears only the Google and MSN lists, resets this panel's labels
-    ''' and list, then starts CCLICK on its own thread.
+    ''' and list, then starts RunGoogleMsn on its own thread.
     ''' </summary>
     Private Sub LOAD_RANKFOUND()
         MPAGE.Clear()
@@ -216,14 +216,14 @@ Partial Public Class Form1
         ListView4.Items.Clear()
         Label24.Visible = True
         Label24.Text = "Searching the Results......"
-        gthread = New System.Threading.Thread(AddressOf CCLICK)
+        gthread = New System.Threading.Thread(AddressOf RunGoogleMsn)
         gthread.Priority = ThreadPriority.Highest
         ' As a background thread it does not keep the process alive once the form closes.
         gthread.IsBackground = True
         gthread.Start()
     End Sub
     ''' <summary>
-    ''' Google+Yahoo counterpart of LOAD_RANKFOUND; starts GYCCLICK.
+    ''' Google+Yahoo counterpart of LOAD_RANKFOUND; starts RunGoogleYahoo.
     ''' </summary>
     Private Sub LOAD_GYRANKFOUND()
         YPAGE.Clear()
@@ -239,13 +239,13 @@ Partial Public Class Form1
         ListView6.Items.Clear()
         Label50.Visible = True
         Label50.Text = "Searching the Results......"
-        gythread = New System.Threading.Thread(AddressOf GYCCLICK)
+        gythread = New System.Threading.Thread(AddressOf RunGoogleYahoo)
         gythread.Priority = ThreadPriority.Highest
         gythread.IsBackground = True
         gythread.Start()
     End Sub
     ''' <summary>
-    ''' Yahoo+MSN counterpart; starts YMCCLICK.
+    ''' Yahoo+MSN counterpart; starts RunYahooMsn.
     ''' </summary>
     Private Sub LOAD_YMRANKFOUND()
         YPAGE.Clear()
@@ -261,13 +261,13 @@ Partial Public Class Form1
         ListView7.Items.Clear()
         Label57.Visible = True
         Label57.Text = "Searching the Results......"
-        ymthread = New System.Threading.Thread(AddressOf YMCCLICK)
+        ymthread = New System.Threading.Thread(AddressOf RunYahooMsn)
         ymthread.Priority = ThreadPriority.Highest
         ymthread.IsBackground = True
         ymthread.Start()
     End Sub
     ''' <summary>
-    ''' All-engines counterpart; clears the lists of all three engines and starts YCCLICK. Its
+    ''' All-engines counterpart; clears the lists of all three engines and starts RunAllEngines. Its
     ''' message label is Label29, not MessageLabel.
     ''' </summary>
     Private Sub LOAD_YRANKFOUND()
@@ -288,7 +288,7 @@ Partial Public Class Form1
         ListView5.Items.Clear()
         Label34.Visible = True
         Label34.Text = "Searching the Results......"
-        ythread = New System.Threading.Thread(AddressOf YCCLICK)
+        ythread = New System.Threading.Thread(AddressOf RunAllEngines)
         ythread.Priority = ThreadPriority.Highest
         ythread.IsBackground = True
         ythread.Start()
@@ -299,7 +299,7 @@ Partial Public Class Form1
     ''' the keyword list, fetches ranks, then writes both HTML exports. It finishes by opening the
     ''' report folder once.
     ''' </summary>
-    Private Sub YMCCLICK()
+    Private Sub RunYahooMsn()
         ' Shared field; each run overwrites it with its own start time.
         _startTime = Now.ToShortTimeString
         Dim ua, a As Integer
@@ -343,10 +343,10 @@ Partial Public Class Form1
         ymthread.Abort()
     End Sub
     ''' <summary>
-    ''' Worker for a Google+MSN run; same per-URL sequence as YMCCLICK, with Google and MSN lists
+    ''' Worker for a Google+MSN run; same per-URL sequence as RunYahooMsn, with Google and MSN lists
     ''' and GOOGLEKEY for the keyword count.
     ''' </summary>
-    Private Sub CCLICK()
+    Private Sub RunGoogleMsn()
         _startTime = Now.ToShortTimeString
         Dim a, ua As Integer
         a = TURL.Count - 1
@@ -387,7 +387,7 @@ Partial Public Class Form1
     ''' Worker for a Google+Yahoo run; fetches through FetchGoogleYahooRanks and exports with the GY
     ''' routines.
     ''' </summary>
-    Private Sub GYCCLICK()
+    Private Sub RunGoogleYahoo()
         _startTime = Now.ToShortTimeString
         Dim ua, a As Integer
         a = TURL.Count - 1
@@ -425,7 +425,7 @@ Partial Public Class Form1
     ''' Worker for the all-engines run. It clears every engine's page, URL, rank and difference list
     ''' per URL, because GETYGOOGLE fills all three.
     ''' </summary>
-    Private Sub YCCLICK()
+    Private Sub RunAllEngines()
         _startTime = Now.ToShortTimeString
         Dim ua, a As Integer
         a = TURL.Count - 1

@@ -21,14 +21,14 @@ Partial Public Class Form1
         ListView8.Items.Clear()
         Label65.Visible = True
         Label65.Text = "Searching the Results......"
-        Ggthread = New Threading.Thread(AddressOf GgCCLICK)
+        Ggthread = New Threading.Thread(AddressOf RunGoogle)
         Ggthread.Priority = Threading.ThreadPriority.Highest
         Ggthread.IsBackground = True
         Ggthread.Start()
     End Sub
 #End Region
 #Region "btnstart"
-    Private Sub GgCCLICK()
+    Private Sub RunGoogle()
         Dim I As Integer
         _startTime = Microsoft.VisualBasic.DateAndTime.Now.ToShortTimeString()
         For I = 0 To TURL.Count - 1

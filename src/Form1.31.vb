@@ -19,7 +19,7 @@ Partial Public Class Form1
         Label73.Visible = True
         Label73.Text = "Searching the Results......"
 
-        Yythread = New System.Threading.Thread(AddressOf YyCCLICK)
+        Yythread = New System.Threading.Thread(AddressOf RunYahoo)
         Yythread.Priority = ThreadPriority.Highest
         ' As a background thread it does not keep the process alive once the foreground threads
         ' end.
@@ -30,7 +30,7 @@ Partial Public Class Form1
     ''' Checks one project address at a time and writes both HTML reports for each before moving to
     ''' the next.
     ''' </summary>
-    Private Sub YyCCLICK()
+    Private Sub RunYahoo()
         _startTime = Now.ToShortTimeString
         For m As Integer = 0 To TURL.Count - 1
             Me.Invoke(New MethodInvoker(Sub() ListView9.Items.Clear()))

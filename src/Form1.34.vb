@@ -23,13 +23,13 @@ Partial Public Class Form1
         ListView10.Items.Clear()
         Label81.Visible = True
         Label81.Text = "Searching the Results......"
-        Mmthread = New Thread(AddressOf MmCCLICK)
+        Mmthread = New Thread(AddressOf RunMsn)
         Mmthread.Priority = ThreadPriority.Highest
         ' A background thread does not keep the process alive after the form closes.
         Mmthread.IsBackground = True
         Mmthread.Start()
     End Sub
-    Private Sub MmCCLICK()
+    Private Sub RunMsn()
         ' Recorded once for the whole run, not once per URL.
         _startTime = Now.ToShortTimeString
 
