@@ -369,7 +369,7 @@ Partial Public Class Form1
             Me.Invoke(New MethodInvoker(Sub() txturl.Text = TURL(ua).ToString))
             Me.Invoke(New MethodInvoker(Sub() lblrank.Text = "0"))
             Me.Invoke(New MethodInvoker(Sub() lblkey.Text = GOOGLEKEY.Count))
-            GETGOOGLE(TURL(ua))
+            FetchGoogleMsnRanks(TURL(ua))
             ' Last keyword index: a count of 10 passes 9.
             HTMLEXPORT(TURL(ua), GOOGLEKEY.Count - 1)
             HTMLEXPORT_External(TURL(ua), GOOGLEKEY.Count - 1)
@@ -423,7 +423,7 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Worker for the all-engines run. It clears every engine's page, URL, rank and difference list
-    ''' per URL, because GETYGOOGLE fills all three.
+    ''' per URL, because FetchAllEngineRanks fills all three.
     ''' </summary>
     Private Sub RunAllEngines()
         _startTime = Now.ToShortTimeString
@@ -451,7 +451,7 @@ Partial Public Class Form1
             Me.Invoke(New MethodInvoker(Sub() Label33.Text = TURL(ua).ToString))
             Me.Invoke(New MethodInvoker(Sub() lblyrank.Text = "0"))
             Me.Invoke(New MethodInvoker(Sub() lblkey1.Text = GOOGLEKEY.Count))
-            GETYGOOGLE(TURL(ua))
+            FetchAllEngineRanks(TURL(ua))
             ' Uses the HTMLEXPORT1 pair, which takes the same last-index argument as the other
             ' exports.
             HTMLEXPORT1(TURL(ua), GOOGLEKEY.Count - 1)

@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub GETYGOOGLE(ByVal MYURL As String)
+    Private Sub FetchAllEngineRanks(ByVal MYURL As String)
         Me.Invoke(New MethodInvoker(Sub() lblkey1.Text = GOOGLEKEY.Count.ToString))
         Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Clear()))
         Me.Invoke(New MethodInvoker(Sub() ListView5.View = View.Details))

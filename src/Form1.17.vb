@@ -4,7 +4,7 @@ Imports System.Threading
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub GETGOOGLE(ByVal MYURL As String)
+    Private Sub FetchGoogleMsnRanks(ByVal MYURL As String)
         Me.Invoke(New MethodInvoker(Sub() lblkey.Text = GOOGLEKEY.Count.ToString))
 
         Me.Invoke(New MethodInvoker(Sub() ListView4.View = View.Details))
