@@ -15,8 +15,6 @@ Partial Public Class Form1
         ' TURL is cleared and refilled with only the ComboBox1 entry, so the worker loops below
         ' run once per click unless TURL gains entries elsewhere.
         TURL.Clear()
-        Dim ua, a As Integer
-        a = ListBox5.Items.Count - 1
         TURL.Add(ComboBox1.Text)
         ' Checked before any panel is hidden or the form resized, so a missing report path leaves
         ' the user on the selection screen with the error marker on TextBox3.
