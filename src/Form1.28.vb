@@ -1,5 +1,4 @@
 Imports MySql.Data.MySqlClient
-Imports NewRankingSoftware.MetaSearchLib
 Imports NewRankingSoftware.RankingLib
 Imports System.Web.Mail
 
