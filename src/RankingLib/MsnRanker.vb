@@ -32,10 +32,7 @@ Public Class MsnRanker
         Dim TEMPPAGE As Integer
         TEMPPAGE = TPAGES - 1
 
-        Dim BREAK As Integer
-        Dim NO_PAGES As Integer
         Dim rtn_variable As Integer
-        BREAK = 0
         rtn_variable = 0
 
         MSN_RANK = 0

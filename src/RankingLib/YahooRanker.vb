@@ -35,10 +35,7 @@ Public Class YahooRanker
         ' TPAGES is 5.
         TEMPPAGE = TPAGES - 1
 
-        Dim BREAK As Integer
-        Dim NO_PAGES As Integer
         Dim rtn_variable As Integer
-        BREAK = 0
         rtn_variable = 0
         YAHOO_RANK = 0
         YAHOO_COUNT = 1
