@@ -19,7 +19,7 @@ Public Class GoogleRankChecker
         intGpages = intGpages - 1
 
         Dim intGoogleY As Integer = 0
-        Dim GOOGLE_ADULT As Integer = 0
+        Dim GOOGLE_RESULT As Integer = 0
 
         GOOGLE_RANK = 0
         GOOGLE_COUNT = 1
@@ -35,9 +35,9 @@ Public Class GoogleRankChecker
 
         GOOGLE_PAGE = GOOGLE_COUNT
 
-        GOOGLE_ADULT = GET_RANK(GOOGLE_URL, URL)
+        GOOGLE_RESULT = GET_RANK(GOOGLE_URL, URL)
 
-        While GOOGLE_ADULT = 0
+        While GOOGLE_RESULT = 0
 
             If GOOGLE_COUNT > intGpages Then
                 Exit While
@@ -48,20 +48,20 @@ Public Class GoogleRankChecker
             GOOGLE_URL = "http://www.google.com/search?q=" & KEYWORD & "&hl=en&lr=&rls=GGLG,GGLG:2006-20,GGLG:en&start=" & pages.ToString() & "&sa=N"
             ' The missed page's GURL entry gives way, so the keyword keeps one entry in GURL.
             GURL.RemoveAt(GURL.Count - 1)
-            GOOGLE_ADULT = GET_RANK(GOOGLE_URL, URL)
+            GOOGLE_RESULT = GET_RANK(GOOGLE_URL, URL)
             ' The counter is raised after the fetch, so on a hit it equals the page number. A hit
             ' on the second page records 2.
             GOOGLE_COUNT = GOOGLE_COUNT + 1
 
         End While
-        If GOOGLE_ADULT = 0 Then
+        If GOOGLE_RESULT = 0 Then
             GOOGLERANK.Add("-")
             GPAGE.Add("-")
-        ElseIf GOOGLE_ADULT = -5 Then
+        ElseIf GOOGLE_RESULT = -5 Then
             GOOGLERANK.Add("NC")
             GPAGE.Add("NC")
-        ElseIf GOOGLE_ADULT > 0 Then
-            GOOGLERANK.Add(GOOGLE_ADULT.ToString())
+        ElseIf GOOGLE_RESULT > 0 Then
+            GOOGLERANK.Add(GOOGLE_RESULT.ToString())
             GPAGE.Add(GOOGLE_COUNT)
         End If
 
