@@ -112,16 +112,12 @@ Retry:
             Else
                 MURL.Add(URL)
 
-                Dim rtnvalue1 As Integer = -5
-
-                Return rtnvalue1
+                Return -5
             End If
 
         End Try
 
-        Dim MSN_RANK As Integer = GETMSNURL(rtn_MSN, URL)
-
-        Return MSN_RANK
+        Return GETMSNURL(rtn_MSN, URL)
 
     End Function
 
@@ -195,7 +191,7 @@ Retry:
                     MSN_RANK = MSN_RANKCOUNTER
                     ' A hit records the raw matched link; every other path records the site's URL.
                     MURL.Add(ERRORCHECKURL)
-                    Return CInt(MSN_RANK)
+                    Return MSN_RANK
                 End If
 
                 ' At ten counted links without a hit the page is treated as a miss and the caller

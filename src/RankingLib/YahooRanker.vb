@@ -118,17 +118,13 @@ Retry:
             Else
 
                 YahooUrls.Add(URL)
-                Dim rtnvalue1 As Integer = -5
-
-                Return rtnvalue1
+                Return -5
 
             End If
 
         End Try
 
-        Dim YAHOO_RANK As Integer = GETYAHOOURL(rtn_yahoo1, URL)
-
-        Return YAHOO_RANK
+        Return GETYAHOOURL(rtn_yahoo1, URL)
 
     End Function
 
