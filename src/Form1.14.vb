@@ -6,7 +6,7 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Clear()))
         Me.Invoke(New MethodInvoker(Sub() ListView5.View = View.Details))
         Me.Invoke(New MethodInvoker(Sub() ListView5.Activation = ItemActivation.TwoClick))
-        Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Add("Keywords", CInt(300) + 26, HorizontalAlignment.Center)))
+        Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Add("Keywords", 326, HorizontalAlignment.Center)))
         Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Add("GOOGLE", 110, HorizontalAlignment.Center)))
 
 
