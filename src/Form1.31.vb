@@ -58,7 +58,7 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() CloseButton.Text = "Exit"))
         Me.Invoke(New MethodInvoker(Sub() FirstYearButton.Visible = False))
 
-        ShellOpen(REPPATH & "\" & "RANKING REPORT")
+        ShellOpen(REPPATH & "\RANKING REPORT")
         Yythread.Abort()
     End Sub
 
@@ -135,7 +135,7 @@ Partial Public Class Form1
             ' index passed is 3.
             HTMLEXPORTYAHOO(CurrentUrlLabel3.Text.Trim, ListView9.Items.Count - 1)
             HTMLEXPORT_ExternalYAHOO(CurrentUrlLabel3.Text.Trim, ListView9.Items.Count - 1)
-            ShellOpen(REPPATH & "\" & "RANKING REPORT")
+            ShellOpen(REPPATH & "\RANKING REPORT")
             GroupBox11.Visible = False
             Me.Location = New Point(400, 190)
             Me.Size = New Size(224, 445)
