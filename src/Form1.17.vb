@@ -14,7 +14,6 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() ListView4.Columns.Add("GOOGLE", 188, HorizontalAlignment.Center)))
         Me.Invoke(New MethodInvoker(Sub() ListView4.Columns.Add("MSN", 167, HorizontalAlignment.Center)))
 
-        Dim W As New RankingLib.YahooRanker
         Dim g As New RankingLib.GoogleRankChecker
         Dim MITEM As ListViewItem
         Dim COL2, COL3 As ListViewItem.ListViewSubItem
@@ -61,8 +60,6 @@ Partial Public Class Form1
         Dim g As New RankingLib.GoogleRankChecker
         Dim MITEM As ListViewItem
         Dim COL2, COL3 As ListViewItem.ListViewSubItem
-
-        Dim msn As New RankingLib.MsnRanker
 
         ' Index i of GOOGLERANK, YAHOORANK, YahooKeywords and YahooUrls is read after the
         ' calls, so each of those lists must hold an entry at i by then.

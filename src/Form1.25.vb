@@ -81,7 +81,6 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() ListView7.Columns.Add("YAHOO", 188, HorizontalAlignment.Center)))
         Me.Invoke(New MethodInvoker(Sub() ListView7.Columns.Add("MSN", 167, HorizontalAlignment.Center)))
         Dim CY As New RankingLib.YahooRanker
-        Dim CG As New RankingLib.GoogleRankChecker
         Dim CM As New RankingLib.MsnRanker
 
         ' An empty keyword list adds no rows and sends no queries.

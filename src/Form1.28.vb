@@ -66,9 +66,7 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() ListView8.Columns.Add("Keywords", 343, HorizontalAlignment.Center)))
         Me.Invoke(New MethodInvoker(Sub() ListView8.Columns.Add("GOOGLE", 219, HorizontalAlignment.Center)))
 
-        Dim OBJ As New YahooRanker
         Dim Gclass As New GoogleRankChecker
-        Dim PS As New MsnRanker
         Dim I As Integer
         For I = 0 To GOOGLEKEY.Count - 1
             ' GOOGLERANK(I) and GURL(I) are read right after this call, so each call must add

@@ -73,8 +73,6 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() ListView9.Columns.Add("Keywords", 343, HorizontalAlignment.Center)))
         Me.Invoke(New MethodInvoker(Sub() ListView9.Columns.Add("YAHOO", 219, HorizontalAlignment.Center)))
         Dim c1 As New YahooRanker
-        Dim c2 As New GoogleRankChecker
-        Dim c3 As New MsnRanker
 
         For i As Integer = 0 To YahooKeywords.Count - 1
             c1.CALL_YAHOO(YahooKeywords(i), MYURL)
