@@ -139,6 +139,4 @@ Partial Public Class Form1
         End If
     End Sub
 #End Region
-#Region "Form Designer"
-#End Region
 End Class
