@@ -29,7 +29,7 @@ Partial Public Class Form1
 #Region "btnstart"
     Private Sub RunGoogle()
         Dim I As Integer
-        _startTime = Microsoft.VisualBasic.DateAndTime.Now.ToShortTimeString()
+        _startTime = Now.ToShortTimeString
         For I = 0 To TURL.Count - 1
             Me.Invoke(New MethodInvoker(Sub() ListView8.Items.Clear()))
             GPAGE.Clear()
