@@ -71,11 +71,11 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() ListView10.Activation = ItemActivation.TwoClick))
         Me.Invoke(New MethodInvoker(Sub() ListView10.Columns.Add("Keywords", 343, HorizontalAlignment.Center)))
         Me.Invoke(New MethodInvoker(Sub() ListView10.Columns.Add("MSN", 219, HorizontalAlignment.Center)))
-        Dim twl As New RankingLib.MsnRanker
+        Dim msn As New RankingLib.MsnRanker
         Dim I2 As Integer = 0
 
         For I2 = 0 To MSNKEY.Count - 1
-            twl.CALL_MSN(MSNKEY.Item(I2), MYURL)
+            msn.CALL_MSN(MSNKEY.Item(I2), MYURL)
             Dim lvi As New ListViewItem(Convert.ToString(MSNKEY.Item(I2)))
             ' The row reads MSNRANK, and the report MURL, at index I2, so both lists must gain exactly one
             ' entry per keyword, in keyword order.
