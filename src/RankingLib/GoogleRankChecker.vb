@@ -104,7 +104,7 @@ RetryRequest:
         Return GETGOOGLEURL(STR, URL)
     End Function
 
-    Public Function GETGOOGLEURL(ByVal gg As String, ByVal URL As String) As Integer
+    Public Function GETGOOGLEURL(ByVal html As String, ByVal URL As String) As Integer
         Dim TPCHECK As String
         Dim TPURL As Integer
         GOOGLE_x = 0
@@ -114,8 +114,8 @@ RetryRequest:
         While GOOGLE_x >= 0
             Dim fg As Boolean = False
 
-            GOOGLE_x = gg.IndexOf("<a href=""", GOOGLE_y + 1)
-            TPCHECK = gg.Substring(GOOGLE_x + 8, 30)
+            GOOGLE_x = html.IndexOf("<a href=""", GOOGLE_y + 1)
+            TPCHECK = html.Substring(GOOGLE_x + 8, 30)
             TPCHECK = TPCHECK.Replace("""", "")
 
             If TPCHECK.ToLower.IndexOf(".google") > -1 Then
@@ -138,10 +138,10 @@ RetryRequest:
             If fg = True Then
                 cs = cs + 1
                 GOOGLE_COUNTER = GOOGLE_COUNTER + 1
-                GOOGLE_y = gg.IndexOf(""""c, TPURL + 10)
+                GOOGLE_y = html.IndexOf(""""c, TPURL + 10)
                 Dim GGL As String
                 Dim url1 As String
-                GGL = gg.Substring(TPURL + 9, GOOGLE_y - TPURL - 9)
+                GGL = html.Substring(TPURL + 9, GOOGLE_y - TPURL - 9)
                 GGL = GGL.Replace(Chr(34), "")
                 chck = GGL
                 Dim findex As Integer

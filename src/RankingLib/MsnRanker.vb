@@ -121,7 +121,7 @@ Retry:
 
     End Function
 
-    Public Function GETMSNURL(ByVal gg As String, ByVal URL As String) As Integer
+    Public Function GETMSNURL(ByVal html As String, ByVal URL As String) As Integer
 
         MSN_x = 0
         MSN_y = 0
@@ -129,24 +129,24 @@ Retry:
 
         Dim RemovableUrl As String = "http://g.msn.com/9SE/1?"
         ' Removing the redirect prefix leaves the target URL directly after the href quote.
-        gg = gg.Replace(RemovableUrl, "")
+        html = html.Replace(RemovableUrl, "")
 
         Dim NURL As String
 
         ' Scanning starts after the results heading; if the heading is missing, IndexOf gives -1
         ' and scanning starts at offset 4.
-        Dim ResultIndex As Integer = gg.IndexOf(">Results<")
+        Dim ResultIndex As Integer = html.IndexOf(">Results<")
 
         While MSN_x >= 0
-            MSN_x = gg.IndexOf("<a href=" & Chr(34), ResultIndex + 5)
+            MSN_x = html.IndexOf("<a href=" & Chr(34), ResultIndex + 5)
             If MSN_x <> -1 Then
 
-                MSN_y = gg.IndexOf("/", MSN_x + 17)
+                MSN_y = html.IndexOf("/", MSN_x + 17)
                 If MSN_y = -1 Then
-                    MSN_y = gg.IndexOf(Chr(34), MSN_x + 15)
+                    MSN_y = html.IndexOf(Chr(34), MSN_x + 15)
                 End If
 
-                Dim rtn_url As String = gg.Substring(MSN_x + 9, MSN_y - MSN_x - 9)
+                Dim rtn_url As String = html.Substring(MSN_x + 9, MSN_y - MSN_x - 9)
 
                 Dim ERRORCHECKURL As String = rtn_url
 

@@ -128,21 +128,21 @@ Retry:
 
     End Function
 
-    Public Function GETYAHOOURL(ByVal gg As String, ByVal URL As String) As Integer
+    Public Function GETYAHOOURL(ByVal html As String, ByVal URL As String) As Integer
 
         YAHOO_x = 0
         YAHOO_y = 0
 
         While YAHOO_x >= 0
-            YAHOO_x = gg.IndexOf("a class=yschttl", YAHOO_y + 1)
+            YAHOO_x = html.IndexOf("a class=yschttl", YAHOO_y + 1)
             If YAHOO_x <> -1 Then
                 YAHOO_COUNTER = YAHOO_COUNTER + 1
          
-                YAHOO_y = gg.IndexOf(">", YAHOO_x)
+                YAHOO_y = html.IndexOf(">", YAHOO_x)
 
                 ' The fixed offsets assume the markup right after the marker stays the same; any
                 ' change there shifts the extracted text.
-                Dim rtn_url As String = gg.Substring(YAHOO_x + 23, YAHOO_y - YAHOO_x - 24)
+                Dim rtn_url As String = html.Substring(YAHOO_x + 23, YAHOO_y - YAHOO_x - 24)
                 Dim ERRORCHECKURL As String = rtn_url
 
                 Dim NURL As String
