@@ -73,7 +73,7 @@ Partial Public Class Form1
             GroupBox11.Location = New Point(0, 0)
             GroupBox11.Size = New Size(725, 610)
             GroupBox11.Show()
-            LOAD_YRANKFOUND()
+            StartAllEnginesRun()
         ElseIf chkgoogle.Checked = True And YahooCheck.Checked = True Then
             SearchEngines = "GOOGLE YAHOO"
             BrowseCheckPanel2.Visible = False
@@ -96,7 +96,7 @@ Partial Public Class Form1
             GroupBox11.Location = New Point(0, 0)
             GroupBox11.Size = New Size(725, 610)
             GroupBox11.Show()
-            LOAD_GYRANKFOUND()
+            StartGoogleYahooRun()
         ElseIf chkgoogle.Checked = True And MsnCheck.Checked = True Then
             SearchEngines = "GOOGLE MSN"
             BrowseCheckPanel2.Visible = False
@@ -119,7 +119,7 @@ Partial Public Class Form1
             GroupBox11.Location = New Point(0, 0)
             GroupBox11.Size = New Size(725, 610)
             GroupBox11.Show()
-            LOAD_RANKFOUND()
+            StartGoogleMsnRun()
         ElseIf YahooCheck.Checked = True And MsnCheck.Checked = True Then
             SearchEngines = "YAHOO MSN"
             BrowseCheckPanel2.Visible = False
@@ -142,7 +142,7 @@ Partial Public Class Form1
             GroupBox11.Location = New Point(0, 0)
             GroupBox11.Size = New Size(725, 610)
             GroupBox11.Show()
-            LOAD_YMRANKFOUND()
+            StartYahooMsnRun()
         ElseIf chkgoogle.Checked = True Then
             SearchEngines = "GOOGLE"
             BrowseCheckPanel2.Visible = False
@@ -165,7 +165,7 @@ Partial Public Class Form1
             GroupBox11.Location = New Point(0, 0)
             GroupBox11.Size = New Size(725, 610)
             GroupBox11.Show()
-            LOAD_GgRANKFOUND()
+            StartGoogleRun()
         ElseIf YahooCheck.Checked = True Then
             SearchEngines = "YAHOO"
             BrowseCheckPanel2.Visible = False
@@ -188,7 +188,7 @@ Partial Public Class Form1
             GroupBox11.Location = New Point(0, 0)
             GroupBox11.Size = New Size(725, 610)
             GroupBox11.Show()
-            LOAD_YyRANKFOUND()
+            StartYahooRun()
         ElseIf MsnCheck.Checked = True Then
             SearchEngines = "MSN"
 
@@ -212,7 +212,7 @@ Partial Public Class Form1
             GroupBox11.Location = New Point(0, 0)
             GroupBox11.Size = New Size(725, 610)
             GroupBox11.Show()
-            LOAD_RANKFOUNDMSN()
+            StartMsnRun()
         End If
 
     End Sub

@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' Clears the previous results, then runs the ranking loop on a background thread so the form
     ''' keeps responding. IsBackground lets the process exit without waiting for it.
     ''' </summary>
-    Private Sub LOAD_GgRANKFOUND()
+    Private Sub StartGoogleRun()
         GPAGE.Clear()
         GURL.Clear()
         GOOGLERANK.Clear()

@@ -12,7 +12,7 @@ Partial Public Class Form1
 #Region "DumpRanking"
 
 #Region "MSNRANK"
-    Private Sub LOAD_RANKFOUNDMSN()
+    Private Sub StartMsnRun()
 
         MPAGE.Clear()
         MURL.Clear()

@@ -55,8 +55,8 @@ Partial Public Class Form1
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
             ' The three-engine run uses AllEnginesPanel, ListView5 and ythread through
-            ' LOAD_YRANKFOUND and RunAllEngines.
-            Call LOAD_YRANKFOUND()
+            ' StartAllEnginesRun and RunAllEngines.
+            Call StartAllEnginesRun()
         ElseIf chkgoogle.Checked = True And YahooCheck.Checked = True Then
             SearchEngines = "GOOGLE YAHOO"
             BrowseCheckPanel2.Visible = False
@@ -79,7 +79,7 @@ Partial Public Class Form1
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
             ' The Google+Yahoo run uses GoogleYahooPanel, ListView6 and gythread.
-            Call LOAD_GYRANKFOUND()
+            Call StartGoogleYahooRun()
         ElseIf chkgoogle.Checked = True And MsnCheck.Checked = True Then
             SearchEngines = "GOOGLE MSN"
             BrowseCheckPanel2.Visible = False
@@ -102,8 +102,8 @@ Partial Public Class Form1
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
             ' The Google+MSN run uses GoogleMsnPanel, ListView4 and gthread through
-            ' LOAD_RANKFOUND.
-            Call LOAD_RANKFOUND()
+            ' StartGoogleMsnRun.
+            Call StartGoogleMsnRun()
         ElseIf YahooCheck.Checked = True And MsnCheck.Checked = True Then
             SearchEngines = "YAHOO MSN"
             BrowseCheckPanel2.Visible = False
@@ -126,7 +126,7 @@ Partial Public Class Form1
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
             ' The Yahoo+MSN run uses pnlYMrnkfund, ListView7 and ymthread.
-            Call LOAD_YMRANKFOUND()
+            Call StartYahooMsnRun()
         ElseIf chkgoogle.Checked = True Then
             SearchEngines = "GOOGLE"
             BrowseCheckPanel2.Visible = False
@@ -148,7 +148,7 @@ Partial Public Class Form1
             GroupBox11.Location = New System.Drawing.Point(0, 0)
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
-            Call LOAD_GgRANKFOUND()
+            Call StartGoogleRun()
         ElseIf YahooCheck.Checked = True Then
             SearchEngines = "YAHOO"
             BrowseCheckPanel2.Visible = False
@@ -170,7 +170,7 @@ Partial Public Class Form1
             GroupBox11.Location = New System.Drawing.Point(0, 0)
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
-            Call LOAD_YyRANKFOUND()
+            Call StartYahooRun()
         ElseIf MsnCheck.Checked = True Then
             SearchEngines = "MSN"
             BrowseCheckPanel2.Visible = False
@@ -192,7 +192,7 @@ Partial Public Class Form1
             GroupBox11.Location = New System.Drawing.Point(0, 0)
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
-            Call LOAD_RANKFOUNDMSN()
+            Call StartMsnRun()
         End If
 
     End Sub
@@ -200,7 +200,7 @@ Partial Public Class Form1
     ''' Prepares a Google+MSN run: clears only the Google and MSN lists, resets this panel's labels
     ''' and list, then starts RunGoogleMsn on its own thread.
     ''' </summary>
-    Private Sub LOAD_RANKFOUND()
+    Private Sub StartGoogleMsnRun()
         MPAGE.Clear()
         GPAGE.Clear()
         MURL.Clear()
@@ -221,9 +221,9 @@ Partial Public Class Form1
         gthread.Start()
     End Sub
     ''' <summary>
-    ''' Google+Yahoo counterpart of LOAD_RANKFOUND; starts RunGoogleYahoo.
+    ''' Google+Yahoo counterpart of StartGoogleMsnRun; starts RunGoogleYahoo.
     ''' </summary>
-    Private Sub LOAD_GYRANKFOUND()
+    Private Sub StartGoogleYahooRun()
         YPAGE.Clear()
         GPAGE.Clear()
         YahooUrls.Clear()
@@ -245,7 +245,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Yahoo+MSN counterpart; starts RunYahooMsn.
     ''' </summary>
-    Private Sub LOAD_YMRANKFOUND()
+    Private Sub StartYahooMsnRun()
         YPAGE.Clear()
         MPAGE.Clear()
         YahooUrls.Clear()
@@ -268,7 +268,7 @@ Partial Public Class Form1
     ''' All-engines counterpart; clears the lists of all three engines and starts RunAllEngines. Its
     ''' message label is Label29, not MessageLabel.
     ''' </summary>
-    Private Sub LOAD_YRANKFOUND()
+    Private Sub StartAllEnginesRun()
         YPAGE.Clear()
         MPAGE.Clear()
         GPAGE.Clear()

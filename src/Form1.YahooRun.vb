@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Clears results from any earlier run and starts the ranking loop off the UI thread.
     ''' </summary>
-    Private Sub LOAD_YyRANKFOUND()
+    Private Sub StartYahooRun()
         YPAGE.Clear()
         YahooUrls.Clear()
         YAHOORANK.Clear()
