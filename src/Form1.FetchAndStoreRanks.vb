@@ -102,7 +102,7 @@ Partial Public Class Form1
 
     Private Sub INSERT_TO_GOOGLE(ByVal RANK As String, ByVal KEYWORD As String, ByVal URL As String)
         Dim MUREL As String
-        MUREL = URL.ToString
+        MUREL = URL
         MUREL = MUREL.Replace("'", "''")
 
         KEYWORD = RemoveQuote(KEYWORD)
@@ -184,7 +184,7 @@ Partial Public Class Form1
 
     Private Sub INSERT_TO_YAHOO(ByVal RANKK As String, ByVal KEYWORD As String, ByVal URL As String)
         Dim MUREL As String
-        MUREL = URL.ToString
+        MUREL = URL
         MUREL = MUREL.Replace("'", "''")
         KEYWORD = RemoveQuote(KEYWORD)
 
@@ -250,7 +250,7 @@ Partial Public Class Form1
 
     Private Sub INSERT_TO_MSN(ByVal RANKK As String, ByVal KEYWORD As String, ByVal URL As String)
         Dim MUREL As String
-        MUREL = URL.ToString
+        MUREL = URL
         MUREL = MUREL.Replace("'", "''")
 
         KEYWORD = RemoveQuote(KEYWORD)
