@@ -19,7 +19,7 @@ Public Class GoogleRankChecker
         intGpages = intGpages - 1
 
         Dim intGoogleY As Integer = 0
-        Dim GOOGLE_ADULT As Integer = 0
+        Dim GOOGLE_RESULT As Integer = 0
 
         GOOGLE_RANK = 0
         GOOGLE_COUNT = 1
@@ -35,9 +35,9 @@ Public Class GoogleRankChecker
 
         GOOGLE_PAGE = GOOGLE_COUNT
 
-        GOOGLE_ADULT = GET_RANK(GOOGLE_URL, URL)
+        GOOGLE_RESULT = GET_RANK(GOOGLE_URL, URL)
 
-        While GOOGLE_ADULT = 0
+        While GOOGLE_RESULT = 0
 
             If GOOGLE_COUNT > intGpages Then
                 Exit While
@@ -48,20 +48,20 @@ Public Class GoogleRankChecker
             GOOGLE_URL = "http://www.google.com/search?q=" & KEYWORD & "&hl=en&lr=&rls=GGLG,GGLG:2006-20,GGLG:en&start=" & pages.ToString() & "&sa=N"
             ' The missed page's GURL entry gives way, so the keyword keeps one entry in GURL.
             GURL.RemoveAt(GURL.Count - 1)
-            GOOGLE_ADULT = GET_RANK(GOOGLE_URL, URL)
+            GOOGLE_RESULT = GET_RANK(GOOGLE_URL, URL)
             ' The counter is raised after the fetch, so on a hit it equals the page number. A hit
             ' on the second page records 2.
             GOOGLE_COUNT = GOOGLE_COUNT + 1
 
         End While
-        If GOOGLE_ADULT = 0 Then
+        If GOOGLE_RESULT = 0 Then
             GOOGLERANK.Add("-")
             GPAGE.Add("-")
-        ElseIf GOOGLE_ADULT = -5 Then
+        ElseIf GOOGLE_RESULT = -5 Then
             GOOGLERANK.Add("NC")
             GPAGE.Add("NC")
-        ElseIf GOOGLE_ADULT > 0 Then
-            GOOGLERANK.Add(GOOGLE_ADULT.ToString())
+        ElseIf GOOGLE_RESULT > 0 Then
+            GOOGLERANK.Add(GOOGLE_RESULT.ToString())
             GPAGE.Add(GOOGLE_COUNT)
         End If
 
@@ -104,7 +104,7 @@ RetryRequest:
         Return GETGOOGLEURL(STR, URL)
     End Function
 
-    Public Function GETGOOGLEURL(ByVal gg As String, ByVal URL As String) As Integer
+    Public Function GETGOOGLEURL(ByVal html As String, ByVal URL As String) As Integer
         Dim TPCHECK As String
         Dim TPURL As Integer
         GOOGLE_x = 0
@@ -114,8 +114,8 @@ RetryRequest:
         While GOOGLE_x >= 0
             Dim fg As Boolean = False
 
-            GOOGLE_x = gg.IndexOf("<a href=""", GOOGLE_y + 1)
-            TPCHECK = gg.Substring(GOOGLE_x + 8, 30)
+            GOOGLE_x = html.IndexOf("<a href=""", GOOGLE_y + 1)
+            TPCHECK = html.Substring(GOOGLE_x + 8, 30)
             TPCHECK = TPCHECK.Replace("""", "")
 
             If TPCHECK.ToLower.IndexOf(".google") > -1 Then
@@ -138,10 +138,10 @@ RetryRequest:
             If fg = True Then
                 cs = cs + 1
                 GOOGLE_COUNTER = GOOGLE_COUNTER + 1
-                GOOGLE_y = gg.IndexOf(""""c, TPURL + 10)
+                GOOGLE_y = html.IndexOf(""""c, TPURL + 10)
                 Dim GGL As String
                 Dim url1 As String
-                GGL = gg.Substring(TPURL + 9, GOOGLE_y - TPURL - 9)
+                GGL = html.Substring(TPURL + 9, GOOGLE_y - TPURL - 9)
                 GGL = GGL.Replace(Chr(34), "")
                 chck = GGL
                 Dim findex As Integer

@@ -15,8 +15,6 @@ Partial Public Class Form1
         ' TURL is cleared and refilled with only the ComboBox1 entry, so the worker loops below
         ' run once per click unless TURL gains entries elsewhere.
         TURL.Clear()
-        Dim ua, a As Integer
-        a = ListBox5.Items.Count - 1
         TURL.Add(ComboBox1.Text)
         ' Checked before any panel is hidden or the form resized, so a missing report path leaves
         ' the user on the selection screen with the error marker on TextBox3.
@@ -57,8 +55,8 @@ Partial Public Class Form1
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
             ' The three-engine run uses AllEnginesPanel, ListView5 and gymthread through
-            ' LOAD_YRANKFOUND and YCCLICK.
-            Call LOAD_YRANKFOUND()
+            ' StartAllEnginesRun and RunAllEngines.
+            Call StartAllEnginesRun()
         ElseIf chkgoogle.Checked = True And YahooCheck.Checked = True Then
             SearchEngines = "GOOGLE YAHOO"
             BrowseCheckPanel2.Visible = False
@@ -81,7 +79,7 @@ Partial Public Class Form1
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
             ' The Google+Yahoo run uses GoogleYahooPanel, ListView6 and gythread.
-            Call LOAD_GYRANKFOUND()
+            Call StartGoogleYahooRun()
         ElseIf chkgoogle.Checked = True And MsnCheck.Checked = True Then
             SearchEngines = "GOOGLE MSN"
             BrowseCheckPanel2.Visible = False
@@ -104,8 +102,8 @@ Partial Public Class Form1
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
             ' The Google+MSN run uses GoogleMsnPanel, ListView4 and gmthread through
-            ' LOAD_RANKFOUND.
-            Call LOAD_RANKFOUND()
+            ' StartGoogleMsnRun.
+            Call StartGoogleMsnRun()
         ElseIf YahooCheck.Checked = True And MsnCheck.Checked = True Then
             SearchEngines = "YAHOO MSN"
             BrowseCheckPanel2.Visible = False
@@ -128,7 +126,7 @@ Partial Public Class Form1
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
             ' The Yahoo+MSN run uses pnlYMrnkfund, ListView7 and ymthread.
-            Call LOAD_YMRANKFOUND()
+            Call StartYahooMsnRun()
         ElseIf chkgoogle.Checked = True Then
             SearchEngines = "GOOGLE"
             BrowseCheckPanel2.Visible = False
@@ -150,7 +148,7 @@ Partial Public Class Form1
             GroupBox11.Location = New System.Drawing.Point(0, 0)
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
-            Call LOAD_GgRANKFOUND()
+            Call StartGoogleRun()
         ElseIf YahooCheck.Checked = True Then
             SearchEngines = "YAHOO"
             BrowseCheckPanel2.Visible = False
@@ -172,7 +170,7 @@ Partial Public Class Form1
             GroupBox11.Location = New System.Drawing.Point(0, 0)
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
-            Call LOAD_YyRANKFOUND()
+            Call StartYahooRun()
         ElseIf MsnCheck.Checked = True Then
             SearchEngines = "MSN"
             BrowseCheckPanel2.Visible = False
@@ -194,15 +192,15 @@ Partial Public Class Form1
             GroupBox11.Location = New System.Drawing.Point(0, 0)
             GroupBox11.Size = New System.Drawing.Size(725, 610)
             GroupBox11.Show()
-            Call LOAD_RANKFOUNDMSN()
+            Call StartMsnRun()
         End If
 
     End Sub
     ''' <summary>
     ''' Prepares a Google+MSN run: clears only the Google and MSN lists, resets this panel's labels
-    ''' and list, then starts CCLICK on its own thread.
+    ''' and list, then starts RunGoogleMsn on its own thread.
     ''' </summary>
-    Private Sub LOAD_RANKFOUND()
+    Private Sub StartGoogleMsnRun()
         MPAGE.Clear()
         GPAGE.Clear()
         MURL.Clear()
@@ -216,16 +214,16 @@ Partial Public Class Form1
         ListView4.Items.Clear()
         Label24.Visible = True
         Label24.Text = "Searching the Results......"
-        gmthread = New System.Threading.Thread(AddressOf CCLICK)
+        gmthread = New System.Threading.Thread(AddressOf RunGoogleMsn)
         gmthread.Priority = ThreadPriority.Highest
         ' As a background thread it does not keep the process alive once the form closes.
         gmthread.IsBackground = True
         gmthread.Start()
     End Sub
     ''' <summary>
-    ''' Google+Yahoo counterpart of LOAD_RANKFOUND; starts GYCCLICK.
+    ''' Google+Yahoo counterpart of StartGoogleMsnRun; starts RunGoogleYahoo.
     ''' </summary>
-    Private Sub LOAD_GYRANKFOUND()
+    Private Sub StartGoogleYahooRun()
         YPAGE.Clear()
         GPAGE.Clear()
         YahooUrls.Clear()
@@ -239,15 +237,15 @@ Partial Public Class Form1
         ListView6.Items.Clear()
         Label50.Visible = True
         Label50.Text = "Searching the Results......"
-        gythread = New System.Threading.Thread(AddressOf GYCCLICK)
+        gythread = New System.Threading.Thread(AddressOf RunGoogleYahoo)
         gythread.Priority = ThreadPriority.Highest
         gythread.IsBackground = True
         gythread.Start()
     End Sub
     ''' <summary>
-    ''' Yahoo+MSN counterpart; starts YMCCLICK.
+    ''' Yahoo+MSN counterpart; starts RunYahooMsn.
     ''' </summary>
-    Private Sub LOAD_YMRANKFOUND()
+    Private Sub StartYahooMsnRun()
         YPAGE.Clear()
         MPAGE.Clear()
         YahooUrls.Clear()
@@ -261,16 +259,16 @@ Partial Public Class Form1
         ListView7.Items.Clear()
         Label57.Visible = True
         Label57.Text = "Searching the Results......"
-        ymthread = New System.Threading.Thread(AddressOf YMCCLICK)
+        ymthread = New System.Threading.Thread(AddressOf RunYahooMsn)
         ymthread.Priority = ThreadPriority.Highest
         ymthread.IsBackground = True
         ymthread.Start()
     End Sub
     ''' <summary>
-    ''' All-engines counterpart; clears the lists of all three engines and starts YCCLICK. Its
+    ''' All-engines counterpart; clears the lists of all three engines and starts RunAllEngines. Its
     ''' message label is Label29, not MessageLabel.
     ''' </summary>
-    Private Sub LOAD_YRANKFOUND()
+    Private Sub StartAllEnginesRun()
         YPAGE.Clear()
         MPAGE.Clear()
         GPAGE.Clear()
@@ -288,7 +286,7 @@ Partial Public Class Form1
         ListView5.Items.Clear()
         Label34.Visible = True
         Label34.Text = "Searching the Results......"
-        gymthread = New System.Threading.Thread(AddressOf YCCLICK)
+        gymthread = New System.Threading.Thread(AddressOf RunAllEngines)
         gymthread.Priority = ThreadPriority.Highest
         gymthread.IsBackground = True
         gymthread.Start()
@@ -299,7 +297,7 @@ Partial Public Class Form1
     ''' the keyword list, fetches ranks, then writes both HTML exports. It finishes by opening the
     ''' report folder once.
     ''' </summary>
-    Private Sub YMCCLICK()
+    Private Sub RunYahooMsn()
         ' Shared field; each run overwrites it with its own start time.
         _startTime = Now.ToShortTimeString
         Dim ua, a As Integer
@@ -343,10 +341,10 @@ Partial Public Class Form1
         ymthread.Abort()
     End Sub
     ''' <summary>
-    ''' Worker for a Google+MSN run; same per-URL sequence as YMCCLICK, with Google and MSN lists
+    ''' Worker for a Google+MSN run; same per-URL sequence as RunYahooMsn, with Google and MSN lists
     ''' and GOOGLEKEY for the keyword count.
     ''' </summary>
-    Private Sub CCLICK()
+    Private Sub RunGoogleMsn()
         _startTime = Now.ToShortTimeString
         Dim a, ua As Integer
         a = TURL.Count - 1
@@ -369,7 +367,7 @@ Partial Public Class Form1
             Me.Invoke(New MethodInvoker(Sub() GoogleMsnUrlLabel.Text = TURL(ua).ToString))
             Me.Invoke(New MethodInvoker(Sub() lblrank.Text = "0"))
             Me.Invoke(New MethodInvoker(Sub() lblkey.Text = GOOGLEKEY.Count))
-            GETGOOGLE(TURL(ua))
+            FetchGoogleMsnRanks(TURL(ua))
             ' Last keyword index: a count of 10 passes 9.
             HTMLEXPORT(TURL(ua), GOOGLEKEY.Count - 1)
             HTMLEXPORT_External(TURL(ua), GOOGLEKEY.Count - 1)
@@ -387,7 +385,7 @@ Partial Public Class Form1
     ''' Worker for a Google+Yahoo run; fetches through FetchGoogleYahooRanks and exports with the GY
     ''' routines.
     ''' </summary>
-    Private Sub GYCCLICK()
+    Private Sub RunGoogleYahoo()
         _startTime = Now.ToShortTimeString
         Dim ua, a As Integer
         a = TURL.Count - 1
@@ -423,9 +421,9 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Worker for the all-engines run. It clears every engine's page, URL, rank and difference list
-    ''' per URL, because GETYGOOGLE fills all three.
+    ''' per URL, because FetchAllEngineRanks fills all three.
     ''' </summary>
-    Private Sub YCCLICK()
+    Private Sub RunAllEngines()
         _startTime = Now.ToShortTimeString
         Dim ua, a As Integer
         a = TURL.Count - 1
@@ -451,7 +449,7 @@ Partial Public Class Form1
             Me.Invoke(New MethodInvoker(Sub() Label33.Text = TURL(ua).ToString))
             Me.Invoke(New MethodInvoker(Sub() lblyrank.Text = "0"))
             Me.Invoke(New MethodInvoker(Sub() lblkey1.Text = GOOGLEKEY.Count))
-            GETYGOOGLE(TURL(ua))
+            FetchAllEngineRanks(TURL(ua))
             ' Uses the HTMLEXPORT1 pair, which takes the same last-index argument as the other
             ' exports.
             HTMLEXPORT1(TURL(ua), GOOGLEKEY.Count - 1)

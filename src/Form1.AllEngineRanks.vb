@@ -1,12 +1,12 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub GETYGOOGLE(ByVal MYURL As String)
+    Private Sub FetchAllEngineRanks(ByVal MYURL As String)
         Me.Invoke(New MethodInvoker(Sub() lblkey1.Text = GOOGLEKEY.Count.ToString))
         Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Clear()))
         Me.Invoke(New MethodInvoker(Sub() ListView5.View = View.Details))
         Me.Invoke(New MethodInvoker(Sub() ListView5.Activation = ItemActivation.TwoClick))
-        Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Add("Keywords", CInt(300) + 26, HorizontalAlignment.Center)))
+        Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Add("Keywords", 326, HorizontalAlignment.Center)))
         Me.Invoke(New MethodInvoker(Sub() ListView5.Columns.Add("GOOGLE", 110, HorizontalAlignment.Center)))
 
 

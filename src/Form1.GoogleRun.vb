@@ -1,5 +1,4 @@
 Imports MySql.Data.MySqlClient
-Imports NewRankingSoftware.MetaSearchLib
 Imports NewRankingSoftware.RankingLib
 Imports System.Web.Mail
 
@@ -11,7 +10,7 @@ Partial Public Class Form1
     ''' Clears the previous results, then runs the ranking loop on a background thread so the form
     ''' keeps responding. IsBackground lets the process exit without waiting for it.
     ''' </summary>
-    Private Sub LOAD_GgRANKFOUND()
+    Private Sub StartGoogleRun()
         GPAGE.Clear()
         GURL.Clear()
         GOOGLERANK.Clear()
@@ -21,16 +20,16 @@ Partial Public Class Form1
         ListView8.Items.Clear()
         Label65.Visible = True
         Label65.Text = "Searching the Results......"
-        Ggthread = New Threading.Thread(AddressOf GgCCLICK)
+        Ggthread = New Threading.Thread(AddressOf RunGoogle)
         Ggthread.Priority = Threading.ThreadPriority.Highest
         Ggthread.IsBackground = True
         Ggthread.Start()
     End Sub
 #End Region
 #Region "btnstart"
-    Private Sub GgCCLICK()
+    Private Sub RunGoogle()
         Dim I As Integer
-        _startTime = Microsoft.VisualBasic.DateAndTime.Now.ToShortTimeString()
+        _startTime = Now.ToShortTimeString
         For I = 0 To TURL.Count - 1
             Me.Invoke(New MethodInvoker(Sub() ListView8.Items.Clear()))
             GPAGE.Clear()
@@ -67,9 +66,7 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() ListView8.Columns.Add("Keywords", 343, HorizontalAlignment.Center)))
         Me.Invoke(New MethodInvoker(Sub() ListView8.Columns.Add("GOOGLE", 219, HorizontalAlignment.Center)))
 
-        Dim OBJ As New YahooRanker
         Dim Gclass As New GoogleRankChecker
-        Dim PS As New MsnRanker
         Dim I As Integer
         For I = 0 To GOOGLEKEY.Count - 1
             ' GOOGLERANK(I) and GURL(I) are read right after this call, so each call must add
@@ -141,7 +138,5 @@ Partial Public Class Form1
             btnexit.Enabled = True
         End If
     End Sub
-#End Region
-#Region "Form Designer"
 #End Region
 End Class

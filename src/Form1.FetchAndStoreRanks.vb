@@ -4,7 +4,7 @@ Imports System.Threading
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub GETGOOGLE(ByVal MYURL As String)
+    Private Sub FetchGoogleMsnRanks(ByVal MYURL As String)
         Me.Invoke(New MethodInvoker(Sub() lblkey.Text = GOOGLEKEY.Count.ToString))
 
         Me.Invoke(New MethodInvoker(Sub() ListView4.View = View.Details))
@@ -14,7 +14,6 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() ListView4.Columns.Add("GOOGLE", 188, HorizontalAlignment.Center)))
         Me.Invoke(New MethodInvoker(Sub() ListView4.Columns.Add("MSN", 167, HorizontalAlignment.Center)))
 
-        Dim W As New RankingLib.YahooRanker
         Dim g As New RankingLib.GoogleRankChecker
         Dim MITEM As ListViewItem
         Dim COL2, COL3 As ListViewItem.ListViewSubItem
@@ -62,8 +61,6 @@ Partial Public Class Form1
         Dim MITEM As ListViewItem
         Dim COL2, COL3 As ListViewItem.ListViewSubItem
 
-        Dim msn As New RankingLib.MsnRanker
-
         ' Index i of GOOGLERANK, YAHOORANK, YahooKeywords and YahooUrls is read after the
         ' calls, so each of those lists must hold an entry at i by then.
         For i As Integer = 0 To GOOGLEKEY.Count - 1
@@ -105,7 +102,7 @@ Partial Public Class Form1
 
     Private Sub INSERT_TO_GOOGLE(ByVal RANK As String, ByVal KEYWORD As String, ByVal URL As String)
         Dim MUREL As String
-        MUREL = URL.ToString
+        MUREL = URL
         MUREL = MUREL.Replace("'", "''")
 
         KEYWORD = EscapeQuotes(KEYWORD)
@@ -187,7 +184,7 @@ Partial Public Class Form1
 
     Private Sub INSERT_TO_YAHOO(ByVal RANKK As String, ByVal KEYWORD As String, ByVal URL As String)
         Dim MUREL As String
-        MUREL = URL.ToString
+        MUREL = URL
         MUREL = MUREL.Replace("'", "''")
         KEYWORD = EscapeQuotes(KEYWORD)
 
@@ -253,7 +250,7 @@ Partial Public Class Form1
 
     Private Sub INSERT_TO_MSN(ByVal RANKK As String, ByVal KEYWORD As String, ByVal URL As String)
         Dim MUREL As String
-        MUREL = URL.ToString
+        MUREL = URL
         MUREL = MUREL.Replace("'", "''")
 
         KEYWORD = EscapeQuotes(KEYWORD)

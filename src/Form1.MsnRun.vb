@@ -12,7 +12,7 @@ Partial Public Class Form1
 #Region "DumpRanking"
 
 #Region "MSNRANK"
-    Private Sub LOAD_RANKFOUNDMSN()
+    Private Sub StartMsnRun()
 
         MPAGE.Clear()
         MURL.Clear()
@@ -23,13 +23,13 @@ Partial Public Class Form1
         ListView10.Items.Clear()
         Label81.Visible = True
         Label81.Text = "Searching the Results......"
-        Mmthread = New Thread(AddressOf MmCCLICK)
+        Mmthread = New Thread(AddressOf RunMsn)
         Mmthread.Priority = ThreadPriority.Highest
         ' A background thread does not keep the process alive after the form closes.
         Mmthread.IsBackground = True
         Mmthread.Start()
     End Sub
-    Private Sub MmCCLICK()
+    Private Sub RunMsn()
         ' Recorded once for the whole run, not once per URL.
         _startTime = Now.ToShortTimeString
 
@@ -71,11 +71,11 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() ListView10.Activation = ItemActivation.TwoClick))
         Me.Invoke(New MethodInvoker(Sub() ListView10.Columns.Add("Keywords", 343, HorizontalAlignment.Center)))
         Me.Invoke(New MethodInvoker(Sub() ListView10.Columns.Add("MSN", 219, HorizontalAlignment.Center)))
-        Dim twl As New RankingLib.MsnRanker
+        Dim msn As New RankingLib.MsnRanker
         Dim I2 As Integer = 0
 
         For I2 = 0 To MSNKEY.Count - 1
-            twl.CALL_MSN(MSNKEY.Item(I2), MYURL)
+            msn.CALL_MSN(MSNKEY.Item(I2), MYURL)
             Dim lvi As New ListViewItem(Convert.ToString(MSNKEY.Item(I2)))
             ' The row reads MSNRANK, and the report MURL, at index I2, so both lists must gain exactly one
             ' entry per keyword, in keyword order.

@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Clears results from any earlier run and starts the ranking loop off the UI thread.
     ''' </summary>
-    Private Sub LOAD_YyRANKFOUND()
+    Private Sub StartYahooRun()
         YPAGE.Clear()
         YahooUrls.Clear()
         YAHOORANK.Clear()
@@ -19,7 +19,7 @@ Partial Public Class Form1
         Label73.Visible = True
         Label73.Text = "Searching the Results......"
 
-        Yythread = New System.Threading.Thread(AddressOf YyCCLICK)
+        Yythread = New System.Threading.Thread(AddressOf RunYahoo)
         Yythread.Priority = ThreadPriority.Highest
         ' As a background thread it does not keep the process alive once the foreground threads
         ' end.
@@ -30,7 +30,7 @@ Partial Public Class Form1
     ''' Checks one project address at a time and writes both HTML reports for each before moving to
     ''' the next.
     ''' </summary>
-    Private Sub YyCCLICK()
+    Private Sub RunYahoo()
         _startTime = Now.ToShortTimeString
         For m As Integer = 0 To TURL.Count - 1
             Me.Invoke(New MethodInvoker(Sub() ListView9.Items.Clear()))
@@ -58,7 +58,7 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() YahooOnlyActionButton.Text = "Exit"))
         Me.Invoke(New MethodInvoker(Sub() YahooOnlySecondaryButton.Visible = False))
 
-        ShellOpen(REPPATH & "\" & "RANKING REPORT")
+        ShellOpen(REPPATH & "\RANKING REPORT")
         Yythread.Abort()
     End Sub
 
@@ -73,8 +73,6 @@ Partial Public Class Form1
         Me.Invoke(New MethodInvoker(Sub() ListView9.Columns.Add("Keywords", 343, HorizontalAlignment.Center)))
         Me.Invoke(New MethodInvoker(Sub() ListView9.Columns.Add("YAHOO", 219, HorizontalAlignment.Center)))
         Dim c1 As New YahooRanker
-        Dim c2 As New GoogleRankChecker
-        Dim c3 As New MsnRanker
 
         For i As Integer = 0 To YahooKeywords.Count - 1
             c1.CALL_YAHOO(YahooKeywords(i), MYURL)
@@ -135,7 +133,7 @@ Partial Public Class Form1
             ' index passed is 3.
             HTMLEXPORTYAHOO(CurrentUrlLabel3.Text.Trim, ListView9.Items.Count - 1)
             HTMLEXPORT_ExternalYAHOO(CurrentUrlLabel3.Text.Trim, ListView9.Items.Count - 1)
-            ShellOpen(REPPATH & "\" & "RANKING REPORT")
+            ShellOpen(REPPATH & "\RANKING REPORT")
             GroupBox11.Visible = False
             Me.Location = New Point(400, 190)
             Me.Size = New Size(224, 445)
