@@ -371,8 +371,8 @@ Partial Public Class Form1
             Me.Invoke(New MethodInvoker(Sub() lblkey.Text = GOOGLEKEY.Count))
             GETGOOGLE(TURL(ua))
             ' Last keyword index: a count of 10 passes 9.
-            HTMLEXPORT(TURL(ua), GOOGLEKEY.Count - 1)
-            HTMLEXPORT_External(TURL(ua), GOOGLEKEY.Count - 1)
+            HTMLEXPORTGM(TURL(ua), GOOGLEKEY.Count - 1)
+            HTMLEXPORT_ExternalGM(TURL(ua), GOOGLEKEY.Count - 1)
         Next
 
         Me.Invoke(New MethodInvoker(Sub() Label24.Text = "Finished"))
@@ -452,10 +452,10 @@ Partial Public Class Form1
             Me.Invoke(New MethodInvoker(Sub() lblyrank.Text = "0"))
             Me.Invoke(New MethodInvoker(Sub() lblkey1.Text = GOOGLEKEY.Count))
             GETYGOOGLE(TURL(ua))
-            ' Uses the HTMLEXPORT1 pair, which takes the same last-index argument as the other
+            ' Uses the HTMLEXPORTALL pair, which takes the same last-index argument as the other
             ' exports.
-            HTMLEXPORT1(TURL(ua), GOOGLEKEY.Count - 1)
-            HTMLEXPORT1_External(TURL(ua), GOOGLEKEY.Count - 1)
+            HTMLEXPORTALL(TURL(ua), GOOGLEKEY.Count - 1)
+            HTMLEXPORT_ExternalALL(TURL(ua), GOOGLEKEY.Count - 1)
         Next
 
         Me.Invoke(New MethodInvoker(Sub() Label34.Text = "Finished"))

@@ -162,8 +162,8 @@ Partial Public Class Form1
             End If
 
             ' Count - 1 is passed as the index of the last row. An empty list gives -1.
-            HTMLEXPORT(txturl.Text.Trim, ListView4.Items.Count - 1)
-            HTMLEXPORT_External(txturl.Text.Trim, ListView4.Items.Count - 1)
+            HTMLEXPORTGM(txturl.Text.Trim, ListView4.Items.Count - 1)
+            HTMLEXPORT_ExternalGM(txturl.Text.Trim, ListView4.Items.Count - 1)
 
             ' The report folder is opened after both exports have written into it.
             ShellOpen(REPPATH & "\RANKING REPORT")
@@ -220,8 +220,8 @@ Partial Public Class Form1
             End If
 
             ' The ythread results come from ListView5 and the site address from Label33.
-            HTMLEXPORT1(Label33.Text.Trim, ListView5.Items.Count - 1)
-            HTMLEXPORT1_External(Label33.Text.Trim, ListView5.Items.Count - 1)
+            HTMLEXPORTALL(Label33.Text.Trim, ListView5.Items.Count - 1)
+            HTMLEXPORT_ExternalALL(Label33.Text.Trim, ListView5.Items.Count - 1)
 
             ShellOpen(REPPATH & "\RANKING REPORT")
             GroupBox11.Visible = False

@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' REPORT\External\&lt;site name&gt;&lt;extension&gt;. Along the way, the method fills
     ''' KEYTOTALCOMMENT, KEYCOMMENT and the three engine rank strings.
     ''' </summary>
-    Private Sub HTMLEXPORT1_External(ByVal myurl As String, ByVal count As Integer)
+    Private Sub HTMLEXPORT_ExternalALL(ByVal myurl As String, ByVal count As Integer)
         Dim format As String
         ' These accumulators are appended to in the brief-report loop. Clearing them here keeps
         ' one report's hidden data from carrying into the next report.

@@ -4,7 +4,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     'Generate html,excel,word report files
-    Private Sub HTMLEXPORT1(ByVal myurl As String, ByVal count As Integer)
+    Private Sub HTMLEXPORTALL(ByVal myurl As String, ByVal count As Integer)
         ' The four hidden lists are built by appending further down, so they must start empty
         ' here. Otherwise a second report would carry the keywords and ranks of the one before.
         GOOGLECOMMENT = ""

@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' index, not the number of keywords. Every loop runs 0 To count, so each list needs at least
     ''' count + 1 entries, and index a must refer to the same keyword in all of them.
     ''' </summary>
-    Private Sub HTMLEXPORT_External(ByVal myurl As String, ByVal count As Integer)
+    Private Sub HTMLEXPORT_ExternalGM(ByVal myurl As String, ByVal count As Integer)
         Dim a As Integer
 
         Dim b As String

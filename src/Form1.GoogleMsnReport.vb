@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' MURL, MSNKEY, MSNRANK, MSNDIFF, MPAGE) must hold at least count + 1 items, aligned so that
     ''' index k is the same keyword in all of them.
     ''' </summary>
-    Private Sub HTMLEXPORT(ByVal myurl As String, ByVal count As Integer)
+    Private Sub HTMLEXPORTGM(ByVal myurl As String, ByVal count As Integer)
         Dim ext As String
         Dim sresult As String
         Dim fstream1 As FileStream
