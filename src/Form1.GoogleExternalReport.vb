@@ -158,14 +158,14 @@ Partial Public Class Form1
                         If (Not (GOOGLERANK(i) = "-")) And (Not (GOOGLERANK(i) = "NC")) Then
                             ' Ranks 1 to 10 (the first result page) are written in bold blue.
                             If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                                Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font></td>")
+                                Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font></td>"
                                 SW.Write(str)
                             Else
-                                Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                                Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                                 SW.Write(str)
                             End If
                         Else
-                            Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                            Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                             SW.Write(str)
                         End If
                     Case "NEW"
@@ -173,14 +173,14 @@ Partial Public Class Form1
                         ' the report is moved into the External folder next to that Images folder.
                         Imageeng = "(<img src=" + """" + imagefolder + "\\add.jpg" + """" + ">)"
                         If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                            Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>")
+                            Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>"
                             SW.Write(str)
                         Else
-                            Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>")
+                            Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>"
                             SW.Write(str)
                         End If
                     Case "OMIT"
-                        Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                        Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                         SW.Write(str)
                     Case Else
                         ' A positive GOOGLEDIFF adds the plus icon and the size of the change. For
@@ -189,18 +189,18 @@ Partial Public Class Form1
                         If Val(GOOGLEDIFF(i)) > 0 Then
                             Imageeng = "(<img src=" + """" + imagefolder + "\\plus.jpg" + """" + ">" + Math.Abs((Val(GOOGLEDIFF(i)))).ToString + ")"
                             If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                                Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>")
+                                Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>"
                                 SW.Write(str)
                             Else
-                                Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>")
+                                Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>"
                                 SW.Write(str)
                             End If
                         ElseIf Val(GOOGLEDIFF(i)) < 0 Then
                             If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                                Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> </td>")
+                                Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> </td>"
                                 SW.Write(str)
                             Else
-                                Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                                Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                                 SW.Write(str)
                             End If
                         End If
@@ -227,45 +227,45 @@ Partial Public Class Form1
                 Case "FIRST"
                     If (Not (GOOGLERANK(i) = "-")) And (Not (GOOGLERANK(i) = "NC")) Then
                         If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                            Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font></td>")
+                            Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font></td>"
                             SW.Write(str)
                         Else
-                            Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                            Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                             SW.Write(str)
                         End If
                     Else
-                        Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                        Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                         SW.Write(str)
                     End If
                 Case "NEW"
                     Imageeng = "(<img src=" + """" + imagefolder + "\\add.jpg" + """" + ">)"
                     If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                        Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>")
+                        Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>"
                         SW.Write(str)
                     Else
-                        Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>")
+                        Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>"
                         SW.Write(str)
                     End If
                 Case "OMIT"
-                    Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                    Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                     SW.Write(str)
                 Case Else
                     If Val(GOOGLEDIFF(i)) > 0 Then
 
                         Imageeng = "(<img src=" + """" + imagefolder + "\\plus.jpg" + """" + ">" + Math.Abs((Val(GOOGLEDIFF(i)))).ToString + ")"
                         If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                            Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>")
+                            Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>"
                             SW.Write(str)
                         Else
-                            Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>")
+                            Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>"
                             SW.Write(str)
                         End If
                     ElseIf Val(GOOGLEDIFF(i)) < 0 Then
                         If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                            Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> </td>")
+                            Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> </td>"
                             SW.Write(str)
                         Else
-                            Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                            Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                             SW.Write(str)
                         End If
 
