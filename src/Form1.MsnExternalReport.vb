@@ -43,8 +43,8 @@ Partial Public Class Form1
             REPPATH = REPPATH.Substring(0, REPPATH.Length - 1)
         End If
 
-        Dim msnpos, fatpos As Integer, i As Integer, x As String, file, filepath, iurl As String
-        Dim totam As Integer
+        Dim page2, page3 As Integer, i As Integer, x As String, file, filepath, iurl As String
+        Dim page1 As Integer
         Dim dotpos As Integer
 
         Dim ext As String
@@ -101,32 +101,32 @@ Partial Public Class Form1
         sw.WriteLine("<th width=120>" + font + "<span style='color:white'><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>Listings on page 1 </font></th></span></font>")
         sw.WriteLine("<th width=120>" + font + "<span style='color:white'><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>Listings on page 2</font></th></span></font>")
         sw.WriteLine("<th width=120>" + font + "<span style='color:white'><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>Listings on page 3</font></th></tr></span></font>")
-        totam = msnpos = fatpos = 0
+        page1 = page2 = page3 = 0
         ' The loop runs from 0 to count inclusive, so it covers count + 1 keywords.
         For i = 0 To count
             ' Val returns 0 for text that is not numeric. Entries whose page is not 1, 2 or 3 are
             ' not counted in any column.
             If Val(MPAGE(i)) = 1 Then
-                totam = totam + 1
+                page1 = page1 + 1
             ElseIf Val(MPAGE(i)) = 2 Then
-                msnpos = msnpos + 1
+                page2 = page2 + 1
             ElseIf Val(MPAGE(i)) = 3 Then
-                fatpos = fatpos + 1
+                page3 = page3 + 1
             End If
         Next i
         sw.WriteLine("<tr>")
         sw.WriteLine("<td align=left width=350>" + font + "<span style='color:Black'><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & HtmlText(myurl.ToString) & "</font></th></span>")
-        sw.WriteLine("<td align=left width=120>" + font + "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & totam.ToString & " </font></th></span>")
+        sw.WriteLine("<td align=left width=120>" + font + "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & page1.ToString & " </font></th></span>")
 
-        sw.WriteLine("<td align=left width=120>" + font + "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & msnpos.ToString & " </font></th></span>")
-        sw.WriteLine("<td align=left width=120>" + font + "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & fatpos.ToString & " </font></th></tr></span>")
+        sw.WriteLine("<td align=left width=120>" + font + "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & page2.ToString & " </font></th></span>")
+        sw.WriteLine("<td align=left width=120>" + font + "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & page3.ToString & " </font></th></tr></span>")
 
         sw.WriteLine("<tr>")
         sw.WriteLine("<td align=left width=350>" + font + "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>Total </font></th></span>")
-        sw.WriteLine("<td align=left width=120>" + font + "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & totam.ToString & " </font></th></span>")
+        sw.WriteLine("<td align=left width=120>" + font + "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & page1.ToString & " </font></th></span>")
 
-        sw.WriteLine("<td align=left width=120>" + font + "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & msnpos.ToString & " </font></th></span>")
-        sw.WriteLine("<td align=left width=120>" + font + "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & fatpos.ToString & " </font></th></tr></table></span>")
+        sw.WriteLine("<td align=left width=120>" + font + "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & page2.ToString & " </font></th></span>")
+        sw.WriteLine("<td align=left width=120>" + font + "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & page3.ToString & " </font></th></tr></table></span>")
 
         ' If REPFORMAT matches none of these cases, ext stays Nothing and the saved file has no
         ' extension. The content is HTML whichever extension is chosen.
