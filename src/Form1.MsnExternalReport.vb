@@ -60,8 +60,8 @@ Partial Public Class Form1
 
 
         Dim imgfold As String = "Images"
-        Dim imagepath As String = LogoPathBox.Text.Trim
-        sw.WriteLine("<center><img src=""" & imagepath & """" & "></img></center>")
+        Dim logopath As String = LogoPathBox.Text.Trim
+        sw.WriteLine("<center><img src=""" & logopath & """" & "></img></center>")
         sw.WriteLine("<html>")
         sw.WriteLine("<title>")
         sw.WriteLine("Report for " & HtmlText(myurl))
