@@ -43,7 +43,7 @@ Partial Public Class Form1
             REPPATH = REPPATH.Substring(0, REPPATH.Length - 1)
         End If
 
-        Dim page2, page3 As Integer, i As Integer, x As String, file, filepath, iurl As String
+        Dim page2, page3 As Integer, i As Integer, x As String, file, filepath As String
         Dim page1 As Integer
         Dim dotpos As Integer
 
@@ -138,8 +138,7 @@ Partial Public Class Form1
             Case "EXCEL"
                 ext = ".xls"
         End Select
-        iurl = myurl
-        x = iurl.Replace("http://www.", "")
+        x = myurl.Replace("http://www.", "")
         x = x.Replace("http://", "")
         If x.EndsWith("/") Then
 
