@@ -162,7 +162,6 @@ Partial Public Class Form1
             Writer.WriteLine("<th align=left width=120>" & "<span style='color:White'>" & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & "Keyword" & "</th>")
             Writer.WriteLine("<th align=left width=120>" & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & "<span style='color:White'>" & "Pos." & "</th>")
             Dim tsrtdiff As String
-            Dim tempdiff As Object
 
             Writer.WriteLine("<th align=left width=120>" & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & "<span style='color:White'>" & "Page" & "</th></tr>")
 
@@ -173,11 +172,10 @@ Partial Public Class Form1
 
                 Writer.WriteLine("<td width=120 align=left>" & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & head & MSNKEY(i) & "</td>")
 
-                tempdiff = MSNDIFF(i)
                 ' MSNDIFF is either a marker (FIRST, NEW, OMIT) or a numeric change since the last
                 ' run. A positive number gets the plus icon and a negative one the minus icon,
                 ' each with its absolute value, so -3 shows as minus icon and 3.
-                Select Case (tempdiff)
+                Select Case MSNDIFF(i)
                     Case Is = "FIRST"
                         ' "-" and "NC" are checked first so that they never reach the numeric
                         ' comparison below, where they would not convert to a number.
