@@ -143,8 +143,7 @@ Partial Public Class Form1
         End Select
 
         Dim strurl As String
-        Dim str As String = myurl
-        strurl = str.Replace("http://www.", "")
+        strurl = myurl.Replace("http://www.", "")
         strurl = strurl.Replace("http://", "")
         If strurl.EndsWith("/") = True Then
             strurl = strurl.Remove(strurl.Length - 1, 1)
