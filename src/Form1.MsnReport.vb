@@ -130,16 +130,16 @@ Partial Public Class Form1
         Writer.WriteLine("<td align=left width=120>" & head & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & tp2.ToString & " </font></th></span>")
         Writer.WriteLine("<td align=left width=120>" & head & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & tp3.ToString & " </font></th></tr></table></span>")
 
-        ' If REPFORMAT is none of these values, extssti stays Nothing and the final file name gets
+        ' If REPFORMAT is none of these values, ext stays Nothing and the final file name gets
         ' no extension.
-        Dim extssti As String
+        Dim ext As String
         Select Case REPFORMAT
             Case Is = "HTML"
-                extssti = ".htm"
+                ext = ".htm"
             Case Is = "WORD"
-                extssti = ".doc"
+                ext = ".doc"
             Case Is = "EXCEL"
-                extssti = ".xls"
+                ext = ".xls"
         End Select
 
         Dim strurl As String
@@ -326,7 +326,7 @@ Partial Public Class Form1
             REPPATH = REPPATH & "\"
 
         End If
-        filename = (REPPATH & "RANKING REPORT\Internal\" & strarr & extssti)
+        filename = (REPPATH & "RANKING REPORT\Internal\" & strarr & ext)
         ' File.Move throws if the destination exists, so any earlier report with the same name is
         ' deleted first.
         If System.IO.File.Exists(filename) = True Then
