@@ -316,17 +316,17 @@ Partial Public Class Form1
         Writer.Close()
         fs.Close()
 
-        Dim strarr As String
-        strarr = New Uri(myurl).Host.Replace("www.", "")
-        q = strarr.IndexOf(".")
-        If q > 0 Then strarr = strarr.Substring(0, q)
+        Dim domain As String
+        domain = New Uri(myurl).Host.Replace("www.", "")
+        q = domain.IndexOf(".")
+        If q > 0 Then domain = domain.Substring(0, q)
         Dim filename As String
         ' The separator is restored here because the path below is joined without one.
         If REPPATH.EndsWith("/") = False And REPPATH.EndsWith("\") = False Then
             REPPATH = REPPATH & "\"
 
         End If
-        filename = (REPPATH & "RANKING REPORT\Internal\" & strarr & ext)
+        filename = (REPPATH & "RANKING REPORT\Internal\" & domain & ext)
         ' File.Move throws if the destination exists, so any earlier report with the same name is
         ' deleted first.
         If System.IO.File.Exists(filename) = True Then
