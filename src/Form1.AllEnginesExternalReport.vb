@@ -146,9 +146,7 @@ Partial Public Class Form1
             Case "EXCEL"
                 format = ".xls"
         End Select
-        Dim chgurl As String
-        chgurl = myurl
-        urlfile = chgurl.Replace("http://www.", "")
+        urlfile = myurl.Replace("http://www.", "")
         urlfile = urlfile.Replace("http://", "")
         If urlfile.EndsWith("/") Then
             urlfile = urlfile.Remove(urlfile.Length - 1, 1)

@@ -39,7 +39,7 @@ Partial Public Class Form1
         Dim REPORT As String
         Dim i As Integer
         Dim src As String
-        Dim myfile, urlhtmfile As String
+        Dim myfile As String
         Dim Txt45Path As String
         ' Icon sources are relative to the report file, so the report must be saved in the folder
         ' that holds Images. The move at the end puts it in Internal, which does.
@@ -151,8 +151,7 @@ Partial Public Class Form1
             Case "EXCEL"
                 REPORT = ".xls"
         End Select
-        urlhtmfile = myurl
-        myfile = urlhtmfile.Replace("http://www.", "")
+        myfile = myurl.Replace("http://www.", "")
         myfile = myfile.Replace("http://", "")
 
         If myfile.EndsWith("/") Then

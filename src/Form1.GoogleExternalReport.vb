@@ -128,9 +128,7 @@ Partial Public Class Form1
         End Select
 
         Dim key1 As String
-        Dim ky As String
-        ky = myurl
-        key1 = ky.Replace("http://www.", "")
+        key1 = myurl.Replace("http://www.", "")
         key1 = key1.Replace("http://", "")
         If key1.EndsWith("/") Then
             key1 = key1.Remove(key1.Length - 1, 1)

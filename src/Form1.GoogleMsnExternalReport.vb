@@ -171,8 +171,7 @@ Partial Public Class Form1
         h.WriteLine("<td align=left width=120>" & f & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & page3.ToString & " </font></th></tr></table></span>")
 
 
-        Dim urlr As String = myurl
-        Dim url As String = urlr.Replace("http://www.", "")
+        Dim url As String = myurl.Replace("http://www.", "")
 
         url = url.Replace("http://", "")
         If url.EndsWith("/") Then

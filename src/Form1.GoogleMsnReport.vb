@@ -20,7 +20,6 @@ Partial Public Class Form1
         Dim extimage As String
         Dim ext1 As String
         Dim k As Integer
-        Dim sub_str As String
         Dim ext2 As String
         Dim gpage1 As Integer = 0
         Dim gpage2 As Integer = 0
@@ -169,8 +168,7 @@ Partial Public Class Form1
         sw.WriteLine("<td align=left width=120>" & sresult & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & "<span style='color:Black'>" & gpage3.ToString & " </font></th></tr></table></span>")
 
 
-        sub_str = myurl
-        ext2 = sub_str.Replace("http://www.", "")
+        ext2 = myurl.Replace("http://www.", "")
         ext2 = ext2.Replace("http://", "")
         If (ext2.EndsWith("/")) Then ext2 = ext2.Remove(ext2.Length - 1, 1)
         ext2 = ext2.Replace(".com", "")

@@ -46,7 +46,6 @@ Partial Public Class Form1
 
         Dim diffImage As String
         Dim i As Integer
-        Dim fullname As String
         Dim ext As String
 
         Dim file1 As String
@@ -142,8 +141,7 @@ Partial Public Class Form1
                 ext = ".xls"
         End Select
 
-        fullname = myurl
-        filename = fullname.Replace("http://www.", "")
+        filename = myurl.Replace("http://www.", "")
         filename = filename.Replace("http://", "")
 
         If filename.EndsWith("/") Then filename = filename.Remove(filename.Length - 1, 1)

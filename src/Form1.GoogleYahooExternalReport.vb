@@ -153,9 +153,8 @@ Partial Public Class Form1
 
             End Select
 
-        Dim j, k As String
-        k = myurl
-        j = k.Replace("http://www.", "")
+        Dim j As String
+        j = myurl.Replace("http://www.", "")
 
         j = j.Replace("http://", "")
 

@@ -47,7 +47,7 @@ Partial Public Class Form1
             REPPATH = REPPATH.Substring(0, REPPATH.Length - 1)
         End If
         Dim P As Integer, Q As Double
-        Dim p1, P0, uR, logo, FrontFont As String
+        Dim p1, P0, logo, FrontFont As String
         Dim Temp, P5 As String
         Dim fs As System.IO.FileStream
         Dim P2 As String
@@ -147,8 +147,7 @@ Partial Public Class Form1
             Case "EXCEL"
                 p1 = ".xls"
         End Select
-        uR = myurl
-        P5 = uR.Replace("http://www.", "")
+        P5 = myurl.Replace("http://www.", "")
         P5 = P5.Replace("http://", "")
         If P5.EndsWith("/") Then
             P5 = P5.Remove(P5.Length - 1, 1)

@@ -117,8 +117,7 @@ Partial Public Class Form1
                 ext = ".xls"
 
         End Select
-        Dim mystr = myurl
-        Dim str1 As String = mystr.Replace("http://www.", "")
+        Dim str1 As String = myurl.Replace("http://www.", "")
         str1 = str1.Replace("http://", "")
         If str1.EndsWith("/") Then str1 = str1.Remove(str1.Length - 1, 1)
         str1 = str1.Replace(".com", "")

@@ -150,9 +150,7 @@ Partial Public Class Form1
                 ext = ".xls"
         End Select
         Dim str1 As String
-        Dim url1 As String
-        url1 = myurl
-        str1 = url1.Replace("http://www.", "")
+        str1 = myurl.Replace("http://www.", "")
         str1 = str1.Replace("http://", "")
         If str1.EndsWith("/") Then
             str1 = str1.Remove(str1.Length - 1, 1)

@@ -135,10 +135,9 @@ Partial Public Class Form1
             Case "EXCEL"
                 ext = ".xls"
         End Select
-        Dim actdoc, FileName As String
-        actdoc = myurl
+        Dim FileName As String
 
-        FileName = actdoc.Replace("http://www.", "")
+        FileName = myurl.Replace("http://www.", "")
         FileName = FileName.Replace("http://", "")
         If FileName.EndsWith("/") Then
             FileName = FileName.Remove(FileName.Length - 1, 1)

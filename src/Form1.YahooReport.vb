@@ -124,9 +124,7 @@ Partial Public Class Form1
         End Select
 
 
-        Dim Urlname As String
-        Urlname = myurl
-        Key1 = Urlname.Replace("http://www.", "")
+        Key1 = myurl.Replace("http://www.", "")
         Key1 = Key1.Replace("http://", "")
         If (Key1.EndsWith("/")) Then
             Key1 = Key1.Remove(Key1.Length - 1, 1)
