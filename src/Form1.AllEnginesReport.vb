@@ -36,7 +36,7 @@ Partial Public Class Form1
             REPPATH = REPPATH.Substring(0, REPPATH.Length - 1)
         End If
 
-        Dim REPORT As String
+        Dim ext As String
         Dim i As Integer
         Dim src As String
         Dim myfile As String
@@ -145,11 +145,11 @@ Partial Public Class Form1
         ' Report file extension depending on report format
         Select Case REPFORMAT
             Case "HTML"
-                REPORT = ".htm"
+                ext = ".htm"
             Case "WORD"
-                REPORT = ".doc"
+                ext = ".doc"
             Case "EXCEL"
-                REPORT = ".xls"
+                ext = ".xls"
         End Select
         myfile = myurl.Replace("http://www.", "")
         myfile = myfile.Replace("http://", "")
@@ -718,7 +718,7 @@ Partial Public Class Form1
 
         End If
 
-        Txt45Path = REPPATH + "RANKING REPORT\Internal\" + src + REPORT
+        Txt45Path = REPPATH + "RANKING REPORT\Internal\" + src + ext
         ' File.Move will not replace an existing file, so an earlier report for the same site is
         ' deleted first.
         If File.Exists(Txt45Path) Then
