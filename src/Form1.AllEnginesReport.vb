@@ -38,7 +38,7 @@ Partial Public Class Form1
 
         Dim ext As String
         Dim i As Integer
-        Dim src As String
+        Dim domain As String
         Dim myfile As String
         Dim Txt45Path As String
         ' Icon sources are relative to the report file, so the report must be saved in the folder
@@ -706,9 +706,9 @@ Partial Public Class Form1
         TextFile45.Close()
 
         ' Temporary file moved to the report folder.
-        src = New Uri(myurl).Host.Replace("www.", "")
-        i = src.IndexOf(".")
-        If i > 0 Then src = src.Substring(0, i)
+        domain = New Uri(myurl).Host.Replace("www.", "")
+        i = domain.IndexOf(".")
+        If i > 0 Then domain = domain.Substring(0, i)
 
         ' The trailing backslash was removed near the top, so a separator is added back before the
         ' subfolder names are appended. REPPATH is not a local, so this change outlives the call,
@@ -718,7 +718,7 @@ Partial Public Class Form1
 
         End If
 
-        Txt45Path = REPPATH + "RANKING REPORT\Internal\" + src + ext
+        Txt45Path = REPPATH + "RANKING REPORT\Internal\" + domain + ext
         ' File.Move will not replace an existing file, so an earlier report for the same site is
         ' deleted first.
         If File.Exists(Txt45Path) Then
