@@ -40,7 +40,7 @@ Partial Public Class Form1
         Dim i As Integer
         Dim domain As String
         Dim myfile As String
-        Dim Txt45Path As String
+        Dim filepath As String
         ' Icon sources are relative to the report file, so the report must be saved in the folder
         ' that holds Images. The move at the end puts it in Internal, which does.
         Dim expfilepath As String = "Images"
@@ -718,13 +718,13 @@ Partial Public Class Form1
 
         End If
 
-        Txt45Path = REPPATH + "RANKING REPORT\Internal\" + domain + ext
+        filepath = REPPATH + "RANKING REPORT\Internal\" + domain + ext
         ' File.Move will not replace an existing file, so an earlier report for the same site is
         ' deleted first.
-        If File.Exists(Txt45Path) Then
-            File.Delete(Txt45Path)
+        If File.Exists(filepath) Then
+            File.Delete(filepath)
         End If
-        File.Move(ScratchReportFile, Txt45Path)
+        File.Move(ScratchReportFile, filepath)
     End Sub
 
 End Class
