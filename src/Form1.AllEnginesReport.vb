@@ -50,8 +50,8 @@ Partial Public Class Form1
         Dim fstyle As String = "<font size=" + """2""" + "face=" + """Verdana, Arial, Helvetica, sans-serif""" + ">"
 
         'String representing a temporary file for storing html contents and comment.
-        Dim TextFile45 As New FileStream(ScratchReportFile, FileMode.Create)
-        Dim objStream2 As New StreamWriter(TextFile45)
+        Dim fs As New FileStream(ScratchReportFile, FileMode.Create)
+        Dim objStream2 As New StreamWriter(fs)
 
 
         ' The logo path goes into src exactly as typed. The image shows only where that path can
@@ -703,7 +703,7 @@ Partial Public Class Form1
         ' still open. Closing the StreamWriter also closes its FileStream, so the second Close has
         ' nothing left to do.
         objStream2.Close()
-        TextFile45.Close()
+        fs.Close()
 
         ' Temporary file moved to the report folder.
         domain = New Uri(myurl).Host.Replace("www.", "")
