@@ -18,7 +18,7 @@ Partial Public Class Form1
         Dim fstream1 As FileStream
         Dim sw As StreamWriter
         Dim extimage As String
-        Dim ext1 As String
+        Dim logopath As String
         Dim k As Integer
         Dim ext2 As String
         Dim gpage1 As Integer = 0
@@ -82,8 +82,8 @@ Partial Public Class Form1
         fstream1 = New FileStream(ScratchReportFile, FileMode.Create)
         sw = New StreamWriter(fstream1)
 
-        ext1 = LogoPathBox.Text.Trim
-        sw.WriteLine("<center><img src=""" & ext1 & """" & "></img></center>")
+        logopath = LogoPathBox.Text.Trim
+        sw.WriteLine("<center><img src=""" & logopath & """" & "></img></center>")
 
         sw.WriteLine("<html>")
         sw.WriteLine("<title>")
