@@ -536,18 +536,18 @@ Partial Public Class Form1
         fstream1.Close()
 
 
-        Dim ext4 As String
-        ext4 = New Uri(myurl).Host.Replace("www.", "")
-        ext4 = ext4.Replace("http://", "")
+        Dim domain As String
+        domain = New Uri(myurl).Host.Replace("www.", "")
+        domain = domain.Replace("http://", "")
         Dim x As Integer
 
-        x = ext4.IndexOf(".")
+        x = domain.IndexOf(".")
 
-        If x > 0 Then ext4 = ext4.Substring(0, x)
+        If x > 0 Then domain = domain.Substring(0, x)
 
         ' REPPATH is a shared field, so this change persists after the method returns.
         If (Not REPPATH.EndsWith("/")) And (Not REPPATH.EndsWith("\")) Then REPPATH = REPPATH & "\"
-        Dim myfile As String = REPPATH & "RANKING REPORT\Internal\" & ext4 & ext
+        Dim myfile As String = REPPATH & "RANKING REPORT\Internal\" & domain & ext
 
         ' File.Move throws if the destination exists, so an earlier report with the same name is
         ' deleted first and replaced.
