@@ -33,7 +33,7 @@ Partial Public Class Form1
             System.IO.File.Copy(DBPATH & "\plus.jpg", REPPATH & "/RANKING REPORT/External/Images/plus.jpg", True)
             System.IO.File.Copy(DBPATH & "\cross.jpg", REPPATH & "/RANKING REPORT/External/Images/cross.jpg", True)
         End If
-        Dim img As String
+        Dim filepath As String
         Dim ext As String
         ''''''''''''''''HTML REPORT/EXCEL REPORT'''''''''''''''
         If REPPATH.EndsWith("\") Then
@@ -304,15 +304,15 @@ Partial Public Class Form1
         If Not (REPPATH.EndsWith("/")) And Not (REPPATH.EndsWith("\")) Then
             REPPATH = REPPATH + "\"
         End If
-        img = REPPATH + "RANKING REPORT\External\" + key2 + ext
+        filepath = REPPATH + "RANKING REPORT\External\" + key2 + ext
 
         ' File.Move throws if the destination already exists, so an earlier report with the same
         ' name is deleted first.
-        If System.IO.File.Exists(img) Then
-            System.IO.File.Delete(img)
+        If System.IO.File.Exists(filepath) Then
+            System.IO.File.Delete(filepath)
         End If
 
-        System.IO.File.Move(ScratchReportFile, img)
+        System.IO.File.Move(ScratchReportFile, filepath)
 
     End Sub
 End Class
