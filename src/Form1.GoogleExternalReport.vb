@@ -294,17 +294,17 @@ Partial Public Class Form1
         ' closed before the move or the file would still be held open.
         SW.Close()
         FS.Close()
-        Dim key2 As String = New Uri(myurl).Host.Replace("www.", "")
+        Dim domain As String = New Uri(myurl).Host.Replace("www.", "")
         Dim dotpos As Integer
-        dotpos = key2.IndexOf(".")
-        If dotpos > 0 Then key2 = key2.Substring(0, dotpos)
+        dotpos = domain.IndexOf(".")
+        If dotpos > 0 Then domain = domain.Substring(0, dotpos)
 
         ' This makes sure exactly one separator comes before "RANKING REPORT". For example,
         ' "D:\Reports" becomes "D:\Reports\RANKING REPORT\External\example.htm".
         If Not (REPPATH.EndsWith("/")) And Not (REPPATH.EndsWith("\")) Then
             REPPATH = REPPATH + "\"
         End If
-        filepath = REPPATH + "RANKING REPORT\External\" + key2 + ext
+        filepath = REPPATH + "RANKING REPORT\External\" + domain + ext
 
         ' File.Move throws if the destination already exists, so an earlier report with the same
         ' name is deleted first.
