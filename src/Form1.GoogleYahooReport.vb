@@ -47,7 +47,7 @@ Partial Public Class Form1
             REPPATH = REPPATH.Substring(0, REPPATH.Length - 1)
         End If
         Dim P As Integer, Q As Double
-        Dim p1, P0, logo, FrontFont As String
+        Dim ext, P0, logo, FrontFont As String
         Dim Temp, P5 As String
         Dim fs As System.IO.FileStream
         Dim P2 As String
@@ -137,15 +137,15 @@ Partial Public Class Form1
         S1.WriteLine("<td align=left width=120>" & FrontFont & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & GP3.ToString & " </font></th></tr></table></span>")
 
         ' The extension alone marks the report as Word or Excel; the content written is the same
-        ' HTML in every case. Any other REPFORMAT leaves p1 as Nothing, and the report is then
+        ' HTML in every case. Any other REPFORMAT leaves ext as Nothing, and the report is then
         ' saved with no extension.
         Select Case REPFORMAT
             Case "HTML"
-                p1 = ".htm"
+                ext = ".htm"
             Case "WORD"
-                p1 = ".doc"
+                ext = ".doc"
             Case "EXCEL"
-                p1 = ".xls"
+                ext = ".xls"
         End Select
         P5 = myurl.Replace("http://www.", "")
         P5 = P5.Replace("http://", "")
@@ -472,7 +472,7 @@ Partial Public Class Form1
         If Not REPPATH.EndsWith("/") And Not REPPATH.EndsWith("\") Then
             REPPATH = REPPATH + "\"
         End If
-        S8 = REPPATH & "RANKING REPORT\Internal\" & s & p1
+        S8 = REPPATH & "RANKING REPORT\Internal\" & s & ext
         ' File.Move throws if the target already exists, so an earlier report with the same name
         ' is deleted first.
         If System.IO.File.Exists(S8) = True Then
