@@ -460,19 +460,19 @@ Partial Public Class Form1
         ' file that still has an open handle.
         S1.Close()
         fs.Close()
-        Dim s As String
+        Dim domain As String
 
         Dim chind As Integer
-        s = New Uri(myurl).Host.Replace("www.", "")
-        chind = s.IndexOf(".")
-        If chind > 0 Then s = s.Substring(0, chind)
+        domain = New Uri(myurl).Host.Replace("www.", "")
+        chind = domain.IndexOf(".")
+        If chind > 0 Then domain = domain.Substring(0, chind)
         Dim S8 As String
         ' The final path is joined with no separator of its own, so REPPATH has to end in one
         ' here.
         If Not REPPATH.EndsWith("/") And Not REPPATH.EndsWith("\") Then
             REPPATH = REPPATH + "\"
         End If
-        S8 = REPPATH & "RANKING REPORT\Internal\" & s & ext
+        S8 = REPPATH & "RANKING REPORT\Internal\" & domain & ext
         ' File.Move throws if the target already exists, so an earlier report with the same name
         ' is deleted first.
         If System.IO.File.Exists(S8) = True Then
