@@ -466,19 +466,19 @@ Partial Public Class Form1
         domain = New Uri(myurl).Host.Replace("www.", "")
         chind = domain.IndexOf(".")
         If chind > 0 Then domain = domain.Substring(0, chind)
-        Dim S8 As String
+        Dim filepath As String
         ' The final path is joined with no separator of its own, so REPPATH has to end in one
         ' here.
         If Not REPPATH.EndsWith("/") And Not REPPATH.EndsWith("\") Then
             REPPATH = REPPATH + "\"
         End If
-        S8 = REPPATH & "RANKING REPORT\Internal\" & domain & ext
+        filepath = REPPATH & "RANKING REPORT\Internal\" & domain & ext
         ' File.Move throws if the target already exists, so an earlier report with the same name
         ' is deleted first.
-        If System.IO.File.Exists(S8) = True Then
-            System.IO.File.Delete(S8)
+        If System.IO.File.Exists(filepath) = True Then
+            System.IO.File.Delete(filepath)
         End If
-        System.IO.File.Move(ScratchReportFile, S8)
+        System.IO.File.Move(ScratchReportFile, filepath)
     End Sub
 
 End Class
