@@ -10,17 +10,17 @@ Partial Public Class Form1
     Private Sub HTMLEXPORT_ExternalGM(ByVal myurl As String, ByVal count As Integer)
         Dim a As Integer
 
-        Dim b As String
+        Dim ext As String
         ' REPFORMAT changes only the file extension; the file body is the same HTML in every
         ' format.
         Select Case REPFORMAT
 
             Case "HTML"
-                b = ".htm"
+                ext = ".htm"
             Case "WORD"
-                b = ".doc"
+                ext = ".doc"
             Case "EXCEL"
-                b = ".xls"
+                ext = ".xls"
 
         End Select
 
@@ -631,7 +631,7 @@ Partial Public Class Form1
             REPPATH = REPPATH & "\"
 
         End If
-        Dim rstring As String = REPPATH & "RANKING REPORT\External\" & fn & b
+        Dim rstring As String = REPPATH & "RANKING REPORT\External\" & fn & ext
 
 
         ' File.Move throws if the destination already exists, so an older report with the same
