@@ -72,12 +72,12 @@ Partial Public Class Form1
         ' the target file is replaced in one step at the end.
         Dim g As New System.IO.FileStream(ScratchReportFile, System.IO.FileMode.Create)
         Dim h As New System.IO.StreamWriter(g)
-        Dim m As String
+        Dim logopath As String
 
-        m = LogoPathBox.Text.Trim()
+        logopath = LogoPathBox.Text.Trim()
         ' The logo path is taken from the text box as typed and written straight into the src
         ' attribute.
-        h.WriteLine("<center><img src=""" & m & """" & "></img></center>")
+        h.WriteLine("<center><img src=""" & logopath & """" & "></img></center>")
 
         h.WriteLine("<html>")
         h.WriteLine("<title>")
