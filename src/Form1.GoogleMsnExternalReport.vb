@@ -57,7 +57,7 @@ Partial Public Class Form1
         End If
 
 
-        ' The trailing separator is trimmed here and added back before rstring is built, so the
+        ' The trailing separator is trimmed here and added back before filepath is built, so the
         ' final path has exactly one separator. For example, "D:\Out\" becomes "D:\Out" here and
         ' "D:\Out\" below. REPPATH is a shared field, so the change lasts after this call.
         If REPPATH.EndsWith("\") Then
@@ -631,15 +631,15 @@ Partial Public Class Form1
             REPPATH = REPPATH & "\"
 
         End If
-        Dim rstring As String = REPPATH & "RANKING REPORT\External\" & fn & ext
+        Dim filepath As String = REPPATH & "RANKING REPORT\External\" & fn & ext
 
 
         ' File.Move throws if the destination already exists, so an older report with the same
         ' name is deleted first.
-        If System.IO.File.Exists(rstring) Then
-            System.IO.File.Delete(rstring)
+        If System.IO.File.Exists(filepath) Then
+            System.IO.File.Delete(filepath)
         End If
-        System.IO.File.Move(ScratchReportFile, rstring)
+        System.IO.File.Move(ScratchReportFile, filepath)
 
     End Sub
 
