@@ -47,7 +47,7 @@ Partial Public Class Form1
         End If
         Dim I As Integer
         Dim urlfile As String
-        Dim cfilename, cfilewriter As String
+        Dim cfilename, filepath As String
         Dim imagepath As String = "Images"
         Dim logopath As String
         Dim fontfamily As String = "<font size=""2""face=""Verdana, Arial, Helvetica, sans-serif"">"
@@ -599,15 +599,15 @@ Partial Public Class Form1
         If REPPATH.EndsWith("/") = 0 And REPPATH.EndsWith("\") = False Then
             REPPATH = REPPATH & "\"
         End If
-        cfilewriter = REPPATH + "RANKING REPORT\External\" + cfilename + format
+        filepath = REPPATH + "RANKING REPORT\External\" + cfilename + format
         ' File.Move in .NET Framework does not overwrite an existing destination, so an earlier
         ' report with the same name is deleted first. Two sites whose names share the same first
         ' label, such as example.com and example.org, therefore replace each other's report.
-        If File.Exists(cfilewriter) Then
-            File.Delete(cfilewriter)
+        If File.Exists(filepath) Then
+            File.Delete(filepath)
         End If
 
-        File.Move(ScratchReportFile, cfilewriter)
+        File.Move(ScratchReportFile, filepath)
 
     End Sub
 End Class
