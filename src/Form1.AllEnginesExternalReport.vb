@@ -51,13 +51,13 @@ Partial Public Class Form1
         Dim imagepath As String = "Images"
         Dim logopath As String
         Dim fontfamily As String = "<font size=""2""face=""Verdana, Arial, Helvetica, sans-serif"">"
-        Dim writer1 As FileStream
+        Dim fs As FileStream
         ' Every run writes to this same fixed file in the temp folder, and FileMode.Create
         ' truncates whatever is left there. The finished file is moved to its final name at the
         ' end of the method.
-        writer1 = New FileStream(ScratchReportFile, FileMode.Create)
+        fs = New FileStream(ScratchReportFile, FileMode.Create)
         Dim streamw1 As StreamWriter
-        streamw1 = New StreamWriter(writer1)
+        streamw1 = New StreamWriter(fs)
         logopath = LogoPathBox.Text.Trim
         ' The logo is written before the <html> tag, so it appears at the very top of the page.
         streamw1.WriteLine("<center><img src=" & """" & logopath & """" & "></img></center>")
@@ -589,7 +589,7 @@ Partial Public Class Form1
         ' Both writers are closed before the move below, because a file still open for writing
         ' cannot be moved.
         streamw1.Close()
-        writer1.Close()
+        fs.Close()
         cfilename = New Uri(myurl).Host.Replace("www.", "")
         Dim uloc As Integer
         uloc = cfilename.IndexOf(".")
