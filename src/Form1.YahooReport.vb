@@ -304,17 +304,17 @@ Partial Public Class Form1
         BanWrt.WriteLine("<h3 align=center><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>Searched for " & TPAGES & " Pages</h6>")
         BanWrt.Close()
         myFile.Close()
-        Dim FC As String
-        FC = New Uri(myurl).Host.Replace("www.", "")
-        J = FC.IndexOf(".")
-        If J > 0 Then FC = FC.Substring(0, J)
+        Dim domain As String
+        domain = New Uri(myurl).Host.Replace("www.", "")
+        J = domain.IndexOf(".")
+        If J > 0 Then domain = domain.Substring(0, J)
         ' REPPATH was stripped of its trailing backslash above, and it needs one again before
         ' "RANKING REPORT" is appended. After this call the shared REPPATH is left ending in a
         ' separator.
         If Not REPPATH.EndsWith("/") And Not REPPATH.EndsWith("\") Then
             REPPATH = REPPATH + "\"
         End If
-        FN = REPPATH + "RANKING REPORT" + "\Internal\" + FC + EXT
+        FN = REPPATH + "RANKING REPORT" + "\Internal\" + domain + EXT
         ' File.Move throws if the target already exists, so an earlier report for the same site is
         ' deleted first and the new one replaces it.
         If (System.IO.File.Exists(FN)) Then
