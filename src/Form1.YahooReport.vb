@@ -43,7 +43,7 @@ Partial Public Class Form1
         Dim EXT As String
         Dim YIP, yNIP, yCR As String
         Dim outFolder As String
-        Dim FN As String
+        Dim filepath As String
         outFolder = "Images"
         Dim COL As String
         COL = "<font size=""2""face=""Verdana, Arial, Helvetica, sans-serif"">"
@@ -314,13 +314,13 @@ Partial Public Class Form1
         If Not REPPATH.EndsWith("/") And Not REPPATH.EndsWith("\") Then
             REPPATH = REPPATH + "\"
         End If
-        FN = REPPATH + "RANKING REPORT" + "\Internal\" + domain + EXT
+        filepath = REPPATH + "RANKING REPORT" + "\Internal\" + domain + EXT
         ' File.Move throws if the target already exists, so an earlier report for the same site is
         ' deleted first and the new one replaces it.
-        If (System.IO.File.Exists(FN)) Then
-            System.IO.File.Delete(FN)
+        If (System.IO.File.Exists(filepath)) Then
+            System.IO.File.Delete(filepath)
         End If
-        System.IO.File.Move(ScratchReportFile, FN)
+        System.IO.File.Move(ScratchReportFile, filepath)
 
     End Sub
 End Class
