@@ -138,8 +138,7 @@ Partial Public Class Form1
             ' All three formats get the same HTML text, and only the file extension changes. The
             ' value must be exactly "HTML", "WORD" or "EXCEL". Any other value leaves extension
             ' empty, and the report is then moved to a name with no extension.
-            Dim strrepformat As String = REPFORMAT
-            Select Case strrepformat
+            Select Case REPFORMAT
 
 
                 Case "HTML"
