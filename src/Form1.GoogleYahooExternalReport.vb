@@ -5,7 +5,7 @@ Imports MySql
 Imports MySql.Data.MySqlClient
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
-#Region "Sub Song Function"
+#Region "Google and Yahoo External Report"
 
     ''' <summary>
     ''' Builds the whole ranking report for one site in a fixed temporary file, then moves it to
