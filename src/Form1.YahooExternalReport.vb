@@ -177,12 +177,12 @@ Partial Public Class Form1
                         ' that row.
                         If ((Val(YahooDifferences(cntr))) > (0)) Then
 
-                            Dim Tablep As String = "(<img src=""" & imgpath & "\\plus.jpg" & """" & ">" & Math.Abs(Val(YahooDifferences(cntr))).ToString & ")"
+                            Dim plusicon As String = "(<img src=""" & imgpath & "\\plus.jpg" & """" & ">" & Math.Abs(Val(YahooDifferences(cntr))).ToString & ")"
                             If (((Val((YAHOORANK(cntr)) >= (1)))) And ((Val(((YAHOORANK(cntr))) <= (10))))) Then
-                                Dim first As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & (YAHOORANK(cntr)) & "</b></font> " & Tablep & "</td>"
+                                Dim first As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & (YAHOORANK(cntr)) & "</b></font> " & plusicon & "</td>"
                                 dtr9.Write(first)
                             Else
-                                Dim first As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & (YAHOORANK(cntr)) & " " & Tablep & "</font></td>"
+                                Dim first As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & (YAHOORANK(cntr)) & " " & plusicon & "</font></td>"
                                 dtr9.Write(first)
                             End If
                         ElseIf ((Val(YahooDifferences(cntr))) < (0)) Then
@@ -250,12 +250,12 @@ Partial Public Class Form1
                 Case Else
                     If ((Val(YahooDifferences(cntr))) > (0)) Then
 
-                        Dim Tablep As String = "(<img src=""" & imgpath & "\\plus.jpg" & """" & ">" & Math.Abs((Val(YahooDifferences(cntr)))).ToString & ")"
+                        Dim plusicon As String = "(<img src=""" & imgpath & "\\plus.jpg" & """" & ">" & Math.Abs((Val(YahooDifferences(cntr)))).ToString & ")"
                         If (((Val((YAHOORANK(cntr)) >= (1)))) And ((Val(((YAHOORANK(cntr))) <= (10))))) Then
-                            Dim first As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & (YAHOORANK(cntr)) & "</b></font> " & Tablep & "</td>"
+                            Dim first As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & (YAHOORANK(cntr)) & "</b></font> " & plusicon & "</td>"
                             dtr9.Write(first)
                         Else
-                            Dim first As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & (YAHOORANK(cntr)) & " " & Tablep & "</font></td>"
+                            Dim first As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & (YAHOORANK(cntr)) & " " & plusicon & "</font></td>"
                             dtr9.Write(first)
                         End If
                     ElseIf ((Val(YahooDifferences(cntr))) < (0)) Then
