@@ -153,8 +153,8 @@ Partial Public Class Form1
             End If
 
             ' Count - 1 is passed as the index of the last row. An empty list gives -1.
-            HTMLEXPORT(GoogleMsnUrlLabel.Text.Trim, ListView4.Items.Count - 1)
-            HTMLEXPORT_External(GoogleMsnUrlLabel.Text.Trim, ListView4.Items.Count - 1)
+            HTMLEXPORTGM(GoogleMsnUrlLabel.Text.Trim, ListView4.Items.Count - 1)
+            HTMLEXPORT_ExternalGM(GoogleMsnUrlLabel.Text.Trim, ListView4.Items.Count - 1)
 
             ' The report folder is opened after both exports have written into it.
             ShellOpen(REPPATH & "\RANKING REPORT")
@@ -211,8 +211,8 @@ Partial Public Class Form1
             End If
 
             ' The gymthread results come from ListView5 and the site address from Label33.
-            HTMLEXPORT1(Label33.Text.Trim, ListView5.Items.Count - 1)
-            HTMLEXPORT1_External(Label33.Text.Trim, ListView5.Items.Count - 1)
+            HTMLEXPORTALL(Label33.Text.Trim, ListView5.Items.Count - 1)
+            HTMLEXPORT_ExternalALL(Label33.Text.Trim, ListView5.Items.Count - 1)
 
             ShellOpen(REPPATH & "\RANKING REPORT")
             GroupBox11.Visible = False

@@ -15,7 +15,7 @@ Partial Public Class Form1
     ''' REPORT\External\&lt;site name&gt;&lt;extension&gt;. Along the way, the method fills
     ''' KEYTOTALCOMMENT, KEYCOMMENT and the three engine rank strings.
     ''' </summary>
-    Private Sub HTMLEXPORT1_External(ByVal myurl As String, ByVal count As Integer)
+    Private Sub HTMLEXPORT_ExternalALL(ByVal myurl As String, ByVal count As Integer)
         Dim format As String
         ' These accumulators are appended to in the brief-report loop. Clearing them here keeps
         ' one report's hidden data from carrying into the next report.
@@ -47,17 +47,17 @@ Partial Public Class Form1
         End If
         Dim I As Integer
         Dim urlfile As String
-        Dim cfilename, cfilewriter As String
+        Dim cfilename, filepath As String
         Dim imagepath As String = "Images"
         Dim logopath As String
         Dim fontfamily As String = "<font size=""2""face=""Verdana, Arial, Helvetica, sans-serif"">"
-        Dim writer1 As FileStream
+        Dim fs As FileStream
         ' Every run writes to this same fixed file in the temp folder, and FileMode.Create
         ' truncates whatever is left there. The finished file is moved to its final name at the
         ' end of the method.
-        writer1 = New FileStream(ScratchReportFile, FileMode.Create)
+        fs = New FileStream(ScratchReportFile, FileMode.Create)
         Dim streamw1 As StreamWriter
-        streamw1 = New StreamWriter(writer1)
+        streamw1 = New StreamWriter(fs)
         logopath = LogoPathBox.Text.Trim
         ' The logo is written before the <html> tag, so it appears at the very top of the page.
         streamw1.WriteLine("<center><img src=" & """" & logopath & """" & "></img></center>")
@@ -146,9 +146,7 @@ Partial Public Class Form1
             Case "EXCEL"
                 format = ".xls"
         End Select
-        Dim chgurl As String
-        chgurl = myurl
-        urlfile = chgurl.Replace("http://www.", "")
+        urlfile = myurl.Replace("http://www.", "")
         urlfile = urlfile.Replace("http://", "")
         If urlfile.EndsWith("/") Then
             urlfile = urlfile.Remove(urlfile.Length - 1, 1)
@@ -591,7 +589,7 @@ Partial Public Class Form1
         ' Both writers are closed before the move below, because a file still open for writing
         ' cannot be moved.
         streamw1.Close()
-        writer1.Close()
+        fs.Close()
         cfilename = New Uri(myurl).Host.Replace("www.", "")
         Dim uloc As Integer
         uloc = cfilename.IndexOf(".")
@@ -601,15 +599,15 @@ Partial Public Class Form1
         If REPPATH.EndsWith("/") = 0 And REPPATH.EndsWith("\") = False Then
             REPPATH = REPPATH & "\"
         End If
-        cfilewriter = REPPATH + "RANKING REPORT\External\" + cfilename + format
+        filepath = REPPATH + "RANKING REPORT\External\" + cfilename + format
         ' File.Move in .NET Framework does not overwrite an existing destination, so an earlier
         ' report with the same name is deleted first. Two sites whose names share the same first
         ' label, such as example.com and example.org, therefore replace each other's report.
-        If File.Exists(cfilewriter) Then
-            File.Delete(cfilewriter)
+        If File.Exists(filepath) Then
+            File.Delete(filepath)
         End If
 
-        File.Move(ScratchReportFile, cfilewriter)
+        File.Move(ScratchReportFile, filepath)
 
     End Sub
 End Class

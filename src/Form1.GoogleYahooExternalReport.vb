@@ -5,7 +5,7 @@ Imports MySql
 Imports MySql.Data.MySqlClient
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
-#Region "Sub Song Function"
+#Region "Google and Yahoo External Report"
 
     ''' <summary>
     ''' Builds the whole ranking report for one site in a fixed temporary file, then moves it to
@@ -138,8 +138,7 @@ Partial Public Class Form1
             ' All three formats get the same HTML text, and only the file extension changes. The
             ' value must be exactly "HTML", "WORD" or "EXCEL". Any other value leaves extension
             ' empty, and the report is then moved to a name with no extension.
-            Dim strrepformat As String = REPFORMAT
-            Select Case strrepformat
+            Select Case REPFORMAT
 
 
                 Case "HTML"
@@ -153,9 +152,8 @@ Partial Public Class Form1
 
             End Select
 
-        Dim j, k As String
-        k = myurl
-        j = k.Replace("http://www.", "")
+        Dim j As String
+        j = myurl.Replace("http://www.", "")
 
         j = j.Replace("http://", "")
 

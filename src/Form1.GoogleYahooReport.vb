@@ -47,7 +47,7 @@ Partial Public Class Form1
             REPPATH = REPPATH.Substring(0, REPPATH.Length - 1)
         End If
         Dim P As Integer, Q As Double
-        Dim p1, P0, uR, logo, FrontFont As String
+        Dim ext, P0, logo, FrontFont As String
         Dim Temp, P5 As String
         Dim fs As System.IO.FileStream
         Dim P2 As String
@@ -137,18 +137,17 @@ Partial Public Class Form1
         S1.WriteLine("<td align=left width=120>" & FrontFont & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & GP3.ToString & " </font></th></tr></table></span>")
 
         ' The extension alone marks the report as Word or Excel; the content written is the same
-        ' HTML in every case. Any other REPFORMAT leaves p1 as Nothing, and the report is then
+        ' HTML in every case. Any other REPFORMAT leaves ext as Nothing, and the report is then
         ' saved with no extension.
         Select Case REPFORMAT
             Case "HTML"
-                p1 = ".htm"
+                ext = ".htm"
             Case "WORD"
-                p1 = ".doc"
+                ext = ".doc"
             Case "EXCEL"
-                p1 = ".xls"
+                ext = ".xls"
         End Select
-        uR = myurl
-        P5 = uR.Replace("http://www.", "")
+        P5 = myurl.Replace("http://www.", "")
         P5 = P5.Replace("http://", "")
         If P5.EndsWith("/") Then
             P5 = P5.Remove(P5.Length - 1, 1)
@@ -461,25 +460,25 @@ Partial Public Class Form1
         ' file that still has an open handle.
         S1.Close()
         fs.Close()
-        Dim s As String
+        Dim domain As String
 
         Dim chind As Integer
-        s = New Uri(myurl).Host.Replace("www.", "")
-        chind = s.IndexOf(".")
-        If chind > 0 Then s = s.Substring(0, chind)
-        Dim S8 As String
+        domain = New Uri(myurl).Host.Replace("www.", "")
+        chind = domain.IndexOf(".")
+        If chind > 0 Then domain = domain.Substring(0, chind)
+        Dim filepath As String
         ' The final path is joined with no separator of its own, so REPPATH has to end in one
         ' here.
         If Not REPPATH.EndsWith("/") And Not REPPATH.EndsWith("\") Then
             REPPATH = REPPATH + "\"
         End If
-        S8 = REPPATH & "RANKING REPORT\Internal\" & s & p1
+        filepath = REPPATH & "RANKING REPORT\Internal\" & domain & ext
         ' File.Move throws if the target already exists, so an earlier report with the same name
         ' is deleted first.
-        If System.IO.File.Exists(S8) = True Then
-            System.IO.File.Delete(S8)
+        If System.IO.File.Exists(filepath) = True Then
+            System.IO.File.Delete(filepath)
         End If
-        System.IO.File.Move(ScratchReportFile, S8)
+        System.IO.File.Move(ScratchReportFile, filepath)
     End Sub
 
 End Class

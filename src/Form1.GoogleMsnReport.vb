@@ -12,15 +12,14 @@ Partial Public Class Form1
     ''' MURL, MSNKEY, MSNRANK, MSNDIFF, MPAGE) must hold at least count + 1 items, aligned so that
     ''' index k is the same keyword in all of them.
     ''' </summary>
-    Private Sub HTMLEXPORT(ByVal myurl As String, ByVal count As Integer)
+    Private Sub HTMLEXPORTGM(ByVal myurl As String, ByVal count As Integer)
         Dim ext As String
         Dim sresult As String
         Dim fstream1 As FileStream
         Dim sw As StreamWriter
         Dim extimage As String
-        Dim ext1 As String
+        Dim logopath As String
         Dim k As Integer
-        Dim sub_str As String
         Dim ext2 As String
         Dim gpage1 As Integer = 0
         Dim gpage2 As Integer = 0
@@ -83,8 +82,8 @@ Partial Public Class Form1
         fstream1 = New FileStream(ScratchReportFile, FileMode.Create)
         sw = New StreamWriter(fstream1)
 
-        ext1 = LogoPathBox.Text.Trim
-        sw.WriteLine("<center><img src=""" & ext1 & """" & "></img></center>")
+        logopath = LogoPathBox.Text.Trim
+        sw.WriteLine("<center><img src=""" & logopath & """" & "></img></center>")
 
         sw.WriteLine("<html>")
         sw.WriteLine("<title>")
@@ -169,8 +168,7 @@ Partial Public Class Form1
         sw.WriteLine("<td align=left width=120>" & sresult & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & "<span style='color:Black'>" & gpage3.ToString & " </font></th></tr></table></span>")
 
 
-        sub_str = myurl
-        ext2 = sub_str.Replace("http://www.", "")
+        ext2 = myurl.Replace("http://www.", "")
         ext2 = ext2.Replace("http://", "")
         If (ext2.EndsWith("/")) Then ext2 = ext2.Remove(ext2.Length - 1, 1)
         ext2 = ext2.Replace(".com", "")
@@ -538,18 +536,18 @@ Partial Public Class Form1
         fstream1.Close()
 
 
-        Dim ext4 As String
-        ext4 = New Uri(myurl).Host.Replace("www.", "")
-        ext4 = ext4.Replace("http://", "")
+        Dim domain As String
+        domain = New Uri(myurl).Host.Replace("www.", "")
+        domain = domain.Replace("http://", "")
         Dim x As Integer
 
-        x = ext4.IndexOf(".")
+        x = domain.IndexOf(".")
 
-        If x > 0 Then ext4 = ext4.Substring(0, x)
+        If x > 0 Then domain = domain.Substring(0, x)
 
         ' REPPATH is a shared field, so this change persists after the method returns.
         If (Not REPPATH.EndsWith("/")) And (Not REPPATH.EndsWith("\")) Then REPPATH = REPPATH & "\"
-        Dim myfile As String = REPPATH & "RANKING REPORT\Internal\" & ext4 & ext
+        Dim myfile As String = REPPATH & "RANKING REPORT\Internal\" & domain & ext
 
         ' File.Move throws if the destination exists, so an earlier report with the same name is
         ' deleted first and replaced.

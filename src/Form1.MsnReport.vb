@@ -130,21 +130,20 @@ Partial Public Class Form1
         Writer.WriteLine("<td align=left width=120>" & head & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & tp2.ToString & " </font></th></span>")
         Writer.WriteLine("<td align=left width=120>" & head & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & tp3.ToString & " </font></th></tr></table></span>")
 
-        ' If REPFORMAT is none of these values, extssti stays Nothing and the final file name gets
+        ' If REPFORMAT is none of these values, ext stays Nothing and the final file name gets
         ' no extension.
-        Dim extssti As String
+        Dim ext As String
         Select Case REPFORMAT
             Case Is = "HTML"
-                extssti = ".htm"
+                ext = ".htm"
             Case Is = "WORD"
-                extssti = ".doc"
+                ext = ".doc"
             Case Is = "EXCEL"
-                extssti = ".xls"
+                ext = ".xls"
         End Select
 
         Dim strurl As String
-        Dim str As String = myurl
-        strurl = str.Replace("http://www.", "")
+        strurl = myurl.Replace("http://www.", "")
         strurl = strurl.Replace("http://", "")
         If strurl.EndsWith("/") = True Then
             strurl = strurl.Remove(strurl.Length - 1, 1)
@@ -162,7 +161,6 @@ Partial Public Class Form1
             Writer.WriteLine("<th align=left width=120>" & "<span style='color:White'>" & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & "Keyword" & "</th>")
             Writer.WriteLine("<th align=left width=120>" & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & "<span style='color:White'>" & "Pos." & "</th>")
             Dim tsrtdiff As String
-            Dim tempdiff As Object
 
             Writer.WriteLine("<th align=left width=120>" & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & "<span style='color:White'>" & "Page" & "</th></tr>")
 
@@ -173,11 +171,10 @@ Partial Public Class Form1
 
                 Writer.WriteLine("<td width=120 align=left>" & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & head & MSNKEY(i) & "</td>")
 
-                tempdiff = MSNDIFF(i)
                 ' MSNDIFF is either a marker (FIRST, NEW, OMIT) or a numeric change since the last
                 ' run. A positive number gets the plus icon and a negative one the minus icon,
                 ' each with its absolute value, so -3 shows as minus icon and 3.
-                Select Case (tempdiff)
+                Select Case MSNDIFF(i)
                     Case Is = "FIRST"
                         ' "-" and "NC" are checked first so that they never reach the numeric
                         ' comparison below, where they would not convert to a number.
@@ -319,17 +316,17 @@ Partial Public Class Form1
         Writer.Close()
         fs.Close()
 
-        Dim strarr As String
-        strarr = New Uri(myurl).Host.Replace("www.", "")
-        q = strarr.IndexOf(".")
-        If q > 0 Then strarr = strarr.Substring(0, q)
+        Dim domain As String
+        domain = New Uri(myurl).Host.Replace("www.", "")
+        q = domain.IndexOf(".")
+        If q > 0 Then domain = domain.Substring(0, q)
         Dim filename As String
         ' The separator is restored here because the path below is joined without one.
         If REPPATH.EndsWith("/") = False And REPPATH.EndsWith("\") = False Then
             REPPATH = REPPATH & "\"
 
         End If
-        filename = (REPPATH & "RANKING REPORT\Internal\" & strarr & extssti)
+        filename = (REPPATH & "RANKING REPORT\Internal\" & domain & ext)
         ' File.Move throws if the destination exists, so any earlier report with the same name is
         ' deleted first.
         If System.IO.File.Exists(filename) = True Then

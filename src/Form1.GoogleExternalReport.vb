@@ -33,7 +33,7 @@ Partial Public Class Form1
             System.IO.File.Copy(DBPATH & "\plus.jpg", REPPATH & "/RANKING REPORT/External/Images/plus.jpg", True)
             System.IO.File.Copy(DBPATH & "\cross.jpg", REPPATH & "/RANKING REPORT/External/Images/cross.jpg", True)
         End If
-        Dim img As String
+        Dim filepath As String
         Dim ext As String
         ''''''''''''''''HTML REPORT/EXCEL REPORT'''''''''''''''
         If REPPATH.EndsWith("\") Then
@@ -128,9 +128,7 @@ Partial Public Class Form1
         End Select
 
         Dim key1 As String
-        Dim ky As String
-        ky = myurl
-        key1 = ky.Replace("http://www.", "")
+        key1 = myurl.Replace("http://www.", "")
         key1 = key1.Replace("http://", "")
         If key1.EndsWith("/") Then
             key1 = key1.Remove(key1.Length - 1, 1)
@@ -158,14 +156,14 @@ Partial Public Class Form1
                         If (Not (GOOGLERANK(i) = "-")) And (Not (GOOGLERANK(i) = "NC")) Then
                             ' Ranks 1 to 10 (the first result page) are written in bold blue.
                             If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                                Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font></td>")
+                                Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font></td>"
                                 SW.Write(str)
                             Else
-                                Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                                Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                                 SW.Write(str)
                             End If
                         Else
-                            Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                            Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                             SW.Write(str)
                         End If
                     Case "NEW"
@@ -173,14 +171,14 @@ Partial Public Class Form1
                         ' the report is moved into the External folder next to that Images folder.
                         Imageeng = "(<img src=" + """" + imagefolder + "\\add.jpg" + """" + ">)"
                         If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                            Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>")
+                            Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>"
                             SW.Write(str)
                         Else
-                            Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>")
+                            Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>"
                             SW.Write(str)
                         End If
                     Case "OMIT"
-                        Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                        Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                         SW.Write(str)
                     Case Else
                         ' A positive GOOGLEDIFF adds the plus icon and the size of the change. For
@@ -189,18 +187,18 @@ Partial Public Class Form1
                         If Val(GOOGLEDIFF(i)) > 0 Then
                             Imageeng = "(<img src=" + """" + imagefolder + "\\plus.jpg" + """" + ">" + Math.Abs((Val(GOOGLEDIFF(i)))).ToString + ")"
                             If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                                Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>")
+                                Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>"
                                 SW.Write(str)
                             Else
-                                Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>")
+                                Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>"
                                 SW.Write(str)
                             End If
                         ElseIf Val(GOOGLEDIFF(i)) < 0 Then
                             If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                                Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> </td>")
+                                Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> </td>"
                                 SW.Write(str)
                             Else
-                                Dim str As String = Convert.ToString("<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                                Dim str As String = "<td width=120 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                                 SW.Write(str)
                             End If
                         End If
@@ -227,45 +225,45 @@ Partial Public Class Form1
                 Case "FIRST"
                     If (Not (GOOGLERANK(i) = "-")) And (Not (GOOGLERANK(i) = "NC")) Then
                         If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                            Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font></td>")
+                            Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font></td>"
                             SW.Write(str)
                         Else
-                            Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                            Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                             SW.Write(str)
                         End If
                     Else
-                        Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                        Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                         SW.Write(str)
                     End If
                 Case "NEW"
                     Imageeng = "(<img src=" + """" + imagefolder + "\\add.jpg" + """" + ">)"
                     If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                        Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>")
+                        Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>"
                         SW.Write(str)
                     Else
-                        Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>")
+                        Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>"
                         SW.Write(str)
                     End If
                 Case "OMIT"
-                    Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                    Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                     SW.Write(str)
                 Case Else
                     If Val(GOOGLEDIFF(i)) > 0 Then
 
                         Imageeng = "(<img src=" + """" + imagefolder + "\\plus.jpg" + """" + ">" + Math.Abs((Val(GOOGLEDIFF(i)))).ToString + ")"
                         If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                            Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>")
+                            Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> " & Imageeng & "</td>"
                             SW.Write(str)
                         Else
-                            Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>")
+                            Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & " " & Imageeng & "</font></td>"
                             SW.Write(str)
                         End If
                     ElseIf Val(GOOGLEDIFF(i)) < 0 Then
                         If ((Val((GOOGLERANK(i) >= 1)) And Val((GOOGLERANK(i) <= 10)))) Then
-                            Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> </td>")
+                            Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif' color=Blue><b>" & GOOGLERANK(i) & "</b></font> </td>"
                             SW.Write(str)
                         Else
-                            Dim str As String = Convert.ToString("<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>")
+                            Dim str As String = "<td width=150 align=left><font size='2' face='Verdana, Arial, Helvetica, sans-serif'>" & GOOGLERANK(i) & "</font></td>"
                             SW.Write(str)
                         End If
 
@@ -296,25 +294,25 @@ Partial Public Class Form1
         ' closed before the move or the file would still be held open.
         SW.Close()
         FS.Close()
-        Dim key2 As String = New Uri(myurl).Host.Replace("www.", "")
+        Dim domain As String = New Uri(myurl).Host.Replace("www.", "")
         Dim dotpos As Integer
-        dotpos = key2.IndexOf(".")
-        If dotpos > 0 Then key2 = key2.Substring(0, dotpos)
+        dotpos = domain.IndexOf(".")
+        If dotpos > 0 Then domain = domain.Substring(0, dotpos)
 
         ' This makes sure exactly one separator comes before "RANKING REPORT". For example,
         ' "D:\Reports" becomes "D:\Reports\RANKING REPORT\External\example.htm".
         If Not (REPPATH.EndsWith("/")) And Not (REPPATH.EndsWith("\")) Then
             REPPATH = REPPATH + "\"
         End If
-        img = REPPATH + "RANKING REPORT\External\" + key2 + ext
+        filepath = REPPATH + "RANKING REPORT\External\" + domain + ext
 
         ' File.Move throws if the destination already exists, so an earlier report with the same
         ' name is deleted first.
-        If System.IO.File.Exists(img) Then
-            System.IO.File.Delete(img)
+        If System.IO.File.Exists(filepath) Then
+            System.IO.File.Delete(filepath)
         End If
 
-        System.IO.File.Move(ScratchReportFile, img)
+        System.IO.File.Move(ScratchReportFile, filepath)
 
     End Sub
 End Class

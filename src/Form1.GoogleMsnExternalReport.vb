@@ -7,20 +7,20 @@ Partial Public Class Form1
     ''' index, not the number of keywords. Every loop runs 0 To count, so each list needs at least
     ''' count + 1 entries, and index a must refer to the same keyword in all of them.
     ''' </summary>
-    Private Sub HTMLEXPORT_External(ByVal myurl As String, ByVal count As Integer)
+    Private Sub HTMLEXPORT_ExternalGM(ByVal myurl As String, ByVal count As Integer)
         Dim a As Integer
 
-        Dim b As String
+        Dim ext As String
         ' REPFORMAT changes only the file extension; the file body is the same HTML in every
         ' format.
         Select Case REPFORMAT
 
             Case "HTML"
-                b = ".htm"
+                ext = ".htm"
             Case "WORD"
-                b = ".doc"
+                ext = ".doc"
             Case "EXCEL"
-                b = ".xls"
+                ext = ".xls"
 
         End Select
 
@@ -57,7 +57,7 @@ Partial Public Class Form1
         End If
 
 
-        ' The trailing separator is trimmed here and added back before rstring is built, so the
+        ' The trailing separator is trimmed here and added back before filepath is built, so the
         ' final path has exactly one separator. For example, "D:\Out\" becomes "D:\Out" here and
         ' "D:\Out\" below. REPPATH is a shared field, so the change lasts after this call.
         If REPPATH.EndsWith("\") Then
@@ -72,12 +72,12 @@ Partial Public Class Form1
         ' the target file is replaced in one step at the end.
         Dim g As New System.IO.FileStream(ScratchReportFile, System.IO.FileMode.Create)
         Dim h As New System.IO.StreamWriter(g)
-        Dim m As String
+        Dim logopath As String
 
-        m = LogoPathBox.Text.Trim()
+        logopath = LogoPathBox.Text.Trim()
         ' The logo path is taken from the text box as typed and written straight into the src
         ' attribute.
-        h.WriteLine("<center><img src=""" & m & """" & "></img></center>")
+        h.WriteLine("<center><img src=""" & logopath & """" & "></img></center>")
 
         h.WriteLine("<html>")
         h.WriteLine("<title>")
@@ -171,8 +171,7 @@ Partial Public Class Form1
         h.WriteLine("<td align=left width=120>" & f & "<font size='2' face='Verdana, Arial, Helvetica, sans-serif'><span style='color:Black'>" & page3.ToString & " </font></th></tr></table></span>")
 
 
-        Dim urlr As String = myurl
-        Dim url As String = urlr.Replace("http://www.", "")
+        Dim url As String = myurl.Replace("http://www.", "")
 
         url = url.Replace("http://", "")
         If url.EndsWith("/") Then
@@ -632,15 +631,15 @@ Partial Public Class Form1
             REPPATH = REPPATH & "\"
 
         End If
-        Dim rstring As String = REPPATH & "RANKING REPORT\External\" & fn & b
+        Dim filepath As String = REPPATH & "RANKING REPORT\External\" & fn & ext
 
 
         ' File.Move throws if the destination already exists, so an older report with the same
         ' name is deleted first.
-        If System.IO.File.Exists(rstring) Then
-            System.IO.File.Delete(rstring)
+        If System.IO.File.Exists(filepath) Then
+            System.IO.File.Delete(filepath)
         End If
-        System.IO.File.Move(ScratchReportFile, rstring)
+        System.IO.File.Move(ScratchReportFile, filepath)
 
     End Sub
 

@@ -4,7 +4,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     'Generate html,excel,word report files
-    Private Sub HTMLEXPORT1(ByVal myurl As String, ByVal count As Integer)
+    Private Sub HTMLEXPORTALL(ByVal myurl As String, ByVal count As Integer)
         ' The four hidden lists are built by appending further down, so they must start empty
         ' here. Otherwise a second report would carry the keywords and ranks of the one before.
         GOOGLECOMMENT = ""
@@ -36,11 +36,11 @@ Partial Public Class Form1
             REPPATH = REPPATH.Substring(0, REPPATH.Length - 1)
         End If
 
-        Dim REPORT As String
+        Dim ext As String
         Dim i As Integer
-        Dim src As String
-        Dim myfile, urlhtmfile As String
-        Dim Txt45Path As String
+        Dim domain As String
+        Dim myfile As String
+        Dim filepath As String
         ' Icon sources are relative to the report file, so the report must be saved in the folder
         ' that holds Images. The move at the end puts it in Internal, which does.
         Dim expfilepath As String = "Images"
@@ -50,8 +50,8 @@ Partial Public Class Form1
         Dim fstyle As String = "<font size=" + """2""" + "face=" + """Verdana, Arial, Helvetica, sans-serif""" + ">"
 
         'String representing a temporary file for storing html contents and comment.
-        Dim TextFile45 As New FileStream(ScratchReportFile, FileMode.Create)
-        Dim objStream2 As New StreamWriter(TextFile45)
+        Dim fs As New FileStream(ScratchReportFile, FileMode.Create)
+        Dim objStream2 As New StreamWriter(fs)
 
 
         ' The logo path goes into src exactly as typed. The image shows only where that path can
@@ -145,14 +145,13 @@ Partial Public Class Form1
         ' Report file extension depending on report format
         Select Case REPFORMAT
             Case "HTML"
-                REPORT = ".htm"
+                ext = ".htm"
             Case "WORD"
-                REPORT = ".doc"
+                ext = ".doc"
             Case "EXCEL"
-                REPORT = ".xls"
+                ext = ".xls"
         End Select
-        urlhtmfile = myurl
-        myfile = urlhtmfile.Replace("http://www.", "")
+        myfile = myurl.Replace("http://www.", "")
         myfile = myfile.Replace("http://", "")
 
         If myfile.EndsWith("/") Then
@@ -704,12 +703,12 @@ Partial Public Class Form1
         ' still open. Closing the StreamWriter also closes its FileStream, so the second Close has
         ' nothing left to do.
         objStream2.Close()
-        TextFile45.Close()
+        fs.Close()
 
         ' Temporary file moved to the report folder.
-        src = New Uri(myurl).Host.Replace("www.", "")
-        i = src.IndexOf(".")
-        If i > 0 Then src = src.Substring(0, i)
+        domain = New Uri(myurl).Host.Replace("www.", "")
+        i = domain.IndexOf(".")
+        If i > 0 Then domain = domain.Substring(0, i)
 
         ' The trailing backslash was removed near the top, so a separator is added back before the
         ' subfolder names are appended. REPPATH is not a local, so this change outlives the call,
@@ -719,13 +718,13 @@ Partial Public Class Form1
 
         End If
 
-        Txt45Path = REPPATH + "RANKING REPORT\Internal\" + src + REPORT
+        filepath = REPPATH + "RANKING REPORT\Internal\" + domain + ext
         ' File.Move will not replace an existing file, so an earlier report for the same site is
         ' deleted first.
-        If File.Exists(Txt45Path) Then
-            File.Delete(Txt45Path)
+        If File.Exists(filepath) Then
+            File.Delete(filepath)
         End If
-        File.Move(ScratchReportFile, Txt45Path)
+        File.Move(ScratchReportFile, filepath)
     End Sub
 
 End Class
