@@ -380,8 +380,8 @@ Partial Public Class Form1
         If listBox1.SelectedItem = "" Then
             MsgBox("Please select a URL", MsgBoxStyle.Information, "SEO Scores")
         Else
-            ' EDITKEY reads key: "add" inserts, any other value edits.
-            key = "add"
+            ' EDITKEY reads KeywordPanelMode: "add" inserts, any other value edits.
+            KeywordPanelMode = "add"
             txtked.Text = ""
             pnlkeywd.Show()
             pnlkeywd.Size = New Size(240, 73)
@@ -468,7 +468,7 @@ Partial Public Class Form1
     'creates the new keyword or edits the existing keyword..
     Private Sub EDITKEY()
         ' Both paths run before the list is reloaded, so listBox2 shows the saved state.
-        If key = "add" Then
+        If KeywordPanelMode = "add" Then
             AddKeyword()
         Else
             UpdateKeyword()
@@ -501,7 +501,7 @@ Partial Public Class Form1
         If listBox2.SelectedItem = "" Then
             MsgBox("First Select Keyword to Modify", MsgBoxStyle.Information, "SEO Scores")
         Else
-            key = "ed"
+            KeywordPanelMode = "ed"
             pnlkeywd.Show()
             pnlkeywd.Size = New Size(240, 73)
             pnlkeywd.Location = New Point(208, 216)

@@ -371,7 +371,7 @@ Partial Public Class Form1
     Dim con As OleDb.OleDbConnection
     Dim PREIMG As String
     Dim viewds As DataSet
-    Dim key As String
+    Dim KeywordPanelMode As String
     Dim COMPARE_URL As String
     Dim COMPARE_KEY As String
     ''' <summary>
