@@ -43,6 +43,12 @@ Public Module TestSupport
     Public Function OpenMainWindow(Optional ByRef folder As String = Nothing) As NewRankingSoftware.Form1
         folder = NewDatabaseFolder()
         Dim f As New NewRankingSoftware.Form1
+        ' Mono's file dialog can deadlock when Open is clicked while it still makes thumbnails of
+        ' the images in the folder it opened at, so the dialogs open at a folder without images.
+        Dim start As String = IO.Directory.CreateDirectory(IO.Path.Combine(folder, "dialogs")).FullName
+        For Each d As FileDialog In {f.OpenFileDialog1, f.OpenFileDialog2, f.OpenFileDialog3}
+            d.InitialDirectory = start
+        Next
         f.Show()
         Application.DoEvents()
         Return f
